@@ -1,0 +1,830 @@
+Option Strict On
+Option Explicit On
+
+
+
+''' <summary>
+''' Client entity for the 用户试题分类 entity set. The DataServiceKeyAttribute must name the OneselfID
+''' property exactly, because that property is how the client tells instances apart. Every
+''' setter raises PropertyChanged, which lets a DataServiceCollection notice edits to a tracked
+''' instance.
+''' </summary>
+<Global.System.Data.Services.Common.EntitySetAttribute("用户试题分类"),  _
+ Global.System.Data.Services.Common.DataServiceKeyAttribute("OneselfID")>  _
+Public Class 用户试题分类
+    Implements Global.System.ComponentModel.INotifyPropertyChanged
+    
+    ''' <summary>
+    ''' Backing fields hold the raw values. Writing a field directly skips PropertyChanged, so
+    ''' any change that listeners must see has to go through the property.
+    ''' </summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _名称 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _备注 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _FatherID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _排序 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _状态 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _试题资料 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _对应试题库 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _对答案库 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _价格 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核 As String
+    
+    ''' <summary>
+    ''' The reviewer's id, user name and real name are three independent fields. Setting one
+    ''' never updates the others, so whoever assigns a reviewer must set all three.
+    ''' </summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核用户OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核用户 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核姓名 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加用户 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加姓名 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Shared Function Create用户试题分类(ByVal oneselfID As String) As 用户试题分类
+        Dim 用户试题分类 = New 用户试题分类()
+        用户试题分类.OneselfID = oneselfID
+        Return 用户试题分类
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property OneselfID() As String
+        Get
+            Return Me._OneselfID
+        End Get
+        Set
+            ' The field is assigned before the notification, so a handler that reads the
+            ' property gets the new value. There is no equality check: assigning the current
+            ' value again still raises the event.
+            Me._OneselfID = value
+            ' The string must match the property name exactly. A renamed property with a stale
+            ' string here leaves bindings and change tracking listening for a name that is
+            ' never raised.
+            Me.OnPropertyChanged("OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 名称() As String
+        Get
+            Return Me._名称
+        End Get
+        Set
+            Me._名称 = value
+            Me.OnPropertyChanged("名称")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 备注() As String
+        Get
+            Return Me._备注
+        End Get
+        Set
+            Me._备注 = value
+            Me.OnPropertyChanged("备注")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property FatherID() As String
+        Get
+            Return Me._FatherID
+        End Get
+        Set
+            ' FatherID is a plain string with no navigation property. Nothing here checks that
+            ' it refers to an existing record, or that it does not refer to this record
+            ' itself.
+            Me._FatherID = value
+            Me.OnPropertyChanged("FatherID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 排序() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._排序
+        End Get
+        Set
+            Me._排序 = value
+            Me.OnPropertyChanged("排序")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._日期
+        End Get
+        Set
+            Me._日期 = value
+            Me.OnPropertyChanged("日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 状态() As String
+        Get
+            Return Me._状态
+        End Get
+        Set
+            Me._状态 = value
+            Me.OnPropertyChanged("状态")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 试题资料() As String
+        Get
+            Return Me._试题资料
+        End Get
+        Set
+            Me._试题资料 = value
+            Me.OnPropertyChanged("试题资料")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 对应试题库() As String
+        Get
+            Return Me._对应试题库
+        End Get
+        Set
+            Me._对应试题库 = value
+            Me.OnPropertyChanged("对应试题库")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 对答案库() As String
+        Get
+            Return Me._对答案库
+        End Get
+        Set
+            Me._对答案库 = value
+            Me.OnPropertyChanged("对答案库")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 价格() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._价格
+        End Get
+        Set
+            Me._价格 = value
+            Me.OnPropertyChanged("价格")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核() As String
+        Get
+            Return Me._审核
+        End Get
+        Set
+            Me._审核 = value
+            Me.OnPropertyChanged("审核")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核用户OneselfID() As String
+        Get
+            Return Me._审核用户OneselfID
+        End Get
+        Set
+            Me._审核用户OneselfID = value
+            Me.OnPropertyChanged("审核用户OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核用户() As String
+        Get
+            Return Me._审核用户
+        End Get
+        Set
+            Me._审核用户 = value
+            Me.OnPropertyChanged("审核用户")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核姓名() As String
+        Get
+            Return Me._审核姓名
+        End Get
+        Set
+            Me._审核姓名 = value
+            Me.OnPropertyChanged("审核姓名")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._审核日期
+        End Get
+        Set
+            Me._审核日期 = value
+            Me.OnPropertyChanged("审核日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加OneselfID() As String
+        Get
+            Return Me._添加OneselfID
+        End Get
+        Set
+            Me._添加OneselfID = value
+            Me.OnPropertyChanged("添加OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加用户() As String
+        Get
+            Return Me._添加用户
+        End Get
+        Set
+            Me._添加用户 = value
+            Me.OnPropertyChanged("添加用户")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加姓名() As String
+        Get
+            Return Me._添加姓名
+        End Get
+        Set
+            Me._添加姓名 = value
+            Me.OnPropertyChanged("添加姓名")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._添加日期
+        End Get
+        Set
+            Me._添加日期 = value
+            Me.OnPropertyChanged("添加日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements Global.System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Protected Overridable Sub OnPropertyChanged(ByVal [property] As String)
+        ' PropertyChangedEvent is the hidden delegate field VB declares for the
+        ' PropertyChanged event. It is Nothing while no handler is attached, and then no event
+        ' args are allocated.
+        If (Not (Me.PropertyChangedEvent) Is Nothing) Then
+            ' Handlers run synchronously on the setter's thread before the setter returns. An
+            ' exception thrown by a handler leaves the property set call, but the field
+            ' already holds the new value.
+            RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs([property]))
+        End If
+    End Sub
+End Class
+
+''' <summary>
+''' Client entity for the 用户试题库 entity set, keyed on OneselfID. It follows the same notification
+''' pattern as 用户试题分类. The one difference is that the binary content property copies its array
+''' on every read.
+''' </summary>
+<Global.System.Data.Services.Common.EntitySetAttribute("用户试题库"),  _
+ Global.System.Data.Services.Common.DataServiceKeyAttribute("OneselfID")>  _
+Public Class 用户试题库
+    Implements Global.System.ComponentModel.INotifyPropertyChanged
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _OneselfID As String
+    
+    ''' <summary>
+    ''' This is a plain string, and no navigation property links it to a category entity. Any
+    ''' relation rests on matching string values alone, and nothing here checks them.
+    ''' </summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _试题分类OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _题型 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _难度 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _适用级别 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加人OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加用户 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _添加人姓名 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _标题 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _试题内容预览 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _文理 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _试题内容() As Byte
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _文件名 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _文件名类型 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _分数 As Global.System.Nullable(Of Double)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _所属试卷名 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _提取次数 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _提取日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核用户 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核人姓名 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _审核日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _推荐程度 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _选取标志 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _屏蔽标志 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _日期 As Global.System.Nullable(Of Date)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _试题资料 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _知识点OneselfID As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _状态 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _是否免费 As String
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Private _出售价格 As Global.System.Nullable(Of Integer)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Shared Function Create用户试题库(ByVal oneselfID As String) As 用户试题库
+        Dim 用户试题库 = New 用户试题库()
+        用户试题库.OneselfID = oneselfID
+        Return 用户试题库
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property OneselfID() As String
+        Get
+            Return Me._OneselfID
+        End Get
+        Set
+            Me._OneselfID = value
+            Me.OnPropertyChanged("OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 试题分类OneselfID() As String
+        Get
+            Return Me._试题分类OneselfID
+        End Get
+        Set
+            Me._试题分类OneselfID = value
+            Me.OnPropertyChanged("试题分类OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 题型() As String
+        Get
+            Return Me._题型
+        End Get
+        Set
+            Me._题型 = value
+            Me.OnPropertyChanged("题型")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 难度() As String
+        Get
+            Return Me._难度
+        End Get
+        Set
+            Me._难度 = value
+            Me.OnPropertyChanged("难度")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 适用级别() As String
+        Get
+            Return Me._适用级别
+        End Get
+        Set
+            Me._适用级别 = value
+            Me.OnPropertyChanged("适用级别")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加人OneselfID() As String
+        Get
+            Return Me._添加人OneselfID
+        End Get
+        Set
+            Me._添加人OneselfID = value
+            Me.OnPropertyChanged("添加人OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._添加日期
+        End Get
+        Set
+            Me._添加日期 = value
+            Me.OnPropertyChanged("添加日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加用户() As String
+        Get
+            Return Me._添加用户
+        End Get
+        Set
+            Me._添加用户 = value
+            Me.OnPropertyChanged("添加用户")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 添加人姓名() As String
+        Get
+            Return Me._添加人姓名
+        End Get
+        Set
+            Me._添加人姓名 = value
+            Me.OnPropertyChanged("添加人姓名")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 标题() As String
+        Get
+            Return Me._标题
+        End Get
+        Set
+            Me._标题 = value
+            Me.OnPropertyChanged("标题")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 试题内容预览() As String
+        Get
+            Return Me._试题内容预览
+        End Get
+        Set
+            Me._试题内容预览 = value
+            Me.OnPropertyChanged("试题内容预览")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 文理() As String
+        Get
+            Return Me._文理
+        End Get
+        Set
+            Me._文理 = value
+            Me.OnPropertyChanged("文理")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 试题内容() As Byte()
+        Get
+            ' Nothing is returned as Nothing, not as an empty array. Callers must test for
+            ' Nothing before reading Length.
+            If (Not (Me._试题内容) Is Nothing) Then
+                ' Each read returns a fresh copy, so changing the returned bytes never alters
+                ' the entity and raises no notification. Every read of large content also
+                ' allocates a full copy, so read it once into a local variable when it is used
+                ' repeatedly.
+                Return CType(Me._试题内容.Clone,Byte())
+            Else
+                Return Nothing
+            End If
+        End Get
+        Set
+            ' The setter stores the caller's array without copying it. Changing that array
+            ' after the assignment silently changes the stored content without
+            ' PropertyChanged. To change content visibly, assign a new array.
+            Me._试题内容 = value
+            Me.OnPropertyChanged("试题内容")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 文件名() As String
+        Get
+            Return Me._文件名
+        End Get
+        Set
+            Me._文件名 = value
+            Me.OnPropertyChanged("文件名")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 文件名类型() As String
+        Get
+            Return Me._文件名类型
+        End Get
+        Set
+            Me._文件名类型 = value
+            Me.OnPropertyChanged("文件名类型")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 分数() As Global.System.Nullable(Of Double)
+        Get
+            Return Me._分数
+        End Get
+        Set
+            Me._分数 = value
+            Me.OnPropertyChanged("分数")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 所属试卷名() As String
+        Get
+            Return Me._所属试卷名
+        End Get
+        Set
+            Me._所属试卷名 = value
+            Me.OnPropertyChanged("所属试卷名")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 提取次数() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._提取次数
+        End Get
+        Set
+            Me._提取次数 = value
+            Me.OnPropertyChanged("提取次数")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 提取日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._提取日期
+        End Get
+        Set
+            Me._提取日期 = value
+            Me.OnPropertyChanged("提取日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核OneselfID() As String
+        Get
+            Return Me._审核OneselfID
+        End Get
+        Set
+            Me._审核OneselfID = value
+            Me.OnPropertyChanged("审核OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核用户() As String
+        Get
+            Return Me._审核用户
+        End Get
+        Set
+            Me._审核用户 = value
+            Me.OnPropertyChanged("审核用户")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核人姓名() As String
+        Get
+            Return Me._审核人姓名
+        End Get
+        Set
+            Me._审核人姓名 = value
+            Me.OnPropertyChanged("审核人姓名")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 审核日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._审核日期
+        End Get
+        Set
+            Me._审核日期 = value
+            Me.OnPropertyChanged("审核日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 推荐程度() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._推荐程度
+        End Get
+        Set
+            Me._推荐程度 = value
+            Me.OnPropertyChanged("推荐程度")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 选取标志() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._选取标志
+        End Get
+        Set
+            Me._选取标志 = value
+            Me.OnPropertyChanged("选取标志")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 屏蔽标志() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._屏蔽标志
+        End Get
+        Set
+            Me._屏蔽标志 = value
+            Me.OnPropertyChanged("屏蔽标志")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 日期() As Global.System.Nullable(Of Date)
+        Get
+            Return Me._日期
+        End Get
+        Set
+            Me._日期 = value
+            Me.OnPropertyChanged("日期")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 试题资料() As String
+        Get
+            Return Me._试题资料
+        End Get
+        Set
+            Me._试题资料 = value
+            Me.OnPropertyChanged("试题资料")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 知识点OneselfID() As String
+        Get
+            Return Me._知识点OneselfID
+        End Get
+        Set
+            Me._知识点OneselfID = value
+            Me.OnPropertyChanged("知识点OneselfID")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 状态() As String
+        Get
+            Return Me._状态
+        End Get
+        Set
+            Me._状态 = value
+            Me.OnPropertyChanged("状态")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 是否免费() As String
+        Get
+            Return Me._是否免费
+        End Get
+        Set
+            Me._是否免费 = value
+            Me.OnPropertyChanged("是否免费")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Property 出售价格() As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._出售价格
+        End Get
+        Set
+            Me._出售价格 = value
+            Me.OnPropertyChanged("出售价格")
+        End Set
+    End Property
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements Global.System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
+    Protected Overridable Sub OnPropertyChanged(ByVal [property] As String)
+        ' Same rule as in 用户试题分类. No event args are built while no handler is attached.
+        If (Not (Me.PropertyChangedEvent) Is Nothing) Then
+            RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs([property]))
+        End If
+    End Sub
+End Class

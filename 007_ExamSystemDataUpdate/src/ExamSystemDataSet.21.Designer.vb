@@ -1,0 +1,507 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ExamSystemDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class 用户试题参考答案c2DataTable
+        Inherits Global.System.Data.TypedTableBase(Of 用户试题参考答案c2Row)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "用户试题参考答案c2"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OneselfIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOneselfID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 试题OneselfIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column试题OneselfID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 编号Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column编号
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 用户答案Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column用户答案
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 用户分析Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column用户分析
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 用户分析文件名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column用户分析文件名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 用户分析文件类型Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column用户分析文件类型
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 用户答题日期Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column用户答题日期
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 参考答案Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column参考答案
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 答案关键字Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column答案关键字
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 正确得分比Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column正确得分比
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 分数Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column分数
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 分析Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column分析
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 分析文件名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column分析文件名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 分析文件类型Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column分析文件类型
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 知识点OneselfIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column知识点OneselfID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 得分Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column得分
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 日期Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column日期
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 审核Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column审核
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 审核用户OneselfIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column审核用户OneselfID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 审核用户Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column审核用户
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 审核姓名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column审核姓名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 审核日期Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column审核日期
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 添加OneselfIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column添加OneselfID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 添加用户Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column添加用户
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 添加姓名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column添加姓名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 添加日期Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column添加日期
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As 用户试题参考答案c2Row
+            Get
+                Return CType(Me.Rows(index),用户试题参考答案c2Row)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub Add用户试题参考答案c2Row(ByVal row As 用户试题参考答案c2Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function Add用户试题参考答案c2Row( _
+                    ByVal OneselfID As String,  _
+                    ByVal 试题OneselfID As String,  _
+                    ByVal 编号 As String,  _
+                    ByVal 用户答案 As String,  _
+                    ByVal 用户分析() As Byte,  _
+                    ByVal 用户分析文件名 As String,  _
+                    ByVal 用户分析文件类型 As String,  _
+                    ByVal 用户答题日期 As Date,  _
+                    ByVal 参考答案 As String,  _
+                    ByVal 答案关键字 As String,  _
+                    ByVal 正确得分比 As Integer,  _
+                    ByVal 分数 As Double,  _
+                    ByVal 分析() As Byte,  _
+                    ByVal 分析文件名 As String,  _
+                    ByVal 分析文件类型 As String,  _
+                    ByVal 知识点OneselfID As String,  _
+                    ByVal 得分 As Double,  _
+                    ByVal 日期 As Date,  _
+                    ByVal 审核 As String,  _
+                    ByVal 审核用户OneselfID As String,  _
+                    ByVal 审核用户 As String,  _
+                    ByVal 审核姓名 As String,  _
+                    ByVal 审核日期 As Date,  _
+                    ByVal 添加OneselfID As String,  _
+                    ByVal 添加用户 As String,  _
+                    ByVal 添加姓名 As String,  _
+                    ByVal 添加日期 As Date) As 用户试题参考答案c2Row
+            Dim r As 用户试题参考答案c2Row = CType(Me.NewRow,用户试题参考答案c2Row)
+            Dim columnValuesArray() As Object = New Object() {OneselfID, 试题OneselfID, 编号, 用户答案, 用户分析, 用户分析文件名, 用户分析文件类型, 用户答题日期, 参考答案, 答案关键字, 正确得分比, 分数, 分析, 分析文件名, 分析文件类型, 知识点OneselfID, 得分, 日期, 审核, 审核用户OneselfID, 审核用户, 审核姓名, 审核日期, 添加OneselfID, 添加用户, 添加姓名, 添加日期}
+            r.ItemArray = columnValuesArray
+            Me.Rows.Add(r)
+            Return r
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByOneselfID(ByVal OneselfID As String) As 用户试题参考答案c2Row
+            Return CType(Me.Rows.Find(New Object() {OneselfID}),用户试题参考答案c2Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As 用户试题参考答案c2DataTable = CType(MyBase.Clone,用户试题参考答案c2DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New 用户试题参考答案c2DataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnOneselfID = MyBase.Columns("OneselfID")
+            Me.column试题OneselfID = MyBase.Columns("试题OneselfID")
+            Me.column编号 = MyBase.Columns("编号")
+            Me.column用户答案 = MyBase.Columns("用户答案")
+            Me.column用户分析 = MyBase.Columns("用户分析")
+            Me.column用户分析文件名 = MyBase.Columns("用户分析文件名")
+            Me.column用户分析文件类型 = MyBase.Columns("用户分析文件类型")
+            Me.column用户答题日期 = MyBase.Columns("用户答题日期")
+            Me.column参考答案 = MyBase.Columns("参考答案")
+            Me.column答案关键字 = MyBase.Columns("答案关键字")
+            Me.column正确得分比 = MyBase.Columns("正确得分比")
+            Me.column分数 = MyBase.Columns("分数")
+            Me.column分析 = MyBase.Columns("分析")
+            Me.column分析文件名 = MyBase.Columns("分析文件名")
+            Me.column分析文件类型 = MyBase.Columns("分析文件类型")
+            Me.column知识点OneselfID = MyBase.Columns("知识点OneselfID")
+            Me.column得分 = MyBase.Columns("得分")
+            Me.column日期 = MyBase.Columns("日期")
+            Me.column审核 = MyBase.Columns("审核")
+            Me.column审核用户OneselfID = MyBase.Columns("审核用户OneselfID")
+            Me.column审核用户 = MyBase.Columns("审核用户")
+            Me.column审核姓名 = MyBase.Columns("审核姓名")
+            Me.column审核日期 = MyBase.Columns("审核日期")
+            Me.column添加OneselfID = MyBase.Columns("添加OneselfID")
+            Me.column添加用户 = MyBase.Columns("添加用户")
+            Me.column添加姓名 = MyBase.Columns("添加姓名")
+            Me.column添加日期 = MyBase.Columns("添加日期")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnOneselfID = New Global.System.Data.DataColumn("OneselfID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOneselfID)
+            Me.column试题OneselfID = New Global.System.Data.DataColumn("试题OneselfID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column试题OneselfID)
+            Me.column编号 = New Global.System.Data.DataColumn("编号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column编号)
+            Me.column用户答案 = New Global.System.Data.DataColumn("用户答案", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column用户答案)
+            Me.column用户分析 = New Global.System.Data.DataColumn("用户分析", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column用户分析)
+            Me.column用户分析文件名 = New Global.System.Data.DataColumn("用户分析文件名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column用户分析文件名)
+            Me.column用户分析文件类型 = New Global.System.Data.DataColumn("用户分析文件类型", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column用户分析文件类型)
+            Me.column用户答题日期 = New Global.System.Data.DataColumn("用户答题日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column用户答题日期)
+            Me.column参考答案 = New Global.System.Data.DataColumn("参考答案", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column参考答案)
+            Me.column答案关键字 = New Global.System.Data.DataColumn("答案关键字", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column答案关键字)
+            Me.column正确得分比 = New Global.System.Data.DataColumn("正确得分比", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column正确得分比)
+            Me.column分数 = New Global.System.Data.DataColumn("分数", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column分数)
+            Me.column分析 = New Global.System.Data.DataColumn("分析", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column分析)
+            Me.column分析文件名 = New Global.System.Data.DataColumn("分析文件名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column分析文件名)
+            Me.column分析文件类型 = New Global.System.Data.DataColumn("分析文件类型", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column分析文件类型)
+            Me.column知识点OneselfID = New Global.System.Data.DataColumn("知识点OneselfID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column知识点OneselfID)
+            Me.column得分 = New Global.System.Data.DataColumn("得分", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column得分)
+            Me.column日期 = New Global.System.Data.DataColumn("日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column日期)
+            Me.column审核 = New Global.System.Data.DataColumn("审核", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column审核)
+            Me.column审核用户OneselfID = New Global.System.Data.DataColumn("审核用户OneselfID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column审核用户OneselfID)
+            Me.column审核用户 = New Global.System.Data.DataColumn("审核用户", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column审核用户)
+            Me.column审核姓名 = New Global.System.Data.DataColumn("审核姓名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column审核姓名)
+            Me.column审核日期 = New Global.System.Data.DataColumn("审核日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column审核日期)
+            Me.column添加OneselfID = New Global.System.Data.DataColumn("添加OneselfID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column添加OneselfID)
+            Me.column添加用户 = New Global.System.Data.DataColumn("添加用户", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column添加用户)
+            Me.column添加姓名 = New Global.System.Data.DataColumn("添加姓名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column添加姓名)
+            Me.column添加日期 = New Global.System.Data.DataColumn("添加日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column添加日期)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnOneselfID}, true))
+            Me.columnOneselfID.AllowDBNull = false
+            Me.columnOneselfID.Unique = true
+            Me.columnOneselfID.MaxLength = 50
+            Me.column试题OneselfID.MaxLength = 50
+            Me.column编号.MaxLength = 50
+            Me.column用户答案.MaxLength = 2000
+            Me.column用户分析文件名.MaxLength = 50
+            Me.column用户分析文件类型.MaxLength = 50
+            Me.column参考答案.MaxLength = 2000
+            Me.column答案关键字.MaxLength = 300
+            Me.column分析文件名.MaxLength = 50
+            Me.column分析文件类型.MaxLength = 50
+            Me.column知识点OneselfID.MaxLength = 536870911
+            Me.column审核.MaxLength = 50
+            Me.column审核用户OneselfID.MaxLength = 50
+            Me.column审核用户.MaxLength = 50
+            Me.column审核姓名.MaxLength = 50
+            Me.column添加OneselfID.MaxLength = 50
+            Me.column添加用户.MaxLength = 50
+            Me.column添加姓名.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function New用户试题参考答案c2Row() As 用户试题参考答案c2Row
+            Return CType(Me.NewRow,用户试题参考答案c2Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New 用户试题参考答案c2Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(用户试题参考答案c2Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent 用户试题参考答案c2RowChanged(Me, New 用户试题参考答案c2RowChangeEvent(CType(e.Row,用户试题参考答案c2Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent 用户试题参考答案c2RowChanging(Me, New 用户试题参考答案c2RowChangeEvent(CType(e.Row,用户试题参考答案c2Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent 用户试题参考答案c2RowDeleted(Me, New 用户试题参考答案c2RowChangeEvent(CType(e.Row,用户试题参考答案c2Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent 用户试题参考答案c2RowDeleting(Me, New 用户试题参考答案c2RowChangeEvent(CType(e.Row,用户试题参考答案c2Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Remove用户试题参考答案c2Row(ByVal row As 用户试题参考答案c2Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

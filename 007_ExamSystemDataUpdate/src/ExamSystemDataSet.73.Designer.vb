@@ -1,0 +1,596 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ExamSystemDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class 用户试卷年份Row
+        Inherits Global.System.Data.DataRow
+        
+        Private table用户试卷年份 As 用户试卷年份DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is添加姓名Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷年份.添加姓名Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set添加姓名Null()
+            Me(Me.table用户试卷年份.添加姓名Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is添加日期Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷年份.添加日期Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set添加日期Null()
+            Me(Me.table用户试卷年份.添加日期Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class 用户试卷适用级别Row
+        Inherits Global.System.Data.DataRow
+        
+        Private table用户试卷适用级别 As 用户试卷适用级别DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.table用户试卷适用级别 = CType(Me.Table,用户试卷适用级别DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property oneselfID() As String
+            Get
+                Return CType(Me(Me.table用户试卷适用级别.oneselfIDColumn),String)
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.oneselfIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 适用级别() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.适用级别Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““适用级别””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.适用级别Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 排序() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.排序Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““排序””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.排序Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 日期() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.日期Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““日期””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.日期Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 审核() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.审核Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““审核””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.审核Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 审核用户OneselfID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.审核用户OneselfIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““审核用户OneselfID””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.审核用户OneselfIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 审核用户() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.审核用户Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““审核用户””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.审核用户Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 审核姓名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.审核姓名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““审核姓名””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.审核姓名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 审核日期() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.审核日期Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““审核日期””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.审核日期Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 添加OneselfID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.添加OneselfIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““添加OneselfID””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.添加OneselfIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 添加用户() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.添加用户Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““添加用户””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.添加用户Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 添加姓名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.添加姓名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““添加姓名””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.添加姓名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 添加日期() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试卷适用级别.添加日期Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试卷适用级别””中列““添加日期””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试卷适用级别.添加日期Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is适用级别Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.适用级别Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set适用级别Null()
+            Me(Me.table用户试卷适用级别.适用级别Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is排序Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.排序Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set排序Null()
+            Me(Me.table用户试卷适用级别.排序Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is日期Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.日期Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set日期Null()
+            Me(Me.table用户试卷适用级别.日期Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is审核Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.审核Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set审核Null()
+            Me(Me.table用户试卷适用级别.审核Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is审核用户OneselfIDNull() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.审核用户OneselfIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set审核用户OneselfIDNull()
+            Me(Me.table用户试卷适用级别.审核用户OneselfIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is审核用户Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.审核用户Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set审核用户Null()
+            Me(Me.table用户试卷适用级别.审核用户Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is审核姓名Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.审核姓名Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set审核姓名Null()
+            Me(Me.table用户试卷适用级别.审核姓名Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is审核日期Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.审核日期Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set审核日期Null()
+            Me(Me.table用户试卷适用级别.审核日期Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is添加OneselfIDNull() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.添加OneselfIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set添加OneselfIDNull()
+            Me(Me.table用户试卷适用级别.添加OneselfIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is添加用户Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.添加用户Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set添加用户Null()
+            Me(Me.table用户试卷适用级别.添加用户Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is添加姓名Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.添加姓名Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set添加姓名Null()
+            Me(Me.table用户试卷适用级别.添加姓名Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is添加日期Null() As Boolean
+            Return Me.IsNull(Me.table用户试卷适用级别.添加日期Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set添加日期Null()
+            Me(Me.table用户试卷适用级别.添加日期Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class 用户试题参考答案Row
+        Inherits Global.System.Data.DataRow
+        
+        Private table用户试题参考答案 As 用户试题参考答案DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.table用户试题参考答案 = CType(Me.Table,用户试题参考答案DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OneselfID() As String
+            Get
+                Return CType(Me(Me.table用户试题参考答案.OneselfIDColumn),String)
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.OneselfIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 试题OneselfID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.试题OneselfIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““试题OneselfID””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.试题OneselfIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 编号() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.编号Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““编号””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.编号Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 用户答案() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.用户答案Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““用户答案””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.用户答案Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 用户分析() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.用户分析Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““用户分析””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.用户分析Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 用户分析文件名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.用户分析文件名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““用户分析文件名””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.用户分析文件名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 用户分析文件类型() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.用户分析文件类型Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““用户分析文件类型””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.用户分析文件类型Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 用户答题日期() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.用户答题日期Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““用户答题日期””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.用户答题日期Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 参考答案() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.参考答案Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““参考答案””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.参考答案Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 答案关键字() As String
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.答案关键字Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““答案关键字””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.答案关键字Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 正确得分比() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.正确得分比Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““正确得分比””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.正确得分比Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 分数() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.分数Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““分数””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.分数Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property 分析() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.table用户试题参考答案.分析Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表““用户试题参考答案””中列““分析””的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.table用户试题参考答案.分析Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
