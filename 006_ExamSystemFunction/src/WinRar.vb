@@ -142,7 +142,8 @@ Public Class WinRar
         End If
 
         Try
-            strCmd = " X   ""-p[" & RarFilePass & "]""  -- """ & SourRarPathFileName & """ " & OutRarPath
+            ' OutRarPath is quoted like the other paths, its closing backslash doubled so it does not escape the quote.
+            strCmd = " X   ""-p[" & RarFilePass & "]""  -- """ & SourRarPathFileName & """ """ & OutRarPath & "\"""
 
             Dim psi As New ProcessStartInfo
             psi.FileName = WinRarPath
