@@ -319,7 +319,7 @@ Public Class UpdateFoundationData
 
     End Function
     ''' <summary>
-    ''' Syncs every configured table, with 用户年级 download only, the same table Update用户年级 picks. It
+    ''' Syncs every configured table, with 系统年级 download only. It
     ''' returns the run's SyncStatistics as Object.
     ''' </summary>
     Public Shared Function Update系统年级(ByVal ConnstrUserStr As ExamSystemConnUser)
@@ -379,10 +379,10 @@ Public Class UpdateFoundationData
         agent.用户试题库g3.SyncDirection = SyncDirection.Bidirectional
         agent.用户试题参考答案gk.SyncDirection = SyncDirection.Bidirectional
         agent.用户试题库gk.SyncDirection = SyncDirection.Bidirectional
-        ' Must follow the Bidirectional block, where 用户年级 was set Bidirectional, or that earlier
-        ' write would stand. Local edits to 用户年级 are not uploaded in this run.
-        agent.用户年级.SyncDirection = SyncDirection.DownloadOnly
-        ' The returned counts cover every configured table, not just 用户年级. Exceptions are not
+        ' Must follow the Bidirectional block, or an earlier direction
+        ' write would stand. Local edits to 系统年级 are not uploaded in this run.
+        agent.系统年级.SyncDirection = SyncDirection.DownloadOnly
+        ' The returned counts cover every configured table, not just 系统年级. Exceptions are not
         ' caught here.
         Dim syncStats As SyncStatistics = agent.Synchronize()
         Return syncStats

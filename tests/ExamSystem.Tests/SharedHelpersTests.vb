@@ -2,6 +2,9 @@ Imports System.Windows.Forms
 Imports ExamSystem.Encryption
 Imports ExamSystem.Function
 
+' The forms, message boxes, registry and server processes of the tests are shared by the whole process: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class SharedHelpersTests
     <Fact>
     Public Sub MD5GivesLowerCaseHexAndItsMiddleSixteen()

@@ -128,9 +128,9 @@ Public Class ExamSystemInDeDataDataset
         conDataSet = Nothing
         If SqlRemoteCommand Is Nothing Then
             Dim conn As New SqlCeConnection(SqlConnStr)
-            ' Only the CommandText is passed to the adapter; parameters on SqlLocalCommand are not
-            ' used.
-            Dim Adapter As SqlCeDataAdapter = New SqlCeDataAdapter(SqlLocalCommand.CommandText, conn)
+            ' The adapter runs SqlLocalCommand itself, so its parameters are sent too.
+            SqlLocalCommand.Connection = conn
+            Dim Adapter As SqlCeDataAdapter = New SqlCeDataAdapter(SqlLocalCommand)
             Try
                 conn.Open()
                 ' AddWithKey and FillSchema load the primary key, which the command builder in
@@ -182,7 +182,8 @@ Public Class ExamSystemInDeDataDataset
             conDataSet = UPDateSet
 
             Dim conn As New SqlCeConnection(SqlConnStr)
-            Dim Adapter As SqlCeDataAdapter = New SqlCeDataAdapter(SqlLocalCommand.CommandText, conn)
+            SqlLocalCommand.Connection = conn
+            Dim Adapter As SqlCeDataAdapter = New SqlCeDataAdapter(SqlLocalCommand)
             Try
                 conn.Open()
                 Adapter.MissingSchemaAction = MissingSchemaAction.AddWithKey
