@@ -129,7 +129,7 @@ Public Class LoginService
                 cmd.ExecuteNonQuery()
                 Dim lookup As SqliteCommand = conn.CreateCommand()
                 Dim stored As Object = Load(es, KeyOf(es, entity, lookup), lookup, es.Name)
-                resp.AddHeader("Location", baseUri & KeyText(es, stored))
+                resp.AddHeader("Location", New Uri(baseUri & KeyText(es, stored)).AbsoluteUri)
                 Send(resp, 201, "application/atom+xml;charset=utf-8", Xml(AddressOf WriteEntry, New Object() {es, stored}))
             Case "MERGE", "PUT"
                 If keyWhere Is Nothing Then Throw New ODataException(405, method & " is allowed on an entry only.")
