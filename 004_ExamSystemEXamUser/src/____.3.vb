@@ -3,8 +3,8 @@ Imports ExamSystem.[Function]
 Imports ExamSystem.Variables
 
 ''' <summary>
-''' Review form for one user's test evaluations. 用户试卷FatherID must be set before the form loads,
-''' because Load uses it to filter the list.
+''' Review form for one user's test evaluations. 用户试卷FatherID, if any, must be set before the form
+''' loads, because Load uses it to filter the list.
 ''' </summary>
 Public Class 用户评测
     Public ConnstrUserStr As New ExamSystemConnUser
@@ -31,14 +31,19 @@ Public Class 用户评测
     Private Sub Get用户试卷(ByVal 用户试卷OneselfID As String)
         Dim DaTaAdapter用户测试评测 As New ExamSystem.DataUpdate.ExamSystemDataSetTableAdapters.用户测试评测TableAdapter
         Dim BindSouce用户测试评测 As New BindingSource
-        DaTaAdapter用户测试评测.FillBy用户试卷OneselfID(Me.ExamSystemDataSet.用户测试评测, 用户试卷OneselfID)
+        ' Opened from 首页 (我的测评) with no paper, it lists all of the user's evaluations.
+        If 用户试卷OneselfID = Nothing Then
+            DaTaAdapter用户测试评测.Fill(Me.ExamSystemDataSet.用户测试评测)
+        Else
+            DaTaAdapter用户测试评测.FillBy用户试卷OneselfID(Me.ExamSystemDataSet.用户测试评测, 用户试卷OneselfID)
+        End If
         BindSouce用户测试评测.DataSource = Me.ExamSystemDataSet
         BindSouce用户测试评测.DataMember = "用户测试评测"
         Me.UltraGrid我的评测.DataSource = BindSouce用户测试评测
     End Sub
 
     ''' <summary>
-    ''' Fills both text fields from the active row. Splits its 知识点FatherID on ";" into the list the
+    ''' Fills both text fields from the active row. Splits its 知识点OneselfID on ";" into the list the
     ''' buttons step through.
     ''' </summary>
     Private Sub UltraGrid我的评测_BeforeSelectChange(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeSelectChangeEventArgs) Handles UltraGrid我的评测.BeforeSelectChange
@@ -48,7 +53,7 @@ Public Class 用户评测
             rowIndex = Me.UltraGrid我的评测.ActiveRow.Index
             Me.UltraTextEditor试卷名称.Text = Me.UltraGrid我的评测.Rows(rowIndex).Cells("试卷名称").Value
             Me.UltraTextEditor评测内容.Text = Me.UltraGrid我的评测.Rows(rowIndex).Cells("评测内容").Value
-            Me.FatherID = ExamSystemStr.ReturnArray(Me.UltraGrid我的评测.Rows(rowIndex).Cells("知识点FatherID").Value, ";")
+            Me.FatherID = ExamSystemStr.ReturnArray(Me.UltraGrid我的评测.Rows(rowIndex).Cells("知识点OneselfID").Value, ";")
             Me.UltraButton上一条.Enabled = True
             Me.UltraButton下一条.Enabled = True
         End If
@@ -97,7 +102,7 @@ Public Class 用户评测
         End Try
     End Sub
     Private Sub Get知识点(ByVal FatherID As String)
-        Dim crakDrugData As New DataSet
+        Dim crakDrugData As New System.Data.DataSet
         Dim SqlLocalcommandtext As String
         SqlLocalcommandtext = "SELECT  [FatherID],[OneselfID],[添加人FatherID],[题型],[难度],[适用级别],[添加日期],[添加用户],[添加人姓名],[标题],[试题内容预览],[试题内容],[所属试卷名],[提取次数],[提取日期],[推荐程度],[选取标志],[屏蔽标志],[日期],[试题资料],[知识点Father]  FROM  [用户试题库]"
         With Me.crakdata
@@ -117,7 +122,7 @@ Public Class 用户评测
     ''' </summary>
     Public Sub Get知识点(ByVal mc年级OneselfID As String, ByVal 试题分类OneselfID As String)
         Dim crakdata As New ExamSystemInDeDataDataset
-        Dim crakDrugData As New DataSet
+        Dim crakDrugData As New System.Data.DataSet
         crakDrugData = Nothing
         用户试题库 = Nothing
         ' The table name comes only from this fixed list, so only these names reach the FROM

@@ -332,12 +332,12 @@ Public Class 试卷信息
 
     End Sub
     ''' <summary>
-    ''' Only one 用户测试 is kept among this form's MDI children. An existing one is just activated and
+    ''' Only one 用户测试 is kept among the main window's MDI children. An existing one is just activated and
     ''' keeps the paper ID it was opened with.
     ''' </summary>
     Private Sub OpenTry()
         Dim frm As 用户测试
-        For Each frmChild As Form In Me.MdiChildren
+        For Each frmChild As Form In Me.MdiParent.MdiChildren
             If TypeOf frmChild Is 用户测试 Then
                 frmChild.Activate()
                 Exit Sub
@@ -363,7 +363,7 @@ Public Class 试卷信息
     End Sub
     Private Sub OpenUserevaluation()
         Dim ufrm As 用户评测
-        For Each frmChild As Form In Me.MdiChildren
+        For Each frmChild As Form In Me.MdiParent.MdiChildren
             If TypeOf frmChild Is 用户评测 Then
                 frmChild.Activate()
                 Exit Sub

@@ -23,6 +23,7 @@ Public Class 复习重点
     Private 试题OneselfID As String
     Private 复习重点OneselfID As String
     Private mc年级OneselfID As String
+    Private 试题Row As DataRow
 
     ''' <summary>
     ''' A single dataset backs both tables and every DataView built from them.
@@ -159,10 +160,11 @@ Public Class 复习重点
             Me.试题OneselfID = Me.UltraGrid复习重点.Rows(rowindex).Cells("知识点OneselfID").Value
             Dim BiaoMing As String = Me.UltraGrid复习重点.Rows(rowindex).Cells("表名").Value
             Me.复习重点OneselfID = Me.UltraGrid复习重点.Rows(rowindex).Cells("OneselfID").Value
-            ' A failure while reading 文理 or 文件名类型 is ignored, and the document is still loaded
-            ' below. Any unknown value falls back to the first option.
+            Call Get用户试题库(BiaoMing, Me.试题OneselfID)
+            ' 文理 and 文件名类型 are the question's own. A failure while reading them is ignored, and
+            ' the document is still loaded below. Any unknown value falls back to the first option.
             Try
-                Dim strWl As String = Me.UltraGrid复习重点.Rows(rowindex).Cells("文理").Value.ToString
+                Dim strWl As String = Me.试题Row("文理").ToString
                 If strWl = "无" Then
                     Me.UltraOptionSet文理.ValueList.SelectedIndex = 0
                 ElseIf strWl = "文" Then
@@ -173,7 +175,7 @@ Public Class 复习重点
                     Me.UltraOptionSet文理.ValueList.SelectedIndex = 0
                 End If
 
-                Dim Str文件名类型 As String = Me.UltraGrid复习重点.Rows(rowindex).Cells("文件名类型").Value.ToString
+                Dim Str文件名类型 As String = Me.试题Row("文件名类型").ToString
                 If Str文件名类型 = "DOC文档" Then
                     Me.UltraOptionSet文档.ValueList.SelectedIndex = 0
                     Me.FileType = "DOC文档"
@@ -187,7 +189,7 @@ Public Class 复习重点
             Catch ex As Exception
 
             End Try
-            Call Get用户试题库(BiaoMing, Me.试题OneselfID)
+            Call SaveWordFromSqlserver()
         End If
     End Sub
 
@@ -221,7 +223,7 @@ Public Class 复习重点
         ' is shown.
         Me.WinRarFile = DataSet.Tables(用户试题库).Rows(0).Item("文件名")
         Me.FileData = DataSet.Tables(用户试题库).Rows(0).Item("试题内容")
-        Call SaveWordFromSqlserver()
+        Me.试题Row = DataSet.Tables(用户试题库).Rows(0)
     End Sub
 
     ''读取sqlserver数据到word并保存

@@ -286,7 +286,7 @@ Public Class 用户分类管理
         Try
             Me.UltraLabelInfor.Text = "正在下载,请稍候...."
             queryADD用户分类 = From o In ServicContext.用户分类
-                                           Where o.用户OneselfID = ConnstrUserStr.用户表.Rows(0).Item("OneselfID")
+                                           Where o.用户OneselfID = ConnstrUserStr.用户表.Rows(0).Item("OneselfID").ToString
                                            Select o
             ' Constructing the collection runs the query against the service, so any network
             ' failure surfaces here.
@@ -297,7 +297,7 @@ Public Class 用户分类管理
                 Me.UltraLabelInfor.Text = Me.UltraLabelInfor.Text + vbNewLine + "更新" + Row.类别
                 ' OneselfID is the table's key, so a row already present makes Rows.Add throw. The
                 ' catch then shows the network message, and the remaining rows are not added.
-                ExamSystemDataSet.Tables("用户分类").Rows.Add(Row.OneselfID, Row.分类, Row.类别, Row.用户OneselfID)
+                ExamSystemDataSet.Tables("用户分类").Rows.Add(Row.OneselfID, Row.分类, Row.类别, Row.FatherID, Row.用户OneselfID)
             Next
             Me.UltraLabelInfor.Text = Me.UltraLabelInfor.Text + vbNewLine + "更新完毕!!"
             MsgBox("下载完毕!!")

@@ -98,7 +98,7 @@ Partial Public Class 录入信息统计
                     NewUserDGVDataTable.Rows(i).Item("推广积分") = UserTableDataRow.推广积分.ToString
                     NewUserDGVDataTable.Rows(i).Item("用户积分") = UserTableDataRow.用户积分.ToString
                     NewUserDGVDataTable.Rows(i).Item("F币") = UserTableDataRow.F币.ToString
-                    NewUserDGVDataTable.Rows(i).Item("推广代码") = UserTableDataRow.数据库升级日期.ToString
+                    NewUserDGVDataTable.Rows(i).Item("推广代码") = UserTableDataRow.推广代码.ToString
                     NewUserDGVDataTable.Rows(i).Item("数据库升级日期") = UserTableDataRow.数据库升级日期.ToString
                     NewUserDGVDataTable.Rows(i).Item("支付方式") = UserTableDataRow.支付方式.ToString
                     NewUserDGVDataTable.Rows(i).Item("账号") = UserTableDataRow.账号.ToString

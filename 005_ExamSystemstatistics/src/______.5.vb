@@ -39,7 +39,7 @@ Partial Public Class 录入信息统计
 
 
     '定义统计数据列表
-    Dim Dataset系统维护 As New DataSet
+    Dim Dataset系统维护 As New System.Data.DataSet
     ' These columns get no DataType, so they default to String and the Integer counts are stored
     ' as text. Grid sorting or filtering on them compares text, where "10" sorts before "9".
     Dim dttable1新闻发布 As New DataTable
@@ -217,10 +217,10 @@ Partial Public Class 录入信息统计
     daishenhe = daishenhe + 审核数
     SumSumRscount = SumSumRscount + SumRscount
     '--------------------------------------------------------------1
-    Dim reslt用户试题参考答案c2 = From EF In ServicContext.用户试题参考答案c1 Where EF.添加OneselfID = 用户OneselfID
+    Dim reslt用户试题参考答案c2 = From EF In ServicContext.用户试题参考答案c2 Where EF.添加OneselfID = 用户OneselfID
     录入数 = reslt用户试题参考答案c2.Count
 
-    Dim und1用户试题参考答案c2 = From EF In ServicContext.用户试题参考答案c1 Where EF.审核用户OneselfID = 用户OneselfID
+    Dim und1用户试题参考答案c2 = From EF In ServicContext.用户试题参考答案c2 Where EF.审核用户OneselfID = 用户OneselfID
     审核数 = und1用户试题参考答案c2.Count
     SumRscount = 录入数 + 审核数
     dttable1新闻发布.Rows.Add("二年级用户试题参考答案", 录入数, 审核数, SumRscount)

@@ -19,7 +19,7 @@ Partial Class 录入信息统计
     If 用户OneselfID = "" Then Exit Sub
     ' This method never sets Enabled back to True.
     UltraButton统计录入.Enabled = False
-    Dim ds As New DataSet()
+    Dim ds As New System.Data.DataSet()
     Dim dt4 As New DataTable()
     ' Columns are added without a type, so DataTable makes them String. The Integer counts are
     ' stored as text, and a sort on these columns orders them as text, e.g. "100" before "20".
@@ -157,9 +157,9 @@ Partial Class 录入信息统计
     Email发件信息Count2Sum = Email发件信息Count2Sum + Email发件信息Sourec2
     CountTheSumSum = CountTheSumSum + CountTheSum
 
-    Dim email21 = From n In ServicContext.用户试题参考答案c1
+    Dim email21 = From n In ServicContext.用户试题参考答案c2
     Email发件信息Sourec = email21.Count
-    Dim email23 = From n In ServicContext.用户试题参考答案c1
+    Dim email23 = From n In ServicContext.用户试题参考答案c2
     Email发件信息Sourec2 = email23.Count
     CountTheSum = Email发件信息Sourec + Email发件信息Sourec2
     dt4.Rows.Add("二年级用户试题参考答案", Email发件信息Sourec, Email发件信息Sourec2, CountTheSum)

@@ -192,6 +192,16 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Private mask As String
 
+        ' Mono's DateTimePicker takes Text only in its own display format; a bound date comes as any date text.
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If IsDate(value) Then MyBase.Value = CDate(value) Else MyBase.Text = value
+            End Set
+        End Property
+
         Public Property DateTime As Date
             Get
                 Return MyBase.Value

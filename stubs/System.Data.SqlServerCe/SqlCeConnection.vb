@@ -24,17 +24,16 @@ Public NotInheritable Class SqlCeConnection
 
     ''' <summary>
     ''' The file named by Data Source. The keys only SQL Server Compact knows (Persist Security Info,
-    ''' Max Database Size ...) are left out. On Linux a Windows path such as C:\data\ExamSystem.sdf
-    ''' becomes /data/ExamSystem.sdf, as MONO_IOMAP does for the program's own file calls.
+    ''' Max Database Size ...) are left out. On Linux the backslashes of a path become /, as MONO_IOMAP
+    ''' does for the program's own file calls; like MONO_IOMAP, a path with a drive (d:\...) stays as it is.
     ''' </summary>
     Friend Shared Function FilePath(ByVal connectionString As String) As String
         For Each part As String In connectionString.Split(";"c)
             Dim pair() As String = part.Split(New Char() {"="c}, 2)
             If pair.Length = 2 AndAlso String.Equals(pair(0).Replace(" ", ""), "DataSource", StringComparison.OrdinalIgnoreCase) Then
                 Dim file As String = pair(1).Trim().Trim(""""c)
-                If IO.Path.DirectorySeparatorChar = "/"c Then
+                If IO.Path.DirectorySeparatorChar = "/"c AndAlso Not file Like "?:*" Then
                     file = file.Replace("\"c, "/"c)
-                    If file.Length > 1 AndAlso file(1) = ":"c Then file = file.Substring(2)
                 End If
                 Return file
             End If
