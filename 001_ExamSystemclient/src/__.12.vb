@@ -279,7 +279,7 @@ Public Class 首页
             .SqlDaTaStr = "系统版本"
             .FormName = My.Application.Info.AssemblyName & "-->" & Me.Text
         End With
-        Dim DATASET1 As DataSet = crakdata.RetrunDataSet
+        Dim DATASET1 As System.Data.DataSet = crakdata.RetrunDataSet
         Try
             Dim i As String = 0
             While i < DATASET1.Tables("系统版本").Rows.Count

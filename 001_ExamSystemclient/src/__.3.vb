@@ -96,23 +96,18 @@ Partial Public Class 应用
                 Me.UltraTabControl.Tabs("三年级").Visible = True
 
                 If Mid(authority, 30, 1) = 1 Then
-                    ' This block sets the same x2 buttons as the 二年级 block above. Because it runs
-                    ' later, positions 30 and 31 decide their final state whenever 三年级 is active.
-                    ' Reordering these blocks changes which flags those buttons end up following.
-                    PictureBox语文资知点x2.Show()
+                    PictureBox语文资知点x3.Show()
 
                 Else
-                    PictureBox语文资知点x2.Hide()
+                    PictureBox语文资知点x3.Hide()
 
                 End If
 
-                ' Like the button above, this overrides the state set from position 21 whenever
-                ' this block runs.
                 If Mid(authority, 31, 1) = 1 Then
-                    PictureBox数学资知点x2.Show()
+                    PictureBox数学资知点x3.Show()
 
                 Else
-                    PictureBox数学资知点x2.Hide()
+                    PictureBox数学资知点x3.Hide()
 
                 End If
 
@@ -752,9 +747,7 @@ Partial Public Class 应用
         '======================================================================
 
         If Aective高考测试() = 1 Then
-            ' Nine offsets at 150-158. The Gkcs buttons set here are set again by the 高考试卷, 中考复习,
-            ' 中考测试 and 中考试卷 blocks that follow. The last of those blocks whose Aective check
-            ' passes and whose tab test succeeds decides their final visibility.
+            ' Nine offsets at 150-158.
             If Mid(authority, 150, 1) = 1 Or Mid(authority, 151, 1) = 1 Or Mid(authority, 152, 1) = 1 Or Mid(authority, 153, 1) = 1 Or Mid(authority, 154, 1) = 1 Or Mid(authority, 155, 1) = 1 Or Mid(authority, 156, 1) = 1 Or Mid(authority, 157, 1) = 1 Or Mid(authority, 158, 1) = 1 Then
                 Me.UltraTabControl.Tabs("高考测试").Visible = True
                 If Mid(authority, 150, 1) = 1 Then
@@ -825,69 +818,65 @@ Partial Public Class 应用
         '======================================================================
 
         If Aective高考试卷() = 1 Then
-            ' This block drives the same Gkcs buttons from positions 160-168. It replaces whatever
-            ' the 高考测试 block just set whenever this tab is active.
             If Mid(authority, 160, 1) = 1 Or Mid(authority, 161, 1) = 1 Or Mid(authority, 162, 1) = 1 Or Mid(authority, 163, 1) = 1 Or Mid(authority, 164, 1) = 1 Or Mid(authority, 165, 1) = 1 Or Mid(authority, 166, 1) = 1 Or Mid(authority, 167, 1) = 1 Or Mid(authority, 168, 1) = 1 Then
-                ' The tab's own visibility depends only on 160-168. The Gkcs buttons it touches
-                ' may still be changed by the blocks below.
                 Me.UltraTabControl.Tabs("高考试卷").Visible = True
                 If Mid(authority, 160, 1) = 1 Then
-                    PictureBox语文资知点Gkcs.Show()
+                    PictureBox语文资知点Gksj.Show()
                 Else
-                    PictureBox语文资知点Gkcs.Hide()
+                    PictureBox语文资知点Gksj.Hide()
                 End If
                 If Mid(authority, 161, 1) = 1 Then
 
-                    PictureBox数学资知点Gkcs.Show()
+                    PictureBox数学资知点Gksj.Show()
                 Else
-                    PictureBox数学资知点Gkcs.Hide()
+                    PictureBox数学资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 162, 1) = 1 Then
 
-                    PictureBox物理资知点Gkcs.Show()
+                    PictureBox物理资知点Gksj.Show()
                 Else
-                    PictureBox物理资知点Gkcs.Hide()
+                    PictureBox物理资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 163, 1) = 1 Then
 
-                    PictureBox化学资知点Gkcs.Show()
+                    PictureBox化学资知点Gksj.Show()
                 Else
-                    PictureBox化学资知点Gkcs.Hide()
+                    PictureBox化学资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 164, 1) = 1 Then
 
-                    PictureBox英语资知点Gkcs.Show()
+                    PictureBox英语资知点Gksj.Show()
                 Else
-                    PictureBox英语资知点Gkcs.Hide()
+                    PictureBox英语资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 165, 1) = 1 Then
 
-                    PictureBox政治资知点Gkcs.Show()
+                    PictureBox政治资知点Gksj.Show()
                 Else
-                    PictureBox政治资知点Gkcs.Hide()
+                    PictureBox政治资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 166, 1) = 1 Then
-                    PictureBox历史资知点Gkcs.Show()
+                    PictureBox历史资知点Gksj.Show()
                 Else
-                    PictureBox历史资知点Gkcs.Hide()
+                    PictureBox历史资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 167, 1) = 1 Then
 
-                    PictureBox地理资知点Gkcs.Show()
+                    PictureBox地理资知点Gksj.Show()
                 Else
-                    PictureBox地理资知点Gkcs.Hide()
+                    PictureBox地理资知点Gksj.Hide()
 
                 End If
                 If Mid(authority, 168, 1) = 1 Then
-                    PictureBox生物资知点Gkcs.Show()
+                    PictureBox生物资知点Gksj.Show()
                 Else
-                    PictureBox生物资知点Gkcs.Hide()
+                    PictureBox生物资知点Gksj.Hide()
 
                 End If
             Else
@@ -904,65 +893,63 @@ Partial Public Class 应用
             If Mid(authority, 100, 1) = 1 Or Mid(authority, 101, 1) = 1 Or Mid(authority, 102, 1) = 1 Or Mid(authority, 103, 1) = 1 Or Mid(authority, 104, 1) = 1 Or Mid(authority, 105, 1) = 1 Or Mid(authority, 106, 1) = 1 Or Mid(authority, 107, 1) = 1 Or Mid(authority, 108, 1) = 1 Then
                 Me.UltraTabControl.Tabs("中考复习").Visible = True
 
-                ' These Gkcs buttons are driven from positions 100-108 here. Later active blocks
-                ' can change them again.
                 If Mid(authority, 100, 1) = 1 Then
-                    PictureBox语文资知点Gkcs.Show()
+                    PictureBox语文资知点zkfx.Show()
                 Else
-                    PictureBox语文资知点Gkcs.Hide()
+                    PictureBox语文资知点zkfx.Hide()
                 End If
                 If Mid(authority, 101, 1) = 1 Then
 
-                    PictureBox数学资知点Gkcs.Show()
+                    PictureBox数学资知点zkfx.Show()
                 Else
-                    PictureBox数学资知点Gkcs.Hide()
+                    PictureBox数学资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 102, 1) = 1 Then
 
-                    PictureBox物理资知点Gkcs.Show()
+                    PictureBox物理资知点zkfx.Show()
                 Else
-                    PictureBox物理资知点Gkcs.Hide()
+                    PictureBox物理资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 103, 1) = 1 Then
 
-                    PictureBox化学资知点Gkcs.Show()
+                    PictureBox化学资知点zkfx.Show()
                 Else
-                    PictureBox化学资知点Gkcs.Hide()
+                    PictureBox化学资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 104, 1) = 1 Then
 
-                    PictureBox英语资知点Gkcs.Show()
+                    PictureBox英语资知点zkfx.Show()
                 Else
-                    PictureBox英语资知点Gkcs.Hide()
+                    PictureBox英语资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 105, 1) = 1 Then
 
-                    PictureBox政治资知点Gkcs.Show()
+                    PictureBox政治资知点zkfx.Show()
                 Else
-                    PictureBox政治资知点Gkcs.Hide()
+                    PictureBox政治资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 106, 1) = 1 Then
-                    PictureBox历史资知点Gkcs.Show()
+                    PictureBox历史资知点zkfx.Show()
                 Else
-                    PictureBox历史资知点Gkcs.Hide()
+                    PictureBox历史资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 107, 1) = 1 Then
 
-                    PictureBox地理资知点Gkcs.Show()
+                    PictureBox地理资知点zkfx.Show()
                 Else
-                    PictureBox地理资知点Gkcs.Hide()
+                    PictureBox地理资知点zkfx.Hide()
 
                 End If
                 If Mid(authority, 108, 1) = 1 Then
-                    PictureBox生物资知点Gkcs.Show()
+                    PictureBox生物资知点zkfx.Show()
                 Else
-                    PictureBox生物资知点Gkcs.Hide()
+                    PictureBox生物资知点zkfx.Hide()
 
                 End If
             Else
@@ -974,67 +961,65 @@ Partial Public Class 应用
         '======================================================================
 
         If Aective中考测试() = 1 Then
-            ' Positions 170-178 drive the Gkcs buttons once more. Only 中考试卷, after this block, can
-            ' change them again.
             If Mid(authority, 170, 1) = 1 Or Mid(authority, 171, 1) = 1 Or Mid(authority, 172, 1) = 1 Or Mid(authority, 173, 1) = 1 Or Mid(authority, 174, 1) = 1 Or Mid(authority, 175, 1) = 1 Or Mid(authority, 176, 1) = 1 Or Mid(authority, 177, 1) = 1 Or Mid(authority, 178, 1) = 1 Then
                 Me.UltraTabControl.Tabs("中考测试").Visible = True
                 If Mid(authority, 170, 1) = 1 Then
-                    PictureBox语文资知点Gkcs.Show()
+                    PictureBox语文资知点zkcs.Show()
                 Else
-                    PictureBox语文资知点Gkcs.Hide()
+                    PictureBox语文资知点zkcs.Hide()
                 End If
                 If Mid(authority, 171, 1) = 1 Then
 
-                    PictureBox数学资知点Gkcs.Show()
+                    PictureBox数学资知点zkcs.Show()
                 Else
-                    PictureBox数学资知点Gkcs.Hide()
+                    PictureBox数学资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 172, 1) = 1 Then
 
-                    PictureBox物理资知点Gkcs.Show()
+                    PictureBox物理资知点zkcs.Show()
                 Else
-                    PictureBox物理资知点Gkcs.Hide()
+                    PictureBox物理资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 173, 1) = 1 Then
 
-                    PictureBox化学资知点Gkcs.Show()
+                    PictureBox化学资知点zkcs.Show()
                 Else
-                    PictureBox化学资知点Gkcs.Hide()
+                    PictureBox化学资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 174, 1) = 1 Then
 
-                    PictureBox英语资知点Gkcs.Show()
+                    PictureBox英语资知点zkcs.Show()
                 Else
-                    PictureBox英语资知点Gkcs.Hide()
+                    PictureBox英语资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 175, 1) = 1 Then
 
-                    PictureBox政治资知点Gkcs.Show()
+                    PictureBox政治资知点zkcs.Show()
                 Else
-                    PictureBox政治资知点Gkcs.Hide()
+                    PictureBox政治资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 176, 1) = 1 Then
-                    PictureBox历史资知点Gkcs.Show()
+                    PictureBox历史资知点zkcs.Show()
                 Else
-                    PictureBox历史资知点Gkcs.Hide()
+                    PictureBox历史资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 177, 1) = 1 Then
 
-                    PictureBox地理资知点Gkcs.Show()
+                    PictureBox地理资知点zkcs.Show()
                 Else
-                    PictureBox地理资知点Gkcs.Hide()
+                    PictureBox地理资知点zkcs.Hide()
 
                 End If
                 If Mid(authority, 178, 1) = 1 Then
-                    PictureBox生物资知点Gkcs.Show()
+                    PictureBox生物资知点zkcs.Show()
                 Else
-                    PictureBox生物资知点Gkcs.Hide()
+                    PictureBox生物资知点zkcs.Hide()
 
                 End If
             Else
@@ -1047,77 +1032,70 @@ Partial Public Class 应用
 
         If Aective中考试卷() = 1 Then
             ' This is the final block, and its highest position, 188, is the longest string length
-            ' any tab needs. Whenever it is active and its test succeeds, positions 180-188 decide
-            ' the final state of every Gkcs button.
+            ' any tab needs.
             If Mid(authority, 180, 1) = 1 Or Mid(authority, 181, 1) = 1 Or Mid(authority, 182, 1) = 1 Or Mid(authority, 183, 1) = 1 Or Mid(authority, 184, 1) = 1 Or Mid(authority, 185, 1) = 1 Or Mid(authority, 186, 1) = 1 Or Mid(authority, 187, 1) = 1 Or Mid(authority, 188, 1) = 1 Then
-                ' The 中考试卷 tab is shown only from positions 180-188, independent of the earlier
-                ' tabs that share its buttons.
                 Me.UltraTabControl.Tabs("中考试卷").Visible = True
 
-                ' Because nothing runs after this block, these Show and Hide calls are the ones
-                ' left in place for the Gkcs buttons.
                 If Mid(authority, 180, 1) = 1 Then
-                    PictureBox语文资知点Gkcs.Show()
+                    PictureBox语文资知点zksj.Show()
                 Else
-                    PictureBox语文资知点Gkcs.Hide()
+                    PictureBox语文资知点zksj.Hide()
                 End If
                 If Mid(authority, 181, 1) = 1 Then
 
-                    PictureBox数学资知点Gkcs.Show()
+                    PictureBox数学资知点zksj.Show()
                 Else
-                    PictureBox数学资知点Gkcs.Hide()
+                    PictureBox数学资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 182, 1) = 1 Then
 
-                    PictureBox物理资知点Gkcs.Show()
+                    PictureBox物理资知点zksj.Show()
                 Else
-                    PictureBox物理资知点Gkcs.Hide()
+                    PictureBox物理资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 183, 1) = 1 Then
 
-                    PictureBox化学资知点Gkcs.Show()
+                    PictureBox化学资知点zksj.Show()
                 Else
-                    PictureBox化学资知点Gkcs.Hide()
+                    PictureBox化学资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 184, 1) = 1 Then
 
-                    PictureBox英语资知点Gkcs.Show()
+                    PictureBox英语资知点zksj.Show()
                 Else
-                    PictureBox英语资知点Gkcs.Hide()
+                    PictureBox英语资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 185, 1) = 1 Then
 
-                    PictureBox政治资知点Gkcs.Show()
+                    PictureBox政治资知点zksj.Show()
                 Else
-                    PictureBox政治资知点Gkcs.Hide()
+                    PictureBox政治资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 186, 1) = 1 Then
-                    PictureBox历史资知点Gkcs.Show()
+                    PictureBox历史资知点zksj.Show()
                 Else
-                    PictureBox历史资知点Gkcs.Hide()
+                    PictureBox历史资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 187, 1) = 1 Then
 
-                    PictureBox地理资知点Gkcs.Show()
+                    PictureBox地理资知点zksj.Show()
                 Else
-                    PictureBox地理资知点Gkcs.Hide()
+                    PictureBox地理资知点zksj.Hide()
 
                 End If
                 If Mid(authority, 188, 1) = 1 Then
-                    PictureBox生物资知点Gkcs.Show()
+                    PictureBox生物资知点zksj.Show()
                 Else
-                    PictureBox生物资知点Gkcs.Hide()
+                    PictureBox生物资知点zksj.Hide()
 
                 End If
             Else
-                ' When this tab is hidden, the Gkcs buttons keep the state set by the last earlier
-                ' block whose tab test succeeded.
                 Me.UltraTabControl.Tabs("中考试卷").Visible = False
             End If
         Else

@@ -294,7 +294,7 @@ Partial Public Class 应用
         With knowledgepoint
             .ConnstrUserStr = Me.ConnstrUserStr
             .MdiParent = Me.MdiParent
-            .用户试题分类OneselfID = "GZ2002108"
+            .用户试题分类OneselfID = "GZ2002107"
             .Show()
         End With
     End Sub

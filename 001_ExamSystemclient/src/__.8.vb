@@ -433,7 +433,7 @@ Partial Public Class 应用
         With New EXamUser.知识点
             .ConnstrUserStr = ConnstrUserStr
             .MdiParent = MdiParent
-            .用户试题分类OneselfID = "CX1010208"
+            .用户试题分类OneselfID = "CX1010308"
 
             .Show()
         End With

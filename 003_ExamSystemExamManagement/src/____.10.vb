@@ -5,7 +5,7 @@ Imports System.IO
 Public Class 试题管理
     '服务器用户数据库连接字符串
     Public ConnstrUserStr As New ExamSystem.Variables.ExamSystemConnUser
-    Public 用户试题参考答案ExaDataset As New DataSet
+    Public 用户试题参考答案ExaDataset As New System.Data.DataSet
     ''' <summary>
     ''' One slot per tree level, indexes 0 to 15.
     ''' </summary>
@@ -62,7 +62,7 @@ Public Class 试题管理
     End Sub
     Private Sub GetDataSet适用级别()
         Dim ds As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim dt As New DataSet
+        Dim dt As New System.Data.DataSet
         With ds
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT  [oneselfID],[适用级别],[排序],[日期],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期] FROM  [用户试卷适用级别]"
@@ -81,7 +81,7 @@ Public Class 试题管理
     End Sub
     Private Sub GetDataSet难度()
         Dim ds As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim dt As New DataSet
+        Dim dt As New System.Data.DataSet
         With ds
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT  [OneselfID],[试题难度],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期],[排序] FROM  [用户试题难度]"
@@ -99,7 +99,7 @@ Public Class 试题管理
     End Sub
     Private Sub GetDataSet题型()
         Dim ds As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim dt As New DataSet
+        Dim dt As New System.Data.DataSet
         With ds
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [oneSelfID],[题型],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期],[排序] FROM [用户题型]"
@@ -232,7 +232,7 @@ Public Class 试题管理
 
         End If
     End Sub
-    Public Function Get用户试题分类(ByVal FatherID As String) As DataSet
+    Public Function Get用户试题分类(ByVal FatherID As String) As System.Data.DataSet
         Dim ds As New ExamSystem.Dataset.ExamSystemInDeDataDataset
         With ds
             .SqlRemoteCommand = Nothing
@@ -246,7 +246,7 @@ Public Class 试题管理
         End With
         Return ds.RetrunDataSet
     End Function
-    Public Function Get用户试卷(ByVal 分类OneselfID As String) As DataSet
+    Public Function Get用户试卷(ByVal 分类OneselfID As String) As System.Data.DataSet
         Dim ds As New ExamSystem.Dataset.ExamSystemInDeDataDataset
 
         With ds
@@ -307,7 +307,7 @@ Public Class 试题管理
     Private Sub Get用户试题库(ByVal mc年级OneselfID As String, ByVal 试题分类OneselfID As String)
         '这是排序用户试题库表名规则的地方
         Dim ds As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim dt As New DataSet
+        Dim dt As New System.Data.DataSet
         用户试题库 = Nothing
         Select Case mc年级OneselfID
             Case "CX10011"

@@ -26,7 +26,7 @@ Public Class 添加试题
     Dim 试题CreateUpdate As String
     Dim 用户试题参考答案表 As String
     Dim 用户试题参考答案表SqlCommstr As String
-    Dim 用户试题参考答案ExaDataset As New DataSet
+    Dim 用户试题参考答案ExaDataset As New System.Data.DataSet
     '用于绑定控件放在这里主要是因为数据库中数据的变动会导致数据集和绑定源的pisiton和current等等变化 所以绑定源要放在不同工作区和不同部分
     Dim 用户试题参考答案BindingSource As New BindingSource
     Dim FileSize As Int32
@@ -90,7 +90,7 @@ Public Class 添加试题
 #Region "获取数据集"
     Private Sub Get用户试题库(ByVal mc年级OneselfID As String, ByVal 试题分类OneselfID As String)
         Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim ExaDataSet As New DataSet
+        Dim ExaDataSet As New System.Data.DataSet
         '用于从用户试题库中获取用户选择的试题的信息，不需显示的信息比如试题分析用户获取信息时不显示所以不要
         Dim SqlCommstr As String
         Dim SqlDaTaStr As String
@@ -177,7 +177,7 @@ Public Class 添加试题
     '获取用户试卷分类信息
     Private Sub GetDataSet用户试卷()
         Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim ExaDataSet As New DataSet
+        Dim ExaDataSet As New System.Data.DataSet
         With ExaDatasetData
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [OneselfID],[分类OneselfID],[试卷名称] FROM  [用户试卷] where 分类OneselfID=@分类OneselfID"
@@ -197,7 +197,7 @@ Public Class 添加试题
     '获取适用级别
     Private Sub GetDataSet适用级别()
         Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim ExaDataSet As New DataSet
+        Dim ExaDataSet As New System.Data.DataSet
         With ExaDatasetData
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT  [oneselfID],[适用级别],[排序],[日期],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期] FROM  [用户试卷适用级别]"
@@ -218,7 +218,7 @@ Public Class 添加试题
     '获取难度
     Private Sub GetDataSet难度()
         Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim ExaDataSet As New DataSet
+        Dim ExaDataSet As New System.Data.DataSet
         With ExaDatasetData
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT  [OneselfID],[试题难度],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期],[排序] FROM  [用户试题难度]"
@@ -237,7 +237,7 @@ Public Class 添加试题
     '获取题型
     Private Sub GetDataSet题型()
         Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
-        Dim ExaDataSet As New DataSet
+        Dim ExaDataSet As New System.Data.DataSet
         With ExaDatasetData
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [oneSelfID],[题型],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期],[排序] FROM [用户题型]"
@@ -424,7 +424,7 @@ Public Class 添加试题
     ''' Writes the DataSet changes for one table back to the database using the given select
     ''' command.
     ''' </summary>
-    Private Sub SaveDateSet(ByVal SqlcommStr As String, ByVal sqlconnStr As String, ByVal SqlDaTaStr As String, ByVal SqlDataset As DataSet)
+    Private Sub SaveDateSet(ByVal SqlcommStr As String, ByVal sqlconnStr As String, ByVal SqlDaTaStr As String, ByVal SqlDataset As System.Data.DataSet)
         Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
         With ExaDatasetData
             .SqlRemoteCommand = Nothing
@@ -552,7 +552,7 @@ Public Class 添加试题
             ' also lets the user type a value that is not in the list.
             .SqlLocalCommand.Parameters.Item("@出售价格").Value = UltraComboEditor价格.Value
             .SqlLocalCommand.Parameters.Item("@添加日期").Value = ConnstrUserStr.当前日期
-            .SqlLocalCommand.Parameters.Item("@文件名类型").Value = (UltraOptionSet试题.ValueList.SelectedItem).ToString
+            .SqlLocalCommand.Parameters.Item("@文件名类型").Value = (UltraOptionSet试题.ValueList.SelectedItem).ToString & "文档"
 
             .SqlConnStr = ConnstrUserStr.LocalConnectionString
             .SqlDaTaStr = 用户试题库
@@ -607,13 +607,14 @@ Public Class 添加试题
             Dim ExaDatasetData As New ExamSystem.Dataset.ExamSystemInDeDataDataset
             With ExaDatasetData
                 .SqlRemoteCommand = Nothing
-                .SqlLocalCommand.CommandText = "UPDATE  [用户试题库c1] SET [知识点OneselfID] = [知识点OneselfID]+'%'+@试题OneselfID  WHERE [OneselfID]=@OneselfID"
+                .SqlLocalCommand.CommandText = "UPDATE  [" & 用户试题库 & "] SET [知识点OneselfID] = [知识点OneselfID]+'%'+@试题OneselfID  WHERE [OneselfID]=@OneselfID"
                 .SqlLocalCommand.Parameters.Add("@试题OneselfID", SqlDbType.NVarChar, 50)
                 .SqlLocalCommand.Parameters.Item("@试题OneselfID").Value = If(试题OneselfID, "")
                 .SqlLocalCommand.Parameters.Add("@OneselfID", SqlDbType.NVarChar, 50)
                 .SqlLocalCommand.Parameters.Item("@OneselfID").Value = If(与知识点关联试题OneselfIDstr(Cont), "")
                 .SqlConnStr = ConnstrUserStr.LocalConnectionString
                 .SqlDaTaStr = 用户试题参考答案表
+                .InUpSelectDelData()
                 .FormName = My.Application.Info.AssemblyName & "-->" & Me.Text
             End With
             Cont += 1

@@ -30,6 +30,7 @@ Public Class 试卷管理
 
 
         Call InitializeUI()
+        Call Get用户试题分类()
         Call LoadNodes(Nothing, False)  '初始化
         Call Get用户试卷年份()
         Call Get用户年级()
@@ -216,9 +217,9 @@ Public Class 试卷管理
 
             '如果分类OneselfID 是空，则加载顶级分类，否则加载该分类
             If 分类OneselfID = Nothing Then
-                分类dv = GetDataView("FatherID='0'", "用户试题分类", ExamSystemDataSet, "DS")
+                分类dv = ExamSystemDV.GetDataView("FatherID='0'", "用户试题分类", ExamSystemDataSet, "DS")
             Else
-                分类dv = GetDataView("OneselfID='" & 分类OneselfID & "'", "用户试题分类", ExamSystemDataSet, "DS")
+                分类dv = ExamSystemDV.GetDataView("OneselfID='" & 分类OneselfID & "'", "用户试题分类", ExamSystemDataSet, "DS")
             End If
 
             ' Loop through the records in the view
@@ -242,7 +243,7 @@ Public Class 试卷管理
                 ParentNode.Nodes.Clear()
             End If
 
-            分类dv = GetDataView("FatherID='" + ParentNode.DataKey + "'", "用户试题分类", ExamSystemDataSet, "DS")
+            分类dv = ExamSystemDV.GetDataView("FatherID='" + ParentNode.DataKey + "'", "用户试题分类", ExamSystemDataSet, "DS")
 
             ' Loop through the records in the view
             For I = 0 To 分类dv.Count - 1
@@ -304,14 +305,14 @@ Public Class 试卷管理
 
     '试卷分类节点更新时发生
     Private Sub UltraTree_BeforeExpand(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTree.CancelableNodeEventArgs) Handles UltraTree.BeforeExpand
-        分类OneselfID = Replace(RemoveOtherChar(e.TreeNode.Key), " ", "")
+        分类OneselfID = Replace(ExamSystemStr.RemoveOtherChar(e.TreeNode.Key), " ", "")
         '填充下级分类列表
         LoadNodes(e.TreeNode, True)
         MeParentNode = e.TreeNode
     End Sub
 
     Private Sub UltraButton添加试卷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton添加试卷.Click
-        用户试卷OneselfID = 分类OneselfID & GetTimeOneself(10)
+        用户试卷OneselfID = 分类OneselfID & ExamSystemStr.GetTimeOneself(10)
 
         ' Values are positional and must follow the column order of the 用户试卷 table, 28 in all.
         ' Adding or moving a column shifts every later value. The second value ties the row to the

@@ -10,7 +10,24 @@ Imports System.Data.Services.Client
 Partial Public Class 权限管理
     Inherits System.Windows.Forms.Form
 
-    Private Sub UltraGrid用户信息_BeforeSelectChange(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeSelectChangeEventArgs)
+    Private Sub 权限管理_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ServicContext = New ServiceExamSystemEntities(New Uri(ConnstrUserStr.LoginsvcUri))
+        ServicContext.Credentials = ConnstrUserStr.meNetworkCredential
+        execution = True
+    End Sub
+    Private Sub UltraButton查询_Click(sender As Object, e As EventArgs) Handles UltraButton查询.Click
+        Dim 关键字 As String = UltraTextEditor关键字.Text
+        If UltraComboEditor条件.Text = "姓名" Then
+            tracked用户表 = New DataServiceCollection(Of 用户表)(From o In ServicContext.用户表 Where o.姓名 = 关键字 Select o)
+        Else
+            tracked用户表 = New DataServiceCollection(Of 用户表)(From o In ServicContext.用户表 Where o.用户名 = 关键字 Select o)
+        End If
+        UltraGrid用户信息.DataSource = tracked用户表
+    End Sub
+    Private Sub UltraButton退出_Click(sender As Object, e As EventArgs) Handles UltraButton退出.Click
+        Me.Close()
+    End Sub
+    Private Sub UltraGrid用户信息_BeforeSelectChange(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeSelectChangeEventArgs) Handles UltraGrid用户信息.BeforeSelectChange
         ' execution is False while a previous user's purchased modules are still loading, so the
         ' new selection is refused until Get用户购买模块 sets it back to True.
         If execution = False Then

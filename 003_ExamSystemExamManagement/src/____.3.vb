@@ -68,7 +68,7 @@ Partial Class 权限管理
     ''' Hidden affects display only. The values stay in the bound rows and can still be read through
     ''' the row cells. Each key must name a column present in band 0's data.
     ''' </summary>
-    Private Sub UltraGrid用户信息_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub UltraGrid用户信息_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles UltraGrid用户信息.InitializeLayout
         ' Band 0 is the top level of the grid's data. Child bands, if any, keep their own column
         ' settings.
         UltraGrid用户信息.DisplayLayout.Bands(0).Columns("OneselfID").Hidden = True
@@ -109,7 +109,7 @@ Partial Class 权限管理
     ''' Hides the four key columns of the purchased-module grid and leaves its other columns
     ''' visible.
     ''' </summary>
-    Private Sub UltraGrid购买模块_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub UltraGrid购买模块_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles UltraGrid购买模块.InitializeLayout
         UltraGrid购买模块.DisplayLayout.Bands(0).Columns("OneselfID").Hidden = True
         UltraGrid购买模块.DisplayLayout.Bands(0).Columns("用户OneselfID").Hidden = True
         UltraGrid购买模块.DisplayLayout.Bands(0).Columns("科目OneselfID").Hidden = True
@@ -121,7 +121,7 @@ Partial Class 权限管理
     ''' code, so 一年级语文 is 1*10+0 = 10. The Mid statement replaces exactly one character and never
     ''' changes the length, so Authority must already be long enough to contain the position.
     ''' </summary>
-    Private Sub UltraCheckEditor一年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor一年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor一年级语文.CheckedChanged
         If Me.UltraCheckEditor一年级语文.Checked = True Then
             ' Only "1" and "0" are written here, which keeps each digit readable back as a
             ' Boolean.
@@ -131,7 +131,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor一年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor一年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor一年级数学.CheckedChanged
         If Me.UltraCheckEditor一年级数学.Checked = True Then
             Mid(Authority, 11, 1) = "1"
         Else
@@ -143,7 +143,7 @@ Partial Class 权限管理
     ''' <summary>
     ''' 英语 has offset 4 in every grade, so grade one's English is position 14.
     ''' </summary>
-    Private Sub UltraCheckEditor一年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor一年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor一年级英语.CheckedChanged
         If Me.UltraCheckEditor一年级英语.Checked = True Then
             Mid(Authority, 14, 1) = "1"
         Else
@@ -154,7 +154,7 @@ Partial Class 权限管理
     ''' <summary>
     ''' Grade two starts its block at 20, ten places after grade one.
     ''' </summary>
-    Private Sub UltraCheckEditor二年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor二年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor二年级语文.CheckedChanged
         If Me.UltraCheckEditor二年级语文.Checked = True Then
             Mid(Authority, 20, 1) = "1"
         Else
@@ -163,7 +163,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor二年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor二年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor二年级数学.CheckedChanged
         If Me.UltraCheckEditor二年级数学.Checked = True Then
             Mid(Authority, 21, 1) = "1"
         Else
@@ -171,7 +171,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor二年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor二年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor二年级英语.CheckedChanged
         If Me.UltraCheckEditor二年级英语.Checked = True Then
             Mid(Authority, 24, 1) = "1"
         Else
@@ -179,7 +179,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor三年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor三年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor三年级语文.CheckedChanged
         If Me.UltraCheckEditor三年级语文.Checked = True Then
             Mid(Authority, 30, 1) = "1"
         Else
@@ -188,7 +188,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor三年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor三年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor三年级数学.CheckedChanged
         If Me.UltraCheckEditor三年级数学.Checked = True Then
             Mid(Authority, 31, 1) = "1"
         Else
@@ -196,7 +196,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor三年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor三年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor三年级英语.CheckedChanged
         If Me.UltraCheckEditor三年级英语.Checked = True Then
             Mid(Authority, 34, 1) = "1"
         Else
@@ -204,7 +204,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor四年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor四年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor四年级语文.CheckedChanged
         If Me.UltraCheckEditor四年级语文.Checked = True Then
             Mid(Authority, 40, 1) = "1"
         Else
@@ -212,7 +212,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor四年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor四年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor四年级数学.CheckedChanged
         If Me.UltraCheckEditor四年级数学.Checked = True Then
             Mid(Authority, 41, 1) = "1"
         Else
@@ -223,7 +223,7 @@ Partial Class 权限管理
     ''' <summary>
     ''' 物理, with offset 2, appears from grade four on: 4*10+2 = 42.
     ''' </summary>
-    Private Sub UltraCheckEditor四年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor四年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor四年级物理.CheckedChanged
         If Me.UltraCheckEditor四年级物理.Checked = True Then
             Mid(Authority, 42, 1) = "1"
         Else
@@ -232,7 +232,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor四年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor四年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor四年级英语.CheckedChanged
         If Me.UltraCheckEditor四年级英语.Checked = True Then
             Mid(Authority, 44, 1) = "1"
         Else
@@ -241,7 +241,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor五年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor五年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor五年级语文.CheckedChanged
         If Me.UltraCheckEditor五年级语文.Checked = True Then
             Mid(Authority, 50, 1) = "1"
         Else
@@ -249,7 +249,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor五年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor五年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor五年级数学.CheckedChanged
         If Me.UltraCheckEditor五年级数学.Checked = True Then
             Mid(Authority, 51, 1) = "1"
         Else
@@ -257,7 +257,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor五年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor五年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor五年级物理.CheckedChanged
         If Me.UltraCheckEditor五年级物理.Checked = True Then
             Mid(Authority, 52, 1) = "1"
         Else
@@ -265,7 +265,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor五年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor五年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor五年级英语.CheckedChanged
         If Me.UltraCheckEditor五年级英语.Checked = True Then
             Mid(Authority, 54, 1) = "1"
         Else
@@ -276,7 +276,7 @@ Partial Class 权限管理
     ''' <summary>
     ''' 历史 is offset 6, which gives 56 for grade five and 66 for grade six.
     ''' </summary>
-    Private Sub UltraCheckEditor五年级历史_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor五年级历史_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor五年级历史.CheckedChanged
         If Me.UltraCheckEditor五年级历史.Checked = True Then
             Mid(Authority, 56, 1) = "1"
         Else
@@ -284,7 +284,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor六年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor六年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor六年级语文.CheckedChanged
         If Me.UltraCheckEditor六年级语文.Checked = True Then
             Mid(Authority, 60, 1) = "1"
         Else
@@ -292,7 +292,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor六年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor六年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor六年级数学.CheckedChanged
         If Me.UltraCheckEditor六年级数学.Checked = True Then
             Mid(Authority, 61, 1) = "1"
         Else
@@ -300,7 +300,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor六年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor六年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor六年级物理.CheckedChanged
         If Me.UltraCheckEditor六年级物理.Checked = True Then
             Mid(Authority, 62, 1) = "1"
         Else
@@ -308,7 +308,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor六年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor六年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor六年级英语.CheckedChanged
         If Me.UltraCheckEditor六年级英语.Checked = True Then
             Mid(Authority, 64, 1) = "1"
         Else
@@ -316,7 +316,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor六年级历史_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor六年级历史_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor六年级历史.CheckedChanged
         If Me.UltraCheckEditor六年级历史.Checked = True Then
             Mid(Authority, 66, 1) = "1"
         Else
@@ -328,49 +328,48 @@ Partial Class 权限管理
     ''' Digit 19 is grade one's data-update slot, the ninth of the 10-19 block. Grades two to six
     ''' use 29, 39, 49, 59 and 69.
     ''' </summary>
-    Private Sub UltraCheckEditor一年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If Me.UltraCheckEditor六年级历史.Checked = True Then
-            ' The digit position matches the handler's grade, not the checkbox tested above.
+    Private Sub UltraCheckEditor一年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor一年级数据理更新.CheckedChanged
+        If Me.UltraCheckEditor一年级数据理更新.Checked = True Then
             Mid(Authority, 19, 1) = "1"
         Else
             Mid(Authority, 19, 1) = "0"
         End If
     End Sub
 
-    Private Sub UltraCheckEditor二年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If Me.UltraCheckEditor六年级历史.Checked = True Then
+    Private Sub UltraCheckEditor二年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor二年级数据理更新.CheckedChanged
+        If Me.UltraCheckEditor二年级数据理更新.Checked = True Then
             Mid(Authority, 29, 1) = "1"
         Else
             Mid(Authority, 29, 1) = "0"
         End If
     End Sub
 
-    Private Sub UltraCheckEditor三年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If Me.UltraCheckEditor六年级历史.Checked = True Then
+    Private Sub UltraCheckEditor三年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor三年级数据理更新.CheckedChanged
+        If Me.UltraCheckEditor三年级数据理更新.Checked = True Then
             Mid(Authority, 39, 1) = "1"
         Else
             Mid(Authority, 39, 1) = "0"
         End If
     End Sub
 
-    Private Sub UltraCheckEditor四年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If Me.UltraCheckEditor六年级历史.Checked = True Then
+    Private Sub UltraCheckEditor四年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor四年级数据理更新.CheckedChanged
+        If Me.UltraCheckEditor四年级数据理更新.Checked = True Then
             Mid(Authority, 49, 1) = "1"
         Else
             Mid(Authority, 49, 1) = "0"
         End If
     End Sub
 
-    Private Sub UltraCheckEditor五年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If Me.UltraCheckEditor六年级历史.Checked = True Then
+    Private Sub UltraCheckEditor五年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor五年级数据理更新.CheckedChanged
+        If Me.UltraCheckEditor五年级数据理更新.Checked = True Then
             Mid(Authority, 59, 1) = "1"
         Else
             Mid(Authority, 59, 1) = "0"
         End If
     End Sub
 
-    Private Sub UltraCheckEditor六年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If Me.UltraCheckEditor六年级历史.Checked = True Then
+    Private Sub UltraCheckEditor六年级数据理更新_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor六年级数据理更新.CheckedChanged
+        If Me.UltraCheckEditor六年级数据理更新.Checked = True Then
             Mid(Authority, 69, 1) = "1"
         Else
             Mid(Authority, 69, 1) = "0"
@@ -381,7 +380,7 @@ Partial Class 权限管理
     ''' Grade seven uses all nine subject offsets, positions 70-78, and the senior blocks continue
     ''' the same pattern from 110.
     ''' </summary>
-    Private Sub UltraCheckEditor七年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级语文.CheckedChanged
         If Me.UltraCheckEditor七年级语文.Checked = True Then
             Mid(Authority, 70, 1) = "1"
         Else
@@ -390,7 +389,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor七年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级数学.CheckedChanged
         If Me.UltraCheckEditor七年级数学.Checked = True Then
             Mid(Authority, 71, 1) = "1"
         Else
@@ -398,7 +397,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor七年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级物理.CheckedChanged
         If Me.UltraCheckEditor七年级物理.Checked = True Then
             Mid(Authority, 72, 1) = "1"
         Else
@@ -407,7 +406,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor七年级化学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级化学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级化学.CheckedChanged
         If Me.UltraCheckEditor七年级化学.Checked = True Then
             Mid(Authority, 73, 1) = "1"
         Else
@@ -416,7 +415,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor七年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级英语_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级英语.CheckedChanged
         If Me.UltraCheckEditor七年级英语.Checked = True Then
             Mid(Authority, 74, 1) = "1"
         Else
@@ -425,7 +424,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor七年级政治_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级政治_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级政治.CheckedChanged
         If Me.UltraCheckEditor七年级政治.Checked = True Then
             Mid(Authority, 75, 1) = "1"
         Else
@@ -434,7 +433,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor七年级历史_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级历史_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级历史.CheckedChanged
         If Me.UltraCheckEditor七年级历史.Checked = True Then
             Mid(Authority, 76, 1) = "1"
         Else
@@ -445,7 +444,7 @@ Partial Class 权限管理
     ''' <summary>
     ''' 地理 is offset 7, so this is 7*10+7 = 77.
     ''' </summary>
-    Private Sub UltraCheckEditor七年级地理_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级地理_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级地理.CheckedChanged
         If Me.UltraCheckEditor七年级地理.Checked = True Then
             Mid(Authority, 77, 1) = "1"
         Else
@@ -454,7 +453,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor七年级生物_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor七年级生物_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor七年级生物.CheckedChanged
         If Me.UltraCheckEditor七年级生物.Checked = True Then
             Mid(Authority, 78, 1) = "1"
         Else
@@ -466,7 +465,7 @@ Partial Class 权限管理
     ''' <summary>
     ''' Grade eight starts at 80. Its 化学 digit at 83 lines up with 七年级化学 at 73 and 高一化学 at 113.
     ''' </summary>
-    Private Sub UltraCheckEditor八年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor八年级语文_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor八年级语文.CheckedChanged
         If Me.UltraCheckEditor八年级语文.Checked = True Then
             Mid(Authority, 80, 1) = "1"
         Else
@@ -474,7 +473,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor八年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor八年级数学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor八年级数学.CheckedChanged
         If Me.UltraCheckEditor八年级数学.Checked = True Then
             Mid(Authority, 81, 1) = "1"
         Else
@@ -482,7 +481,7 @@ Partial Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor八年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor八年级物理_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor八年级物理.CheckedChanged
         If Me.UltraCheckEditor八年级物理.Checked = True Then
             Mid(Authority, 82, 1) = "1"
         Else
@@ -491,7 +490,7 @@ Partial Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor八年级化学_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraCheckEditor八年级化学_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UltraCheckEditor八年级化学.CheckedChanged
         If Me.UltraCheckEditor八年级化学.Checked = True Then
             Mid(Authority, 83, 1) = "1"
         Else

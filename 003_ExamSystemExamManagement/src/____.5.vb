@@ -14,7 +14,7 @@ Partial Public Class 权限管理
     ''' <summary>
     ''' Checking the box writes "1" at this subject's position and unchecking it writes "0".
     ''' </summary>
-    Private Sub UltraCheckEditor高考化学复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考化学复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考化学复习.CheckedChanged
         If UltraCheckEditor高考化学复习.Checked = True Then
             ' Each subject block holds ten positions. Offsets 0 to 8 are 语文, 数学, 物理, 化学, 英语, 政治,
             ' 历史, 地理 and 生物, and offset 9 is the block's data-update flag. The review block starts
@@ -24,7 +24,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 143, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考英语复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考英语复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考英语复习.CheckedChanged
 
         If UltraCheckEditor高考英语复习.Checked = True Then
             Mid$(Authority, 144, 1) = "1"
@@ -33,7 +33,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高考政治复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考政治复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考政治复习.CheckedChanged
 
 
         If UltraCheckEditor高考政治复习.Checked = True Then
@@ -43,7 +43,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高考历史复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考历史复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考历史复习.CheckedChanged
 
         If UltraCheckEditor高考历史复习.Checked = True Then
             Mid$(Authority, 146, 1) = "1"
@@ -51,7 +51,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 146, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考地理复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考地理复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考地理复习.CheckedChanged
 
         If UltraCheckEditor高考地理复习.Checked = True Then
             Mid$(Authority, 147, 1) = "1"
@@ -59,7 +59,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 147, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考生物复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考生物复习_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考生物复习.CheckedChanged
 
         If UltraCheckEditor高考生物复习.Checked = True Then
             Mid$(Authority, 148, 1) = "1"
@@ -67,7 +67,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 148, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考语文测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考语文测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考语文测试.CheckedChanged
 
         If UltraCheckEditor高考语文测试.Checked = True Then
             ' The test block starts at 150, so 语文 at offset 0 gives 150 and 生物 at offset 8 gives
@@ -77,7 +77,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 150, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考数学测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考数学测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考数学测试.CheckedChanged
 
         If UltraCheckEditor高考数学测试.Checked = True Then
             Mid$(Authority, 151, 1) = "1"
@@ -85,7 +85,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 151, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考物理测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考物理测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考物理测试.CheckedChanged
 
         If UltraCheckEditor高考物理测试.Checked = True Then
             Mid$(Authority, 152, 1) = "1"
@@ -93,7 +93,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 152, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考化学测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考化学测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考化学测试.CheckedChanged
 
         If UltraCheckEditor高考化学测试.Checked = True Then
             Mid$(Authority, 153, 1) = "1"
@@ -101,7 +101,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 153, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考英语测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考英语测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考英语测试.CheckedChanged
 
         If UltraCheckEditor高考英语测试.Checked = True Then
             Mid$(Authority, 154, 1) = "1"
@@ -109,7 +109,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 154, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考政治测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考政治测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考政治测试.CheckedChanged
 
 
         If UltraCheckEditor高考政治测试.Checked = True Then
@@ -119,7 +119,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高考历史测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考历史测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考历史测试.CheckedChanged
 
         If UltraCheckEditor高考历史测试.Checked = True Then
             Mid$(Authority, 156, 1) = "1"
@@ -127,7 +127,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 156, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考地理测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考地理测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考地理测试.CheckedChanged
 
         If UltraCheckEditor高考地理测试.Checked = True Then
             Mid$(Authority, 157, 1) = "1"
@@ -135,7 +135,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 157, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考生物测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考生物测试_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考生物测试.CheckedChanged
 
         If UltraCheckEditor高考生物测试.Checked = True Then
             Mid$(Authority, 158, 1) = "1"
@@ -143,7 +143,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 158, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考语文试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考语文试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考语文试卷.CheckedChanged
 
         If UltraCheckEditor高考语文试卷.Checked = True Then
             ' The paper block starts at 160 and uses the same subject order as the test block, so
@@ -153,7 +153,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 160, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考数学试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考数学试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考数学试卷.CheckedChanged
 
         If UltraCheckEditor高考数学试卷.Checked = True Then
             Mid$(Authority, 161, 1) = "1"
@@ -161,7 +161,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 161, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考物理试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考物理试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考物理试卷.CheckedChanged
 
         If UltraCheckEditor高考物理试卷.Checked = True Then
             Mid$(Authority, 162, 1) = "1"
@@ -169,7 +169,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 162, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考化学试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考化学试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考化学试卷.CheckedChanged
 
         If UltraCheckEditor高考化学试卷.Checked = True Then
             Mid$(Authority, 163, 1) = "1"
@@ -177,7 +177,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 163, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考英语试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考英语试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考英语试卷.CheckedChanged
 
         If UltraCheckEditor高考英语试卷.Checked = True Then
             Mid$(Authority, 164, 1) = "1"
@@ -185,7 +185,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 164, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考政治试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考政治试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考政治试卷.CheckedChanged
 
         If UltraCheckEditor高考政治试卷.Checked = True Then
             Mid$(Authority, 165, 1) = "1"
@@ -194,7 +194,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高考历史试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考历史试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考历史试卷.CheckedChanged
 
         If UltraCheckEditor高考历史试卷.Checked = True Then
             Mid$(Authority, 166, 1) = "1"
@@ -202,7 +202,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 166, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考地理试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考地理试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考地理试卷.CheckedChanged
 
         If UltraCheckEditor高考地理试卷.Checked = True Then
             Mid$(Authority, 167, 1) = "1"
@@ -210,7 +210,7 @@ Partial Public Class 权限管理
             Mid$(Authority, 167, 1) = "0"
         End If
     End Sub
-    Private Sub UltraCheckEditor高考生物试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考生物试卷_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考生物试卷.CheckedChanged
 
         If UltraCheckEditor高考生物试卷.Checked = True Then
             Mid$(Authority, 168, 1) = "1"
@@ -219,10 +219,10 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高一数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高一数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高一数据更新.CheckedChanged
 
 
-        If UltraCheckEditor高二数据更新.Checked = True Then
+        If UltraCheckEditor高一数据更新.Checked = True Then
             ' Positions ending in 9 (119, 129, 139, 149, 159 and 169) hold data-update flags, one
             ' per block of ten.
             Mid$(Authority, 119, 1) = "1"
@@ -231,7 +231,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高二数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高二数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高二数据更新.CheckedChanged
 
         If UltraCheckEditor高二数据更新.Checked = True Then
             Mid$(Authority, 129, 1) = "1"
@@ -240,7 +240,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高三数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高三数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高三数据更新.CheckedChanged
 
 
         If UltraCheckEditor高三数据更新.Checked = True Then
@@ -250,7 +250,7 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高考数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考数据理更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考复习数据更新.CheckedChanged
 
         If UltraCheckEditor高考复习数据更新.Checked = True Then
             ' 149 is the update flag that closes the review block, 140 to 148.
@@ -261,7 +261,7 @@ Partial Public Class 权限管理
     End Sub
 
 
-    Private Sub UltraCheckEditor高考测试数据更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考测试数据更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考测试数据更新.CheckedChanged
 
 
         If UltraCheckEditor高考测试数据更新.Checked = True Then
@@ -272,10 +272,10 @@ Partial Public Class 权限管理
         End If
     End Sub
 
-    Private Sub UltraCheckEditor高考试卷数据更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor高考试卷数据更新_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor高考试卷数据更新.CheckedChanged
 
 
-        If UltraCheckEditor高考测试数据更新.Checked = True Then
+        If UltraCheckEditor高考试卷数据更新.Checked = True Then
 
             ' 169 is the update flag that closes the paper block, 160 to 168.
             Mid$(Authority, 169, 1) = "1"
@@ -283,16 +283,14 @@ Partial Public Class 权限管理
             Mid$(Authority, 169, 1) = "0"
         End If
     End Sub
-    Private Sub UltraButton保存_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraButton保存_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UltraButton保存.Click
         UltraGrid用户信息.Rows(I).Cells("权限").Value = Authority
         ServicContext.SaveChanges()
 
     End Sub
-    Private Sub UltraButton解锁_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraButton解锁_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UltraButton解锁.Click
         Try
-            ' Unlocks the account matching ConnstrUserStr.OneselfID, not the grid row chosen for
-            ' editing.
-            Dim Query = From cust In ServicContext.用户表 Where cust.OneselfID = ConnstrUserStr.OneselfID
+            Dim Query = From cust In ServicContext.用户表 Where cust.OneselfID = OneselfID
 
             ' With no matching row Item(0) throws, and the Catch shows the same busy message as a
             ' network failure. With several matches only the first is unlocked.
@@ -306,7 +304,7 @@ Partial Public Class 权限管理
             MsgBox("网络忙!!")
         End Try
     End Sub
-    Private Sub UltraCheckEditor超级管理员_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor超级管理员_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor超级管理员.CheckedChanged
         If UltraCheckEditor超级管理员.Checked = True Then
             ' Positions 1, 2, 3 and 8 are single on/off flags, written as "1" or "0".
             Mid$(Authority, 1, 1) = "1"
@@ -315,7 +313,7 @@ Partial Public Class 权限管理
         End If
 
     End Sub
-    Private Sub UltraCheckEditor类别管理_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor类别管理_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor类别管理.CheckedChanged
         If UltraCheckEditor类别管理.Checked = True Then
             Mid$(Authority, 2, 1) = "1"
         Else
@@ -323,7 +321,7 @@ Partial Public Class 权限管理
         End If
 
     End Sub
-    Private Sub UltraCheckEditor试题管理_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor试题管理_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor试题管理.CheckedChanged
         If UltraCheckEditor试题管理.Checked = True Then
             Mid$(Authority, 3, 1) = "1"
         Else
@@ -331,7 +329,7 @@ Partial Public Class 权限管理
         End If
 
     End Sub
-    Private Sub UltraCheckEditor购买模块管理_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraCheckEditor购买模块管理_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraCheckEditor购买模块管理.CheckedChanged
         If UltraCheckEditor购买模块管理.Checked = True Then
             Mid$(Authority, 8, 1) = "1"
         Else
@@ -340,7 +338,7 @@ Partial Public Class 权限管理
 
     End Sub
 
-    Private Sub UltraOptionSet管理员管理_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraOptionSet管理员管理_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraOptionSet管理员管理.ValueChanged
         Dim Auth As String
         ' Matching is on the item's display text. Text not listed below leaves position 5
         ' unchanged.
@@ -364,7 +362,7 @@ Partial Public Class 权限管理
 
         End Select
     End Sub
-    Private Sub UltraOptionSet自动更新_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraOptionSet自动更新_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraOptionSet自动更新.ValueChanged
 
         Dim Auth As String
         ' Position 9 is the refresh interval in tens of minutes. For example, "3" means every 30
@@ -394,7 +392,7 @@ Partial Public Class 权限管理
         End Select
     End Sub
 
-    Private Sub UltraOptionSet知识点管理_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UltraOptionSet知识点管理_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UltraOptionSet知识点管理.ValueChanged
         Dim Auth As String
         Auth = UltraOptionSet知识点管理.ValueList.SelectedItem.ToString
         ' Position 4 holds the knowledge-point role as a digit from 0 to 5. Unlisted text keeps

@@ -27,7 +27,7 @@ Public Class 用户注册
     End Sub
 #Region "省市县三级合作"
     Private Sub Get分类省份()
-        Dim DatasetTable As New DataSet
+        Dim DatasetTable As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT  [OneselfID],[省份],[日期] FROM  [分类省份]"
@@ -46,7 +46,7 @@ Public Class 用户注册
     End Sub
     ''分类市地区
     Private Sub Get分类市地区(ByVal 省份OneselfID As String)
-        Dim DatasetTable As New DataSet
+        Dim DatasetTable As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT  [OneselfID],[市地区],[省份OneselfID],[日期] FROM  [分类市地区] where 省份OneselfID='" & Replace(省份OneselfID, "'", "''") & "'"
@@ -65,7 +65,7 @@ Public Class 用户注册
     End Sub
     ''分类县份城区
     Private Sub Get分类县份城区(ByVal 市地区OneselfID As String)
-        Dim DatasetTable As New DataSet
+        Dim DatasetTable As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [OneselfID],[城区县份],[市地区OneselfID],[日期] FROM  [分类县份城区] where 市地区OneselfID='" & Replace(市地区OneselfID, "'", "''") & "'"

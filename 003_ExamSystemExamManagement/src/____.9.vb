@@ -37,7 +37,7 @@ Public Class 系统风格
     ''' The combo box needs columns named 省份 and id in table 分类省份.
     ''' </summary>
     Private Sub GetDataSet难度()
-        Dim TempDataSet As New DataSet
+        Dim TempDataSet As New System.Data.DataSet
         With crakdata
             '难度版本
             .SqlRemoteCommand = Nothing

@@ -184,7 +184,7 @@ Public Class 知识点管理
     End Sub
 
     Private Function GetDataView(ByVal FatherID As String)
-        Dim ds As New DataSet()
+        Dim ds As New System.Data.DataSet()
         Dim dv As New DataView
 
         ' The filter is set on the table's shared DefaultView, so each call replaces the previous
@@ -202,7 +202,7 @@ Public Class 知识点管理
 
     Public Sub Get用户试题库(ByVal mc年级OneselfID As String, ByVal 试题分类OneselfID As String)
         Dim InUpDelSelClass As New ExamSystemInDeDataDataset()
-        Dim ds As New DataSet
+        Dim ds As New System.Data.DataSet
         ds = Nothing
         Dim SqlCommstr As String
 

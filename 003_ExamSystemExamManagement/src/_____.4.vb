@@ -217,11 +217,11 @@ Public Class 知识点关联
         If 用户试题库 = Nothing Then
             Exit Sub
         End If
-        Dim SqlCommstr As String = "SELECT [OneselfID],[FatherID],[添加人FatherID],[题型],[难度],[适用级别],[添加日期],[添加用户],[添加人姓名],[标题],[试题内容预览],[试题内容]," + _
-                                       "[文件名],[分数],[所属试卷名],[提取次数],[提取日期],[审核用户],[审核OneselfID],[审核人姓名],[审核日期],[推荐程度],[选取标志],[屏蔽标志],[日期]," + _
-                                       "[试题资料],[知识点Father],[状态],[是否免费],[出售价格] " + _
+        Dim SqlCommstr As String = "SELECT [OneselfID],[试题分类OneselfID],[添加人OneselfID],[题型],[难度],[适用级别],[添加日期],[添加用户],[添加人姓名],[标题],[试题内容预览],[试题内容]," + _
+                                       "[文理],[文件名],[文件名类型],[分数],[所属试卷名],[提取次数],[提取日期],[审核用户],[审核OneselfID],[审核人姓名],[审核日期],[推荐程度],[选取标志],[屏蔽标志],[日期]," + _
+                                       "[试题资料],[知识点OneselfID],[状态],[是否免费],[出售价格] " + _
                                        "FROM " & 用户试题库 & _
-                                       " where [FatherID]='" & Replace(meFatherID, "'", "''") & "' and [试题资料]='资料'"
+                                       " where [试题分类OneselfID]='" & Replace(meFatherID, "'", "''") & "' and [试题资料]='资料'"
         With 用户试题库_dataset
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = SqlCommstr
@@ -311,8 +311,8 @@ Public Class 知识点关联
         ' Each name here has to match a column selected in Get用户试题库.
         With UltraGrid试题.DisplayLayout.Bands(0)
             .Columns("OneselfID").Hidden = True
-            .Columns("FatherID").Hidden = True
-            .Columns("添加人FatherID").Hidden = True
+            .Columns("试题分类OneselfID").Hidden = True
+            .Columns("添加人OneselfID").Hidden = True
             .Columns("题型").Hidden = True
             .Columns("难度").Hidden = True
             .Columns("适用级别").Hidden = True
@@ -330,7 +330,7 @@ Public Class 知识点关联
             .Columns("选取标志").Hidden = True
             .Columns("屏蔽标志").Hidden = True
             .Columns("试题资料").Hidden = True
-            .Columns("知识点Father").Hidden = True
+            .Columns("知识点OneselfID").Hidden = True
             .Columns("状态").Hidden = True
             .Columns("是否免费").Hidden = True
             .Columns("出售价格").Hidden = True

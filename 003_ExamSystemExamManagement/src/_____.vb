@@ -225,7 +225,7 @@ Public Class 个人信息箱
         Try
 
             ' The query runs when DataServiceCollection is built, on the background thread.
-            Dim newQuery = From Predicate As Dataset.LoginService.个人收发信息 In ServicContext.个人收发信息 Where Predicate.用户接收OneselfID = (ConnstrUserStr.用户表.Rows(0)("OneselfID"))
+            Dim newQuery = From Predicate As Dataset.LoginService.个人收发信息 In ServicContext.个人收发信息 Where Predicate.用户接收OneselfID = CStr(ConnstrUserStr.用户表.Rows(0)("OneselfID"))
                 Select Predicate
 
             Dim CustCollection As System.Data.Services.Client.DataServiceCollection(Of Dataset.LoginService.个人收发信息) = _
@@ -240,7 +240,7 @@ Public Class 个人信息箱
                 ' separator this leaves behind. For example, with list "A、B、C" and current ID "B",
                 ' the result is "A、、C" and then "A、C". The shortened list is written back to the
                 ' service only when more than 5 characters remain.
-                If 接收邮箱.Length > 5 Then
+                If Len(接收邮箱) > 5 Then
                     Dim newQuery1 = (From cust1 As Dataset.LoginService.个人收发信息 In ServicContext.个人收发信息
                                   Where cust1.OneselfID = Cust.OneselfID).ToList()
 
@@ -402,7 +402,7 @@ Public Class 个人信息箱
                 ' loop ends only on a zero count or an exception.
                 OneselfID = ConnstrUserStr.用户表.Rows(0)("OneselfID") + [Function].ExamSystemStr.GetTimeOneself(10)
 
-                If [Function].ExamSystemDV.GetDataViewCount("OneselfID='" + OneselfID + "'", "用户分类", SystemDataSet, "DS") = 0 Then Exit Do
+                If [Function].ExamSystemDV.GetDataViewCount("OneselfID='" + OneselfID + "'", "个人收发信息", SystemDataSet, "DS") = 0 Then Exit Do
 
             Loop
 

@@ -33,9 +33,9 @@ Public Class 用户所属卷名
         Dim dtDataRows As Data.DataRowCollection
         dtDataRows = ExamSystemDataSet.Tables("用户所试题属试卷名").Rows
 
-        ' Values are positional and must match the table's column order (12 columns). The row is
+        ' Values are positional and must match the table's column order (13 columns). The row is
         ' only stored when 保存数据 is clicked.
-        dtDataRows.Add(New Object() {[Function].ExamSystemStr.GetTimeOneself(10), "", "", "", "", "", Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), ConnstrUserStr.OneselfID, ConnstrUserStr.用户名, ConnstrUserStr.姓名, Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), 0})
+        dtDataRows.Add(New Object() {[Function].ExamSystemStr.GetTimeOneself(10), "", "", "", "", "", "", Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), ConnstrUserStr.OneselfID, ConnstrUserStr.用户名, ConnstrUserStr.姓名, Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), 0})
 
 
     End Sub

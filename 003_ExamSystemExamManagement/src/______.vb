@@ -58,7 +58,7 @@ Public Class 修改个人信息
         UltraTextEditor用户名.DataBindings.Add("text", tracked用户表, "用户名")
         UltraTextEditor电话.DataBindings.Add("text", tracked用户表, "电话")
         UltraComboEditor支付方式.DataBindings.Add("text", tracked用户表, "支付方式")
-        UltraTextEditor用户积份.DataBindings.Add("text", tracked用户表, "校名")
+        UltraTextEditor用户积份.DataBindings.Add("text", tracked用户表, "用户积分")
         UltraTextEditor开户名.DataBindings.Add("text", tracked用户表, "开户名")
         UltraTextEditor账号.DataBindings.Add("text", tracked用户表, "账号")
         UltraTextEditor支付备注.DataBindings.Add("text", tracked用户表, "支付备注")
@@ -67,7 +67,7 @@ Public Class 修改个人信息
 
     '获取分类省份
     Private Sub Get分类省份()
-        Dim SqlDs As New DataSet
+        Dim SqlDs As New System.Data.DataSet
         ' crakdata is shared by every lookup, so each call resets all of its fields before
         ' loading. Otherwise a value from the previous lookup would carry over.
         With crakdata
@@ -86,7 +86,7 @@ Public Class 修改个人信息
 
     '获取分类市地区
     Private Sub Get分类市地区(ByVal 省份OneselfID As String)
-        Dim SqlDs As New DataSet
+        Dim SqlDs As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             ' Single quotes in the ID are doubled so the value stays inside the string literal.
@@ -103,7 +103,7 @@ Public Class 修改个人信息
 
     '获取分类县份/城区
     Private Sub Get分类县份城区(ByVal 市地区OneselfID As String)
-        Dim SqlDs As New DataSet
+        Dim SqlDs As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [OneselfID],[城区县份],[市地区OneselfID],[日期] FROM  [分类县份城区] where 市地区OneselfID='" & Replace(市地区OneselfID, "'", "''") & "'"
@@ -119,7 +119,7 @@ Public Class 修改个人信息
 
     '获取校名
     Private Sub Get校名(ByVal 分类县份城区OneselfID As String)
-        Dim SqlDs As New DataSet
+        Dim SqlDs As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [OneselfID],[分类县份城区OneselfID],[校名],[详细地址],[校办电话],[联系人],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期],[排序]  FROM [用户校名] where 分类县份城区OneselfID='" & Replace(分类县份城区OneselfID, "'", "''") & "'"
@@ -135,7 +135,7 @@ Public Class 修改个人信息
 
     '获取年级
     Private Sub Get年级(ByVal 校名OneselfID As String)
-        Dim SqlDs As New DataSet
+        Dim SqlDs As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = "SELECT [OneselfID],[校名OneselfID],[年级],[排序],[日期],[审核],[审核用户OneselfID],[审核用户],[审核姓名],[审核日期],[添加OneselfID],[添加用户],[添加姓名],[添加日期] FROM  [用户年级] where 校名OneselfID='" & Replace(校名OneselfID, "'", "''") & "'"

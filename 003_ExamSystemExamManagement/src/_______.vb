@@ -41,7 +41,7 @@ Public Class 设置数据库地址
         If myRegistryKey Is Nothing Then
             Exit Sub
         Else
-            ConnstrUserStr.DatabasePath = myRegistryKey.GetValue("TempPath")
+            ConnstrUserStr.DatabasePath = myRegistryKey.GetValue("DatabasePath")
             UltraTextEditor数据库地址.Text = myRegistryKey.GetValue("TempPath")
             ' When the caller sets DelFileTF before showing the form, the old file is deleted and
             ' rebuilt as soon as the window loads, with no question. File.Delete does not throw
@@ -109,7 +109,7 @@ Public Class 设置数据库地址
     End Sub
 
     '获取连接字符串
-    Private Sub GetConnStr()
+    Public Sub GetConnStr()
         Dim myCurrentConfig As RegistryKey = My.Computer.Registry.CurrentConfig
         Dim myRegistryKey As RegistryKey = myCurrentConfig.OpenSubKey("ExamSystem\students", True)
 
@@ -530,7 +530,7 @@ Public Class 设置数据库地址
         Dim myCurrentConfig As RegistryKey = My.Computer.Registry.CurrentConfig
         Dim myRegistryKey As RegistryKey = myCurrentConfig.OpenSubKey("ExamSystem\students", True)
         ' This address is also stored as LoginsvcUri and is read back by GetConnStr.
-        Dim instr As String = "http://www.examservice.example/ExamSystem/students/LoginService/ServiceExamSystem.svc/"
+        Dim instr As String = "http://127.0.0.1:8090/ExamSystem/students/LoginService/ServiceExamSystem.svc/"
         msg = vbCrLf & vbCrLf & "读取系统版本数据表......"
         showsInfor(msg)
 
@@ -605,7 +605,7 @@ Public Class 设置数据库地址
         dsQuery.Credentials = ConnStr.meNetworkCredential
 
         Dim query = From o In dsQuery.系统版本信息
-        Dim list = New DataServices.Client.DataServiceCollection(Of 系统版本信息)(query)
+        Dim list = New System.Data.Services.Client.DataServiceCollection(Of 系统版本信息)(query)
         ' If several rows come back, the last row wins. An empty table leaves both entries
         ' Nothing.
         For Each info In list
@@ -627,11 +627,11 @@ Public Class 设置数据库地址
         ' cuts a statement in two.
         Dim strReplace As String = Replace(ssql, "GO", "& ")
         Dim strs() As String = strReplace.Split("&")
-        Dim db As SqlServerCe.SqlCeEngine
+        Dim db As System.Data.SqlServerCe.SqlCeEngine
         ' The file is only created when absent; if it exists, the script runs against the tables
         ' already in it.
         If File.Exists(DatabasePath & "\ExamSystem.sdf") = False Then
-            db = New SqlServerCe.SqlCeEngine("Data Source =" & DatabasePath & "\ExamSystem.sdf")
+            db = New System.Data.SqlServerCe.SqlCeEngine("Data Source =" & DatabasePath & "\ExamSystem.sdf")
             db.CreateDatabase()
             msg = vbCrLf & "创建数据库成功......"
             showsInfor(msg)
@@ -649,8 +649,8 @@ Public Class 设置数据库地址
                     showsInfor(msg)
                     ' Each batch gets its own connection, opened and closed around it. The first
                     ' failing batch ends the loop, and the batches already run stay in the file.
-                    Dim con As New SqlServerCe.SqlCeConnection("Data Source =" & DatabasePath & "\ExamSystem.sdf")
-                    Dim com As New SqlServerCe.SqlCeCommand
+                    Dim con As New System.Data.SqlServerCe.SqlCeConnection("Data Source =" & DatabasePath & "\ExamSystem.sdf")
+                    Dim com As New System.Data.SqlServerCe.SqlCeCommand
                     con.Open()
                     With com
                         .Connection = con

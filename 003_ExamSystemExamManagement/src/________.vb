@@ -31,11 +31,13 @@ Public Class 用户试卷适用级别
     Private Sub UltraButton添加题型_Click(sender As Object, e As EventArgs) Handles UltraButton添加题型.Click
 
         ' Values are matched to columns by position, so this list must follow the table's column
-        ' order exactly. The creation time is written twice as text in "yyyy-MM-dd HH:mm:ss" form,
+        ' order exactly. The creation time is written three times as text in "yyyy-MM-dd HH:mm:ss" form,
         ' and the new row also records the current user's ID, user name and name.
         ExamSystemDataSet.Tables("用户试卷适用级别").Rows.Add( _
                 ExamSystemStr.GetTimeOneself(10), _
                 "", _
+                0, _
+                Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), _
                 "", _
                 "", _
                 "", _
@@ -44,8 +46,7 @@ Public Class 用户试卷适用级别
                 ConnstrUserStr.OneselfID, _
                 ConnstrUserStr.用户名, _
                 ConnstrUserStr.姓名, _
-                Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), _
-                0)
+                Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"))
 
     End Sub
 

@@ -1,14 +1,97 @@
+Imports System.Reflection
 Imports System.Windows.Forms
+Imports Microsoft.Win32
 Imports ExamSystem.client
 
+''' <summary>
+''' The client's start as a user meets it: the settings in the registry as 设置数据库地址 writes them,
+''' a user registered on the server, the login answered, then 首页 and 应用 in the main window.
+''' </summary>
+<Collection("Forms")>
 Public Class ClientStartTests
-    <Fact>
-    Public Sub MainWindowOpensAsMdiContainer()
-        Using Main As New 主界面
-            Main.Show()
-            Application.DoEvents()
-            Assert.True(Main.Visible)
-            Assert.True(Main.IsMdiContainer)
+    Implements IClassFixture(Of ExamServerFixture), IDisposable
+
+    Private ReadOnly Local As New LocalExamSystem
+    Private ReadOnly Before As New Dictionary(Of String, Object)
+
+    Public Sub New(ByVal Fixture As ExamServerFixture)
+        Using Key As RegistryKey = Registry.CurrentConfig.CreateSubKey("ExamSystem\students")
+            For Each Setting In {"LoginsvcUri", "LocalConnectionString", "TempPath", "DatabasePath", "StyleLibraryFile"}
+                Before(Setting) = Key.GetValue(Setting)
+            Next
+            Key.SetValue("LoginsvcUri", Fixture.ServiceUri.ToString)
+            Key.SetValue("LocalConnectionString", Local.User.LocalConnectionString)
+            Key.SetValue("TempPath", Local.Dir)
+            Key.SetValue("DatabasePath", Path.Combine(Local.Dir, "ExamSystem.sdf"))
+            Key.SetValue("StyleLibraryFile", "")
         End Using
+        Dim Ctx As New ExamSystem.Dataset.LoginService.ServiceExamSystemEntities(Fixture.ServiceUri)
+        Dim Users As New System.Data.Services.Client.DataServiceCollection(Of ExamSystem.Dataset.LoginService.用户表)(From o In Ctx.用户表 Where o.用户名 = "lisi")
+        ' rights: only 一年级 语文 (position 10)
+        If Users.Count = 0 Then Users.Add(New ExamSystem.Dataset.LoginService.用户表 With {.OneselfID = "L1", .用户名 = "lisi", .姓名 = "李四",
+            .用户密码 = ExamSystem.Encryption.ExamSystemMD5.MD5("abc123", 32), .权限 = New String("0"c, 9) & "1" & New String("0"c, 390), .锁定 = "否", .F币 = 0, .金额 = 0})
+        Ctx.SaveChanges()
+        Local.Run("INSERT INTO [用户试题分类] ([OneselfID],[状态]) VALUES ('CX10011','有效')")
+        Local.Run("INSERT INTO [用户试题分类] ([OneselfID],[状态]) VALUES ('CX10021','有效')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList
+            Open.Dispose()
+        Next
+        Using Key As RegistryKey = Registry.CurrentConfig.CreateSubKey("ExamSystem\students")
+            For Each Setting In Before
+                If Setting.Value Is Nothing Then Key.DeleteValue(Setting.Key, False) Else Key.SetValue(Setting.Key, Setting.Value)
+            Next
+        End Using
+        Local.Dispose()
+    End Sub
+
+    ''' <summary>Starts the main window as Sub Main does, answering the login dialog with these entries; returns the messages shown.</summary>
+    Private Function Start(ByVal Main As 主界面, ByVal 用户名 As String, ByVal 密码 As String) As List(Of String)
+        Dim Shown As New List(Of String), Clicked As Boolean
+        Using Tick As New Timer With {.Interval = 200}
+            AddHandler Tick.Tick, Sub()
+                                      For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList
+                                          If Open.GetType.Name = "MessageBoxForm" Then
+                                              Shown.Add(Open.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Open))
+                                              Open.Close()
+                                          ElseIf TypeOf Open Is 登录 AndAlso Open.Visible Then
+                                              If Shown.Count > 0 Then ManagementTests.Member(Of Object)(Open, "UltraButton退出").PerformClick() : Continue For
+                                              If Clicked Then Continue For
+                                              Clicked = True
+                                              ManagementTests.Member(Of Control)(Open, "UltraTextEditor用户名").Text = 用户名
+                                              ManagementTests.Member(Of Control)(Open, "UltraTextEditor密码").Text = 密码
+                                              ' clicked after this tick returns, so the tick can answer the message box it may show
+                                              Dim Login As Form = Open
+                                              Login.BeginInvoke(New MethodInvoker(Sub() ManagementTests.Member(Of Object)(Login, "UltraButton登录").PerformClick()))
+                                          End If
+                                      Next
+                                  End Sub
+            Tick.Start()
+            If Main.登录() Then Main.Show()
+            Application.DoEvents()
+        End Using
+        Return Shown
+    End Function
+
+    <Fact>
+    Public Sub RegisteredUserLogsInAndSeesHisTabs()
+        Dim Main As New 主界面
+        Assert.Empty(Start(Main, "lisi", "abc123"))
+        Dim Home = Main.MdiChildren.OfType(Of 首页).Single
+        Dim App = Main.MdiChildren.OfType(Of 应用).Single
+        Assert.Equal("lisi", App.ConnstrUserStr.用户表.Rows(0)("用户名"))
+        Assert.Same(App.ConnstrUserStr.用户表, ExamSystem.Variables.ConnstrUserStr.用户表)
+        Dim Tabs As Object = ManagementTests.Member(Of Object)(App, "UltraTabControl")
+        Assert.True(Tabs.Tabs("一年级").Visible)
+        Assert.False(Tabs.Tabs("二年级").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefused()
+        Dim Main As New 主界面
+        Assert.Equal({"用户名或密码不正确!!"}, Start(Main, "lisi", "wrong"))
+        Assert.False(Main.Visible)
     End Sub
 End Class
