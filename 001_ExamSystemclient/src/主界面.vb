@@ -43,8 +43,9 @@ Public Class 主界面
     Public Function 登录() As Boolean
         Dim 设置 As New 设置数据库地址
         If Registry.CurrentConfig.OpenSubKey("ExamSystem\students") Is Nothing Then
+            '首次设置完成后程序退出，重新启动再登录
             设置.ShowDialog()
-            If Registry.CurrentConfig.OpenSubKey("ExamSystem\students") Is Nothing Then Return False
+            Return False
         End If
         设置.GetConnStr()
         ConnstrUserStr = 设置.ConnstrUserStr
