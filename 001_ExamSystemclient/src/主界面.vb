@@ -32,9 +32,9 @@ Public Class 主界面
         MainMenuStrip.Items.Add(菜单)
     End Sub
 
-    '打开MDI子窗体，交给它当前用户
+    '打开MDI子窗体，有ConnstrUserStr的交给它当前用户
     Public Sub 打开窗体(ByVal f As Object)
-        f.ConnstrUserStr = ConnstrUserStr
+        If f.GetType.GetField("ConnstrUserStr") IsNot Nothing Then f.ConnstrUserStr = ConnstrUserStr
         f.MdiParent = Me
         f.Show()
     End Sub

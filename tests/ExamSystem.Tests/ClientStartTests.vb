@@ -15,6 +15,7 @@ Public Class ClientStartTests
     Private ReadOnly Before As New Dictionary(Of String, Object)
 
     Public Sub New(ByVal Fixture As ExamServerFixture)
+        Local.User.LoginsvcUri = Fixture.ServiceUri.ToString
         Using Key As RegistryKey = Registry.CurrentConfig.CreateSubKey("ExamSystem\students")
             For Each Setting In {"LoginsvcUri", "LocalConnectionString", "TempPath", "DatabasePath", "StyleLibraryFile"}
                 Before(Setting) = Key.GetValue(Setting)
@@ -93,5 +94,21 @@ Public Class ClientStartTests
         Dim Main As New 主界面
         Assert.Equal({"用户名或密码不正确!!"}, Start(Main, "lisi", "wrong"))
         Assert.False(Main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub MenuOpensEveryFormWithTheUser()
+        Dim Main As New 主界面 With {.ConnstrUserStr = Local.User}
+        Local.User.用户表.Rows(0)("权限") = New String("1"c, 400)
+        ' 设置数据库地址 and 数据库管理 end the program when their job is done; they are tested in ManagementTests
+        For Each Item As ToolStripItem In Main.MainMenuStrip.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)).Where(Function(i) i.Text <> "设置数据库地址" AndAlso i.Text <> "数据库管理").ToList
+            Item.PerformClick()
+            Application.DoEvents()
+            Dim Opened As Form = Main.MdiChildren.Last
+            Assert.Equal(Item.Text, Opened.GetType.Name)
+            Dim Field = Opened.GetType.GetField("ConnstrUserStr")
+            If Field IsNot Nothing Then Assert.Same(Local.User, Field.GetValue(Opened))
+        Next
+        Assert.Equal(22, Main.MdiChildren.Length)
     End Sub
 End Class
