@@ -52,6 +52,9 @@ Public Class ExamSystemFileOperation
     '把Office文档转换为HtmlPath下的网页，返回网页文件
     Public Shared Function GetHtml(ByVal HtmlPath As String, ByVal OfficeFile As String) As String
         DirectoryExists(HtmlPath)
+        'soffice 是另一程序：路径用本机分隔符，目录去掉结尾分隔符（否则它转义了右引号）
+        HtmlPath = HtmlPath.Replace("\"c, Path.DirectorySeparatorChar).TrimEnd(Path.DirectorySeparatorChar)
+        OfficeFile = OfficeFile.Replace("\"c, Path.DirectorySeparatorChar)
         Dim psi As New ProcessStartInfo("soffice", "--headless --convert-to html --outdir """ & HtmlPath & """ """ & OfficeFile & """")
         psi.UseShellExecute = False
         psi.WindowStyle = ProcessWindowStyle.Hidden

@@ -100,7 +100,7 @@ Public Class WinRar
             psi.FileName = WinRarPath
             psi.Arguments = strCmd
             psi.WindowStyle = ProcessWindowStyle.Hidden    '不显示
-            psi.WorkingDirectory = OutRarPath
+            psi.WorkingDirectory = OutRarPath.Replace("\"c, Path.DirectorySeparatorChar)
             Dim proc As New Process
             proc.StartInfo = psi
             proc.Start()
