@@ -237,21 +237,18 @@ Public Class ManagementTests
 
     <Fact>
     Public Sub 系统风格_StoresTheChosenStyleLibrary()
+        ' the library the client ships in StyleLibrary beside the exe
         Using Program As New StartedFromClientFolder
-            Dim Library As String = Path.Combine(Program.Folder, "StyleLibrary")
-            Directory.CreateDirectory(Library)
-            File.WriteAllText(Path.Combine(Library, "Office2010Blue.isl"), "")
             Dim Key As RegistryKey = Registry.CurrentConfig.CreateSubKey("ExamSystem\students")
             Dim Before As Object = Key.GetValue("StyleLibraryFile")
             Try
                 Dim Frm As 系统风格 = Show(New 系统风格 With {.ConnstrUserStr = Local.User})
-                Activate(Find(Of TreeView)(Frm, "UltraTreeStyle"), "Office2010Blue.isl")
-                Assert.Equal("Office2010Blue.isl", Key.GetValue("StyleLibraryFile"))
+                Activate(Find(Of TreeView)(Frm, "UltraTreeStyle"), "IG.isl")
+                Assert.Equal("IG.isl", Key.GetValue("StyleLibraryFile"))
                 Assert.Equal({"风格取消成功,重新登陆生效！"}, Answering(Sub() Click(Frm, "UltraButton取消风格")))
                 Assert.Equal("", Key.GetValue("StyleLibraryFile"))
             Finally
                 If Before Is Nothing Then Key.DeleteValue("StyleLibraryFile", False) Else Key.SetValue("StyleLibraryFile", Before)
-                Directory.Delete(Library, True)
             End Try
         End Using
     End Sub
