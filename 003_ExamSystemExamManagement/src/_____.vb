@@ -191,7 +191,7 @@ Public Class 个人信息箱
 
     '取得个人收发信息
     Private Sub Get个人收发信息()
-        个人收发信息TableAdapter.FillBy用户接收OneselfID用户发送OneselfID(SystemDataSet.个人收发信息, "'%" + ConnstrUserStr.用户表.Rows(0)("OneselfID") + "%'", ConnstrUserStr.用户表.Rows(0)("OneselfID"))
+        个人收发信息TableAdapter.FillBy用户接收OneselfID用户发送OneselfID(SystemDataSet.个人收发信息, "%" + ConnstrUserStr.用户表.Rows(0)("OneselfID") + "%", ConnstrUserStr.用户表.Rows(0)("OneselfID"))
         个人收发信息BindingSource.DataSource = SystemDataSet
         个人收发信息BindingSource.DataMember = "个人收发信息"
         ' Later rebinds to a DataView in AfterActivate and the delete handler replace this
@@ -281,7 +281,7 @@ Public Class 个人信息箱
             个人收发信息OneselfID = UltraGrid个人收发信息.Rows(IndexInt).Cells("OneselfID").Value
             UltraTextEditor标题.Text = UltraGrid个人收发信息.Rows(IndexInt).Cells("标题").Value
             UltraTextEditor内容.Text = UltraGrid个人收发信息.Rows(IndexInt).Cells("内容").Value
-            UltraTextEditor发件人.Text = UltraGrid个人收发信息.Rows(IndexInt).Cells("日期").Value
+            UltraTextEditor发件人.Text = UltraGrid个人收发信息.Rows(IndexInt).Cells("用户发送OneselfID").Value
 
         End If
 
@@ -313,7 +313,7 @@ Public Class 个人信息箱
             UltraTextEditor收件人.Text = UltraGrid已发信息.Rows(IndexInt).Cells("用户接收OneselfID").Value
             UltraTextEditor发件标题.Text = UltraGrid已发信息.Rows(IndexInt).Cells("标题").Value
             UltraTextEditor发件内容.Text = UltraGrid已发信息.Rows(IndexInt).Cells("内容").Value
-            UltraTextEditor发件人.Text = UltraGrid已发信息.Rows(IndexInt).Cells("日期").Value
+            UltraTextEditor发件人.Text = UltraGrid已发信息.Rows(IndexInt).Cells("用户发送OneselfID").Value
 
         End If
     End Sub

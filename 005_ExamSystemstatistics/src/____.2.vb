@@ -39,6 +39,6 @@ Public Class 系统成绩
     End Sub
 
     Private Sub UltraButton1_Click(sender As Object, e As EventArgs) Handles UltraButton1.Click
-
+        Get查询用户表()
     End Sub
 End Class

@@ -235,7 +235,7 @@ Public Class ExamSystemStr
         Dim myrand As New Random(Date.Now.Millisecond) '创建随机数
         szstr = CStr(datenow.Year) & CStr(datenow.Month) & CStr(datenow.Day) & CStr(datenow.Hour) & CStr(datenow.Minute) & CStr(datenow.Second) & CStr(datenow.Millisecond)
         Do While True
-            szstr += myrand.NextDouble
+            szstr &= myrand.NextDouble
             If szstr.Length >= i Then
                 ' Takes i characters starting at Length - i, leaving off the last one; when Length
                 ' equals i the start is 0 and Mid throws.

@@ -82,6 +82,7 @@ Public Class ClientUpdateServerUpdate
             agent.用户日志表.SyncDirection = SyncDirection.Bidirectional
             agent.用户分类.SyncDirection = SyncDirection.Bidirectional
             agent.用户试题错误表.SyncDirection = SyncDirection.Bidirectional
+            agent.个人收发信息.SyncDirection = SyncDirection.Bidirectional
             agent.用户年级.SyncDirection = SyncDirection.Bidirectional
             agent.用户试卷类别.SyncDirection = SyncDirection.Bidirectional
             agent.用户试卷年份.SyncDirection = SyncDirection.Bidirectional
@@ -109,12 +110,13 @@ Public Class ClientUpdateServerUpdate
             agent.系统版本.SyncDirection = SyncDirection.DownloadOnly
             agent.系统年级.SyncDirection = SyncDirection.DownloadOnly
             agent.系统信息.SyncDirection = SyncDirection.Snapshot
-            ' For users without character 1 set, these three tables are UploadOnly. Local rows go
+            ' For users without character 1 set, these four tables are UploadOnly. Local rows go
             ' up to the server, but server rows for these tables are not brought down into this
             ' cache.
             agent.用户日志表.SyncDirection = SyncDirection.UploadOnly
             agent.用户分类.SyncDirection = SyncDirection.UploadOnly
             agent.用户试题错误表.SyncDirection = SyncDirection.UploadOnly
+            agent.个人收发信息.SyncDirection = SyncDirection.UploadOnly
             agent.用户年级.SyncDirection = SyncDirection.DownloadOnly
             agent.用户试卷类别.SyncDirection = SyncDirection.DownloadOnly
             agent.用户试卷年份.SyncDirection = SyncDirection.DownloadOnly
