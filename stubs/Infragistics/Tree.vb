@@ -103,8 +103,10 @@ Namespace Infragistics.Win.UltraWinTree
             Return node
         End Function
 
+        ' The control activates no node as the nodes go (TreeView selects the next one as each
+        ' selected node goes).
         Public Sub Clear()
-            nodes.Clear()
+            If tree Is Nothing Then nodes.Clear() Else tree.Unselecting(AddressOf nodes.Clear)
         End Sub
 
         Public ReadOnly Property Count As Integer
@@ -137,6 +139,20 @@ Namespace Infragistics.Win.UltraWinTree
             End Get
         End Property
 
+        Private quiet As Boolean
+
+        ' Makes a change of the nodes that activates none: a node TreeView selects meanwhile is
+        ' dropped again, without AfterActivate.
+        Friend Sub Unselecting(change As Action)
+            Dim active = SelectedNode
+            quiet = True
+            change()
+            If SelectedNode IsNot active Then SelectedNode = Nothing
+            quiet = False
+        End Sub
+
+        ' A level without a setting (Default) shows the indicator as CheckOnDisplay does, as the
+        ' control's documentation gives it: only on a node that has children.
         Friend Function ExpandsOnDemand(level As Integer) As Boolean
             Dim show = NodeLevelOverrides(level).ShowExpansionIndicator
             Return show = ShowExpansionIndicator.CheckOnExpand OrElse show = ShowExpansionIndicator.Always
@@ -152,8 +168,14 @@ Namespace Infragistics.Win.UltraWinTree
             MyBase.OnBeforeExpand(e)
         End Sub
 
+        ' Nor does focus activate a node (TreeView selects the first one if none is).
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            Unselecting(Sub() MyBase.OnGotFocus(e))
+        End Sub
+
         Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
             MyBase.OnAfterSelect(e)
+            If quiet Then Return
             RaiseEvent AfterActivate(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
             RaiseEvent AfterSelect(Me, New SelectEventArgs)
         End Sub
