@@ -81,7 +81,7 @@ Public Class 分类维护
             With .NodeLevelOverrides(0)
                 ' Only levels 0 and 1 set an expansion indicator and double-click toggling; deeper
                 ' levels use the tree defaults.
-                .ShowExpansionIndicator = ShowExpansionIndicator.CheckOnDisplay
+                .ShowExpansionIndicator = ShowExpansionIndicator.CheckOnExpand
                 .NodeDoubleClickAction = UltraWinTree.NodeDoubleClickAction.ToggleExpansionWhenExpansionIndicatorVisible
                 .NodeAppearance = UltraTree.Appearances("中学")
                 .SelectedNodeAppearance.BackColor = Color.Transparent
@@ -89,7 +89,7 @@ Public Class 分类维护
             End With
 
             With .NodeLevelOverrides(1)
-                .ShowExpansionIndicator = ShowExpansionIndicator.CheckOnDisplay
+                .ShowExpansionIndicator = ShowExpansionIndicator.CheckOnExpand
                 .NodeDoubleClickAction = UltraWinTree.NodeDoubleClickAction.ToggleExpansionWhenExpansionIndicatorVisible
                 .NodeAppearance = UltraTree.Appearances("年级")
 
