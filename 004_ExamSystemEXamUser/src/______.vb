@@ -53,7 +53,7 @@ Public Class 用户分类管理
                 End With
             End With
             With .NodeLevelOverrides(0)
-                .ShowExpansionIndicator = Infragistics.Win.UltraWinTree.ShowExpansionIndicator.CheckOnDisplay
+                .ShowExpansionIndicator = Infragistics.Win.UltraWinTree.ShowExpansionIndicator.CheckOnExpand
                 .NodeDoubleClickAction = Infragistics.Win.UltraWinTree.NodeDoubleClickAction.ToggleExpansion
 
                 .NodeAppearance = Me.UltraTree.Appearances("中学")
@@ -61,7 +61,7 @@ Public Class 用户分类管理
                 .SelectedNodeAppearance.ForeColor = Color.Black
             End With
             With .NodeLevelOverrides(1)
-                .ShowExpansionIndicator = Infragistics.Win.UltraWinTree.ShowExpansionIndicator.CheckOnDisplay
+                .ShowExpansionIndicator = Infragistics.Win.UltraWinTree.ShowExpansionIndicator.CheckOnExpand
                 .NodeDoubleClickAction = Infragistics.Win.UltraWinTree.NodeDoubleClickAction.ToggleExpansion
                 .NodeAppearance = Me.UltraTree.Appearances("年级")
 
