@@ -72,7 +72,7 @@ Public Class ManagementTests
 
     ''' <summary>Opens the tree down to the node with this text (its parents load on expand) and
     ''' activates it.</summary>
-    Private Shared Sub Open(ByVal Frm As Form, ByVal Text As String)
+    Friend Shared Sub Open(ByVal Frm As Form, ByVal Text As String)
         Dim Tree As TreeView = Find(Of TreeView)(Frm, "UltraTree")
         For Depth As Integer = 1 To 6
             Dim Shown = All(Tree.Nodes)
