@@ -383,6 +383,14 @@ Public Class 添加试题
         知识点是否互相关联 = TransferFile.互相关联
     End Sub
 #End Region
+#Region "添加编号"
+    Private Sub UltraButton修改_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraButton修改.Click
+        Dim TransferFile As New 添加编号
+        TransferFile.ShowDialog()
+        '添加编号关闭后取回编好的编号
+        UltraTextEditor编号.Text = TransferFile.编号Numbers
+    End Sub
+#End Region
 #Region "按钮 保存试题 添加答案"
     Private Sub UltraButton保存试题_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton保存试题.Click
         ' Every edit below targets the row at 用户试题参考答案index, which BeforeSelectChange records and
