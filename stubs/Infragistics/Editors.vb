@@ -21,6 +21,15 @@ Namespace Infragistics.Win.UltraWinEditors
             End Set
         End Property
 
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                OwnThread.Write(Me, Sub() MyBase.Text = value)
+            End Set
+        End Property
+
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             RaiseEvent ValueChanged(Me, e)
@@ -299,6 +308,15 @@ Namespace Infragistics.Win.FormattedLinkLabel
             End Get
             Set(value As Object)
                 Text = FormattedText.Plain(Convert.ToString(value))
+            End Set
+        End Property
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                OwnThread.Write(Me, Sub() MyBase.Text = value)
             End Set
         End Property
     End Class

@@ -326,13 +326,15 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return MyBase.DataSource
             End Get
             Set(value As Object)
-                Dim ds = TryCast(value, DataSet)
-                MyBase.DataSource = Nothing
-                layoutPending = value IsNot Nothing
-                MyBase.DataSource = value
-                ' Mono's DataGridView clears DataMember when DataSource changes, so it is set after.
-                MyBase.DataMember = If(ds IsNot Nothing AndAlso ds.Tables.Count > 0, ds.Tables(0).TableName, "")
-                If ColumnCount > 0 Then RaiseLayout()
+                OwnThread.Write(Me, Sub()
+                                        Dim ds = TryCast(value, DataSet)
+                                        MyBase.DataSource = Nothing
+                                        layoutPending = value IsNot Nothing
+                                        MyBase.DataSource = value
+                                        ' Mono's DataGridView clears DataMember when DataSource changes, so it is set after.
+                                        MyBase.DataMember = If(ds IsNot Nothing AndAlso ds.Tables.Count > 0, ds.Tables(0).TableName, "")
+                                        If ColumnCount > 0 Then RaiseLayout()
+                                    End Sub)
             End Set
         End Property
 

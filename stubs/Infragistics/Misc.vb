@@ -15,12 +15,30 @@ Namespace Infragistics.Win.Misc
 
     Public Class UltraButton
         Inherits Button
+
+        Public Shadows Property Enabled As Boolean
+            Get
+                Return MyBase.Enabled
+            End Get
+            Set(value As Boolean)
+                OwnThread.Write(Me, Sub() MyBase.Enabled = value, False)
+            End Set
+        End Property
     End Class
 
     Public Class UltraLabel
         Inherits Label
 
         Public Property Appearance As Appearance
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                OwnThread.Write(Me, Sub() MyBase.Text = value)
+            End Set
+        End Property
     End Class
 
     Public Class UltraGroupBox

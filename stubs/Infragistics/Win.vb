@@ -141,6 +141,30 @@ Namespace Infragistics.Win
         Inherits EventArgs
     End Class
 
+    Friend Module OwnThread
+        ' The program's worker threads write the controls (CheckForIllegalCrossThreadCalls off), which the
+        ' real controls take; a WinForms control is written on the thread that made its window (its own,
+        ' else its parent's), so a write from another thread is run there. The worker waits for it, as it
+        ' reads the value back next, unless wait is off (a write no worker reads back). Mono drops a call
+        ' whose window goes before it runs, so the wait ends with the window.
+        Sub Write(control As Control, write As Action, Optional wait As Boolean = True)
+            Dim owner = control
+            Do Until owner Is Nothing OrElse owner.IsHandleCreated
+                owner = owner.Parent
+            Loop
+            If owner Is Nothing OrElse Not owner.InvokeRequired Then
+                write()
+                Return
+            End If
+            Dim done = owner.BeginInvoke(write)
+            If Not wait Then Return
+            Do Until done.AsyncWaitHandle.WaitOne(100)
+                If Not owner.IsHandleCreated Then Return
+            Loop
+            owner.EndInvoke(done)
+        End Sub
+    End Module
+
     Friend Module FormattedText
         ' Plain text of Infragistics formatted text (XML-like markup such as <span style="…">…</span>).
         Function Plain(markup As String) As String
