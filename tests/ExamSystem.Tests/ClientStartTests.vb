@@ -87,6 +87,9 @@ Public Class ClientStartTests
         Dim Tabs As Object = ManagementTests.Member(Of Object)(App, "UltraTabControl")
         Assert.True(Tabs.Tabs("一年级").Visible)
         Assert.False(Tabs.Tabs("二年级").Visible)
+        ' 首页's sync ends before the test deletes its local database (else it shows 数据库不存在 from its thread to the next test)
+        Dim Sync As Threading.Thread = GetType(首页).GetField("ExamSystemThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Home)
+        Until(Function() Not Sync.IsAlive)
     End Sub
 
     <Fact>
