@@ -17,7 +17,7 @@ Public Class ClientStartTests
     Public Sub New(ByVal Fixture As ExamServerFixture)
         Local.User.LoginsvcUri = Fixture.ServiceUri.ToString
         Using Key As RegistryKey = Registry.CurrentConfig.CreateSubKey("ExamSystem\students")
-            For Each Setting In {"LoginsvcUri", "LocalConnectionString", "TempPath", "DatabasePath", "StyleLibraryFile"}
+            For Each Setting In {"LoginsvcUri", "LocalConnectionString", "TempPath", "DatabasePath", "StyleLibraryFile", "DatabaseVersion"}
                 Before(Setting) = Key.GetValue(Setting)
             Next
             Key.SetValue("LoginsvcUri", Fixture.ServiceUri.ToString)
@@ -45,6 +45,8 @@ Public Class ClientStartTests
                 If Setting.Value Is Nothing Then Key.DeleteValue(Setting.Key, False) Else Key.SetValue(Setting.Key, Setting.Value)
             Next
         End Using
+        ' a key left empty would tell the next start that the setup has run
+        If Registry.CurrentConfig.OpenSubKey("ExamSystem\students").ValueCount = 0 Then Registry.CurrentConfig.DeleteSubKey("ExamSystem\students")
         Local.Dispose()
     End Sub
 

@@ -249,6 +249,7 @@ Public Class ManagementTests
                 Assert.Equal("", Key.GetValue("StyleLibraryFile"))
             Finally
                 If Before Is Nothing Then Key.DeleteValue("StyleLibraryFile", False) Else Key.SetValue("StyleLibraryFile", Before)
+                If Key.ValueCount = 0 Then Registry.CurrentConfig.DeleteSubKey("ExamSystem\students")
             End Try
         End Using
     End Sub
