@@ -404,7 +404,7 @@ Public Class 添加试题
             用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows(用户试题参考答案index).Item("参考答案") = UltraComboEditor参考答案.Text
             用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows(用户试题参考答案index).Item("答案关键字") = UltraTextEditor答案关键字.Text
             用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows(用户试题参考答案index).Item("正确得分比") = UltraComboEditor正确得分比.Text
-            用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows(用户试题参考答案index).Item("分数") = UltraNumericEditor分数.Value
+            用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows(用户试题参考答案index).Item("分数") = UltraTextEditor答案分数.Text
             ' The question row is written first. Its temp files are gone before the answer rows
             ' are saved and reloaded.
             instertDatabase()
@@ -804,7 +804,7 @@ Public Class 添加试题
             UltraTextEditor答案关键字.Text = UltraGrid答案列表.Rows(CurrentRowItem).Cells("答案关键字").Value
             UltraTextEditor编号.Text = UltraGrid答案列表.Rows(CurrentRowItem).Cells("编号").Value
             UltraComboEditor正确得分比.Text = UltraGrid答案列表.Rows(CurrentRowItem).Cells("正确得分比").Value
-            UltraNumericEditor分数.Value = UltraGrid答案列表.Rows(CurrentRowItem).Cells("分数").Value
+            UltraTextEditor答案分数.Text = UltraGrid答案列表.Rows(CurrentRowItem).Cells("分数").Value
             ' A file name of one character or fewer counts as having no analysis file.
             If UltraGrid答案列表.Rows(CurrentRowItem).Cells("分析文件名").Value.ToString.Length > 1 Then
                 分析文件WinRarFile = UltraGrid答案列表.Rows(CurrentRowItem).Cells("分析文件名").Value

@@ -60,6 +60,7 @@ Public Class DocumentManagementTests
         Local.Run("INSERT INTO [用户题型] ([oneSelfID],[题型],[排序]) VALUES ('T1','选择题',1)")
         Dim Frm As 试题管理 = OpenCategory(ManagementTests.Show(New 试题管理 With {.ConnstrUserStr = Local.User}))
         Dim Analyses As New List(Of String)
+        Dim Scores As New List(Of String)
         Dim Shown = Answering(Sub() Click(Frm, "UltraButton添加修改"),
                               Sub(Dialog)
                                   If TypeOf Dialog Is 答案分析 Then
@@ -76,15 +77,20 @@ Public Class DocumentManagementTests
                                       Find(Of Control)(Dialog, "AxWebBrowser试题").Controls(0).Text = "1+1=2"
                                       ManagementTests.Type(Dialog, "标题UltraTextEditor", "一加一")
                                       ManagementTests.Type(Dialog, "UltraComboEditor试题资料", "试题")
+                                      ManagementTests.Type(Dialog, "UltraNumericEditor分数", "5")
                                       Click(Dialog, "UltraButton添加答案")
                                       Click(Dialog, "UltraButton添加答案")
+                                      ManagementTests.Type(Dialog, "UltraTextEditor答案分数", "3")
                                       Dim Answers As DataGridView = Find(Of DataGridView)(Dialog, "UltraGrid答案列表")
                                       ClickRow(Answers, 0)
+                                      ManagementTests.Type(Dialog, "UltraTextEditor答案分数", "2")
                                       Click(Dialog, "UltraButton答案分析")
                                       Click(Dialog, "UltraButton保存试题")
                                       ' the saved answer's analysis opens again
                                       ClickRow(Answers, 1)
                                       ClickRow(Answers, 0)
+                                      ' picking an answer leaves the question's score
+                                      Scores.Add(Find(Of Control)(Dialog, "UltraNumericEditor分数").Text)
                                       Click(Dialog, "UltraButton答案分析")
                                   Finally
                                       Click(Dialog, "UltraButton退出")
@@ -93,6 +99,9 @@ Public Class DocumentManagementTests
         Assert.Equal({"OK"}, Shown)
         Assert.Equal({"", "一个加一个是两个"}, Analyses)
         Assert.Equal(2, CInt(Local.Scalar("SELECT COUNT(*) FROM [用户试题参考答案c1]")))
+        Assert.Equal({"5"}, Scores)
+        Assert.Equal(5.0, CDbl(Local.Scalar("SELECT [分数] FROM [用户试题库c1]")))
+        Assert.Equal({2.0, 3.0}, Local.Table("SELECT [分数] FROM [用户试题参考答案c1] ORDER BY [分数]").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))))
         Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid试题")
         Assert.Equal(1, RowCount(Grid))
         ClickRow(Grid, 0)
