@@ -237,6 +237,8 @@ Public Class 修改个人信息
     Private Sub UltraCombo校名_RowSelected(sender As Object, e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles UltraCombo校名.RowSelected
         If UltraCombo校名.ActiveRow IsNot Nothing Then
             Get年级(UltraCombo校名.Value)
+            tracked用户表(0).校名 = UltraCombo校名.Text
+            UltraTextEditor校名.Text = UltraCombo校名.Text
         End If
 
     End Sub
@@ -259,6 +261,12 @@ Public Class 修改个人信息
         UltraCombo年级.DisplayLayout.Bands(0).Columns("添加姓名").Hidden = True
         UltraCombo年级.DisplayLayout.Bands(0).Columns("添加日期").Hidden = True
 
+    End Sub
+    Private Sub UltraCombo年级_RowSelected(sender As Object, e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles UltraCombo年级.RowSelected
+        If UltraCombo年级.ActiveRow IsNot Nothing Then
+            tracked用户表(0).年级 = UltraCombo年级.Text
+            UltraTextEditor年级.Text = UltraCombo年级.Text
+        End If
     End Sub
 
 

@@ -400,16 +400,21 @@ Public Class ManagementServerTests
         Assert.Equal(ExamSystem.Encryption.ExamSystemMD5.MD5("new0001", 32), Server("640102P1").用户密码)
     End Sub
 
-    <Fact>
-    Public Sub 个人信息_完善信息_SavesTheEditedProfile()
-        AddUser("640102I1", "wangwu01", "wangwu01", "否")
-        SignIn("640102I1")
+    ''' <summary>Opens 个人信息 in a main window and from it 完善信息 (修改个人信息).</summary>
+    Private Function Open完善信息() As 修改个人信息
         Dim Main As New Form With {.IsMdiContainer = True}
         Show(Main)
         Dim Info As New 个人信息 With {.ConnstrUserStr = Local.User, .MdiParent = Main}
         Show(Info)
         Click(Info, "UltraButton完善信息")
-        Dim Frm As 修改个人信息 = Main.MdiChildren.OfType(Of 修改个人信息).Single
+        Return Main.MdiChildren.OfType(Of 修改个人信息).Single
+    End Function
+
+    <Fact>
+    Public Sub 个人信息_完善信息_SavesTheEditedProfile()
+        AddUser("640102I1", "wangwu01", "wangwu01", "否")
+        SignIn("640102I1")
+        Dim Frm As 修改个人信息 = Open完善信息()
         Assert.Equal("wangwu01", Find(Of Control)(Frm, "UltraTextEditor用户名").Text)
         Assert.Equal("0", Find(Of Control)(Frm, "UltraTextEditor用户积份").Text)
         Type(Frm, "UltraTextEditor姓名", "王五")
@@ -417,6 +422,27 @@ Public Class ManagementServerTests
         Click(Frm, "UltraButton保存")
         Dim Saved = Server("640102I1")
         Assert.Equal({"王五", "10001", "wangwu01"}, {Saved.姓名, Saved.QQ号, Saved.用户名})
+    End Sub
+
+    <Fact>
+    Public Sub 个人信息_完善信息_SavesThePickedSchoolAndGrade()
+        AddUser("640102G1", "sunqi001", "sunqi001", "否")
+        SignIn("640102G1")
+        Local.Run("INSERT INTO [分类省份] ([OneselfID],[省份]) VALUES ('450000','广西')")
+        Local.Run("INSERT INTO [分类市地区] ([OneselfID],[市地区],[省份OneselfID]) VALUES ('450100','南宁','450000')")
+        Local.Run("INSERT INTO [分类县份城区] ([OneselfID],[城区县份],[市地区OneselfID]) VALUES ('450102','兴宁区','450100')")
+        Local.Run("INSERT INTO [用户校名] ([OneselfID],[分类县份城区OneselfID],[校名],[排序]) VALUES ('450102X1','450102','兴宁中学',1)")
+        Local.Run("INSERT INTO [用户年级] ([OneselfID],[校名OneselfID],[年级]) VALUES ('450102X1N1','450102X1','初二')")
+        Dim Frm As 修改个人信息 = Open完善信息()
+        Type(Frm, "UltraCombo省份", "广西")
+        Type(Frm, "UltraCombo市", "南宁")
+        Type(Frm, "UltraCombo城区县份", "兴宁区")
+        Type(Frm, "UltraCombo校名", "兴宁中学")
+        Type(Frm, "UltraCombo年级", "初二")
+        Assert.Equal({"兴宁中学", "初二"}, {Find(Of Control)(Frm, "UltraTextEditor校名").Text, Find(Of Control)(Frm, "UltraTextEditor年级").Text})
+        Click(Frm, "UltraButton保存")
+        Dim Saved = Server("640102G1")
+        Assert.Equal({"兴宁中学", "初二"}, {Saved.校名, Saved.年级})
     End Sub
 
     <Fact>
