@@ -39,10 +39,11 @@ Public Class 主界面
         f.Show()
     End Sub
 
-    '读取本机设置(首次运行先设置数据库地址)并登录，成功时返回True
+    '读取本机设置(首次运行或本地数据库已重置时先设置数据库地址)并登录，成功时返回True
     Public Function 登录() As Boolean
         Dim 设置 As New 设置数据库地址
-        If Registry.CurrentConfig.OpenSubKey("ExamSystem\students") Is Nothing Then
+        Dim myRegistryKey As RegistryKey = Registry.CurrentConfig.OpenSubKey("ExamSystem\students")
+        If myRegistryKey Is Nothing OrElse Not IO.File.Exists(myRegistryKey.GetValue("DatabasePath")) Then
             '首次设置完成后程序退出，重新启动再登录
             设置.ShowDialog()
             Return False

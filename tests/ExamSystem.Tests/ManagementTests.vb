@@ -535,14 +535,19 @@ Public Class ManagementSetupTests
         Directory.Delete(Dir, True)
     End Sub
 
-    <Fact>
-    Public Sub 设置数据库地址_CreatesTheSettingsAndTheLocalDatabaseWithTheBaseData()
+    ' the server's version row (the setup stores it) and one province
+    Private Sub AddBaseData()
         Dim Ctx As New ExamSystem.Dataset.LoginService.ServiceExamSystemEntities(New Uri(Login))
         Dim Versions As New System.Data.Services.Client.DataServiceCollection(Of ExamSystem.Dataset.LoginService.系统版本信息)(From o In Ctx.系统版本信息)
         Versions.Add(New ExamSystem.Dataset.LoginService.系统版本信息 With {.OneselfID = "V1", .系统版本 = "2.0", .数据库版本 = "1.3"})
         Dim Provinces As New System.Data.Services.Client.DataServiceCollection(Of ExamSystem.Dataset.LoginService.分类省份)(From o In Ctx.分类省份)
         Provinces.Add(New ExamSystem.Dataset.LoginService.分类省份 With {.OneselfID = "450000", .省份 = "广西", .日期 = #1/1/2026#})
         Ctx.SaveChanges()
+    End Sub
+
+    <Fact>
+    Public Sub 设置数据库地址_CreatesTheSettingsAndTheLocalDatabaseWithTheBaseData()
+        AddBaseData()
         Dim Data As String = Path.Combine(Dir, "ExamSystemdatabase")
         Using New StartedFromClientFolder
             Dim Frm As New 设置数据库地址
@@ -562,6 +567,30 @@ Public Class ManagementSetupTests
                 Assert.Equal("广西", New System.Data.SqlServerCe.SqlCeCommand("SELECT [省份] FROM [分类省份] WHERE [OneselfID]='450000'", Con).ExecuteScalar())
                 Assert.Equal(0, CInt(New System.Data.SqlServerCe.SqlCeCommand("SELECT COUNT(*) FROM [用户试题库c1]", Con).ExecuteScalar()))
             End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 主界面_登录_AfterTheDatabaseWasResetSetsItUpAgain()
+        AddBaseData()
+        Dim Data As String = Path.Combine(Dir, "ExamSystemdatabase")
+        ' the settings of a setup; 重置数据库 emptied their folder
+        Directory.CreateDirectory(Data)
+        Using Key As RegistryKey = Registry.CurrentConfig.CreateSubKey("ExamSystem\students")
+            Key.SetValue("LoginsvcUri", Login)
+            Key.SetValue("LocalConnectionString", "Data Source=" & Data & "\ExamSystem.sdf;Persist Security Info=True;Max Database Size=2047")
+            Key.SetValue("TempPath", Data)
+            Key.SetValue("DatabasePath", Data & "\ExamSystem.sdf")
+        End Using
+        Dim LoggedIn As Boolean = True
+        Using New StartedFromClientFolder
+            ' clicked from the dialog's own loop: Click's DoEvents would take the quit Application.Exit posts to end it
+            Assert.Equal({"数据更新完毕!!!"}, Answering(Sub() LoggedIn = New ExamSystem.client.主界面().登录(), Sub(Dialog) If TypeOf Dialog Is 设置数据库地址 Then Find(Of Button)(Dialog, "UltraButton创建数据库").PerformClick() Else Dialog.Close()))
+        End Using
+        Assert.False(LoggedIn)
+        Using Con As New System.Data.SqlServerCe.SqlCeConnection("Data Source=" & Data & "\ExamSystem.sdf")
+            Con.Open()
+            Assert.Equal("广西", New System.Data.SqlServerCe.SqlCeCommand("SELECT [省份] FROM [分类省份] WHERE [OneselfID]='450000'", Con).ExecuteScalar())
         End Using
     End Sub
 
