@@ -393,8 +393,8 @@ Public Class 添加试题
 #End Region
 #Region "按钮 保存试题 添加答案"
     Private Sub UltraButton保存试题_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton保存试题.Click
-        ' Every edit below targets the row at 用户试题参考答案index, which BeforeSelectChange records and
-        ' which starts at 0.
+        ' Every edit below targets the row at 用户试题参考答案index, which BeforeSelectChange and Add答案
+        ' record and which starts at 0.
         If 用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows.Count > 0 Then
             ' The answer is upper-cased to match the A to F items of the list.
             If UltraComboEditor参考答案.Text.Length > 0 Then
@@ -670,6 +670,7 @@ Public Class 添加试题
         用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows.Add(答案OneselfID + "2", 试题OneselfID, "a", "", 分析答案, "", "", 添加时间, "", "", 1, 1, buffer, 答案WinRarFile, "DOC", "", 0, Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss"), "通过", ConnstrUserStr.OneselfID, ConnstrUserStr.用户名, ConnstrUserStr.姓名, 添加时间, ConnstrUserStr.OneselfID, ConnstrUserStr.用户名, ConnstrUserStr.姓名, 添加时间)
         用户试题参考答案BindingSource.EndEdit()
         用户试题参考答案BindingSource.MoveLast()
+        用户试题参考答案index = 用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows.Count - 1
     End Sub
 #End Region
 
