@@ -92,9 +92,14 @@ Public Class DocumentManagementTests
                                       ' picking an answer leaves the question's score and shows the answer's
                                       Scores.Add(Find(Of Control)(Dialog, "UltraNumericEditor分数").Text)
                                       Scores.Add(Find(Of Control)(Dialog, "UltraTextEditor答案分数").Text)
-                                      ' a new question with one answer, given an analysis, after answer 2 was picked
+                                      ' a new question with one answer, after answer 2 was picked
                                       Click(Dialog, "UltraButton新建试题")
                                       Click(Dialog, "UltraButton添加答案")
+                                      Click(Dialog, "UltraButton保存试题")
+                                      ' one more, its answer picked and given an analysis
+                                      Click(Dialog, "UltraButton新建试题")
+                                      Click(Dialog, "UltraButton添加答案")
+                                      ClickRow(Answers, 0)
                                       Click(Dialog, "UltraButton答案分析")
                                       Click(Dialog, "UltraButton保存试题")
                                       ' the saved answer's analysis opens again
@@ -104,14 +109,14 @@ Public Class DocumentManagementTests
                                       Click(Dialog, "UltraButton退出")
                                   End Try
                               End Sub)
-        Assert.Equal({"OK", "OK"}, Shown)
+        Assert.Equal({"OK", "OK", "OK"}, Shown)
         Assert.Equal({"", "一个加一个是两个"}, Analyses)
         Assert.Equal({"5", "2"}, Scores)
         Assert.Equal(5.0, CDbl(Local.Scalar("SELECT [分数] FROM [用户试题库c1] WHERE [标题]='一加一'")))
         Assert.Equal({"x1 3", "x2 2"}, Local.Table("SELECT a.[编号],a.[分数] FROM [用户试题参考答案c1] a JOIN [用户试题库c1] q ON a.[试题OneselfID]=q.[OneselfID] WHERE q.[标题]='一加一' ORDER BY a.[编号]").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CDbl(r(1))))
-        Assert.Equal(3, CInt(Local.Scalar("SELECT COUNT(*) FROM [用户试题参考答案c1]")))
+        Assert.Equal(4, CInt(Local.Scalar("SELECT COUNT(*) FROM [用户试题参考答案c1]")))
         Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid试题")
-        Assert.Equal(2, RowCount(Grid))
+        Assert.Equal(3, RowCount(Grid))
         ClickRow(Grid, 0)
         Assert.Contains("1+1=2", Find(Of Control)(Frm, "AxWebBrowser试题内容").Controls(0).Text)
     End Sub
