@@ -393,8 +393,8 @@ Public Class 添加试题
 #End Region
 #Region "按钮 保存试题 添加答案"
     Private Sub UltraButton保存试题_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton保存试题.Click
-        ' Every edit below targets the row at 用户试题参考答案index, which BeforeSelectChange and Add答案
-        ' record and which starts at 0.
+        ' Every edit below targets the table row at 用户试题参考答案index, which BeforeSelectChange, Add答案
+        ' and 删除 record and which starts at 0.
         If 用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows.Count > 0 Then
             ' The answer is upper-cased to match the A to F items of the list.
             If UltraComboEditor参考答案.Text.Length > 0 Then
@@ -793,13 +793,14 @@ Public Class 添加试题
         End If
     End Sub
     ''' <summary>
-    ''' Records which answer row is current and copies its fields into the editors. Save, delete and
-    ''' analysis all use the recorded index.
+    ''' Records the table row of the picked answer and copies its fields into the editors. Save, delete
+    ''' and analysis all use the recorded index; deleted rows stay in the table until the save, so it
+    ''' can differ from the row's place in the grid.
     ''' </summary>
     Private Sub UltraGrid答案列表_BeforeSelectChange(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeSelectChangeEventArgs) Handles UltraGrid答案列表.BeforeSelectChange
         If UltraGrid答案列表.ActiveRow Is Nothing = False Then
             Dim CurrentRowItem As Integer = UltraGrid答案列表.ActiveRow.Index
-            用户试题参考答案index = CurrentRowItem
+            用户试题参考答案index = 用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows.IndexOf(CType(用户试题参考答案BindingSource(CurrentRowItem), DataRowView).Row)
             试题OneselfID = UltraGrid答案列表.Rows(CurrentRowItem).Cells("试题OneselfID").Value
             UltraComboEditor参考答案.Text = UltraGrid答案列表.Rows(CurrentRowItem).Cells("参考答案").Value
             UltraTextEditor答案关键字.Text = UltraGrid答案列表.Rows(CurrentRowItem).Cells("答案关键字").Value
@@ -870,10 +871,11 @@ Public Class 添加试题
     End Sub
     ''' <summary>
     ''' Delete only marks the row as Deleted. The database row is removed when SaveDateSet runs
-    ''' during the next question save.
+    ''' during the next question save. The answer that is current after it becomes the recorded row.
     ''' </summary>
     Private Sub UltraButton删除_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton删除.Click
         用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows(用户试题参考答案index).Delete()
+        用户试题参考答案index = 用户试题参考答案ExaDataset.Tables(用户试题参考答案表).Rows.IndexOf(CType(用户试题参考答案BindingSource.Current, DataRowView)?.Row)
         用户试题参考答案BindingSource.EndEdit()
     End Sub
     '解决绑定后的dataset中的修改未更新到textbox中的问题

@@ -122,6 +122,53 @@ Public Class DocumentManagementTests
     End Sub
 
     <Fact>
+    Public Sub 添加试题_删除_DeletesThePickedAnswersOfAReopenedQuestion()
+        Local.Run("INSERT INTO [用户题型] ([oneSelfID],[题型],[排序]) VALUES ('T1','选择题',1)")
+        Dim Frm As 试题管理 = OpenCategory(ManagementTests.Show(New 试题管理 With {.ConnstrUserStr = Local.User}))
+        ' 添加修改, the steps run in 添加试题 on its answer list, then 保存试题
+        Dim Edit = Function(Steps As Action(Of Form, DataGridView))
+                       Return Answering(Sub() Click(Frm, "UltraButton添加修改"),
+                                        Sub(Dialog)
+                                            If Not TypeOf Dialog Is 添加试题 Then Dialog.Close() : Return
+                                            Try
+                                                Steps(Dialog, Find(Of DataGridView)(Dialog, "UltraGrid答案列表"))
+                                                Click(Dialog, "UltraButton保存试题")
+                                            Finally
+                                                Click(Dialog, "UltraButton退出")
+                                            End Try
+                                        End Sub)
+                   End Function
+        Dim Stored = Function() Local.Table("SELECT [编号],[分数] FROM [用户试题参考答案c1] ORDER BY [编号]").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CDbl(r(1)))
+        Assert.Equal({"OK"}, Edit(Sub(Dialog, Answers)
+                                      Click(Dialog, "UltraButton新建试题")
+                                      ManagementTests.Type(Dialog, "标题UltraTextEditor", "四个答案")
+                                      ManagementTests.Type(Dialog, "UltraComboEditor试题资料", "试题")
+                                      For Each Number As Integer In {1, 2, 3, 4}
+                                          Click(Dialog, "UltraButton添加答案")
+                                          ManagementTests.Type(Dialog, "UltraTextEditor编号", "a" & Number)
+                                          ManagementTests.Type(Dialog, "UltraTextEditor答案分数", Number.ToString)
+                                      Next
+                                  End Sub))
+        Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid试题")
+        ClickRow(Grid, 0)
+        Assert.Equal({"OK"}, Edit(Sub(Dialog, Answers)
+                                      ClickRow(Answers, 0)
+                                      Click(Dialog, "UltraButton删除")
+                                  End Sub))
+        Assert.Equal({"a2 2", "a3 3", "a4 4"}, Stored())
+        ClickRow(Grid, 0)
+        Assert.Equal({"OK"}, Edit(Sub(Dialog, Answers)
+                                      ClickRow(Answers, 0)
+                                      Click(Dialog, "UltraButton删除")
+                                      ClickRow(Answers, 1)
+                                      Click(Dialog, "UltraButton删除")
+                                      ClickRow(Answers, 0)
+                                      ManagementTests.Type(Dialog, "UltraTextEditor答案分数", "9")
+                                  End Sub))
+        Assert.Equal({"a3 9"}, Stored())
+    End Sub
+
+    <Fact>
     Public Sub 添加试题_UltraButton修改_FillsTheNumberBuiltIn添加编号()
         Dim Frm As 添加试题 = ManagementTests.Show(New 添加试题 With {.ConnstrUserStr = Local.User})
         Answering(Sub() Click(Frm, "UltraButton修改"),
