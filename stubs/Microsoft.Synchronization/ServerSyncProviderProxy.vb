@@ -29,12 +29,19 @@ Namespace Global.Microsoft.Synchronization.Data
         End Function
 
         Private Function Invoke(ByVal name As String, ByVal ParamArray args() As Object) As Object
+            ' Called on the forms' thread, Mono's WCF client would post the reply's reading back to
+            ' that thread, which waits for the reply: on a busy machine the call then hangs until it
+            ' times out. The thread's context is taken off for the call.
+            Dim context As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
             Try
                 Return _proxy.GetType().GetMethod(name).Invoke(_proxy, args)
             Catch ex As TargetInvocationException
                 ' The caller sees the WCF client's own exception (e.g. EndpointNotFoundException).
                 System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
                 Throw
+            Finally
+                Threading.SynchronizationContext.SetSynchronizationContext(context)
             End Try
         End Function
     End Class
