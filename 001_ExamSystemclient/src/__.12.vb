@@ -164,18 +164,6 @@ Public Class 首页
     End Sub
 
     Private Sub PictureBox历史排名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1我的排名.Click
-        Dim errorstr As String = "c:\kk.txt"
-        Dim rd As StreamWriter = File.AppendText(errorstr)
-        Dim errInfo As New StringBuilder
-
-        errInfo.AppendLine("*************** FAQ发生错误代码信息***************")
-        errInfo.AppendLine("出错时间: " & Date.Now)
-        errInfo.AppendLine("出错窗体: " & My.Application.Info.AssemblyName & "-->" & Me.Text)
-        errInfo.AppendLine("出错信息: ")
-
-        rd.WriteLine(errInfo.ToString)
-        rd.Flush()
-        rd.Dispose()
         If ConnstrUserStr.用户表 Is Nothing Then
             MsgBox("你未登陆")
         Else
@@ -215,15 +203,15 @@ Public Class 首页
 
 
     Private Sub UpdateDatabase()
-        ' Updata is cleared here and restored after the try block on both the success and failure
-        ' paths.
+        ' Updata is cleared here, as StarExamSystemThread did before starting this thread, and restored
+        ' after the try block on both the success and failure paths.
         Updata = False
-        Me.UltraTextEditor上传成功.Text = UploadInforOK.ToString & "条记录"
-        Me.UltraTextEditor上传失败.Text = UploadInforFailed.ToString & "条记录"
-        Me.UltraTextEditor下载成功.Text = DownloadInfoOK.ToString & "条记录"
-        Me.UltraTextEditor下载失败.Text = DownloadInfoFailed.ToString & "条记录"
-        Me.UltraTextEditor执行时间.Text = "0天0时0分0秒0毫秒"
-        Me.UltraTextEditor更新状态.Text = "正在更新..."
+        SetEditorText(Me.UltraTextEditor上传成功, UploadInforOK.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor上传失败, UploadInforFailed.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor下载成功, DownloadInfoOK.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor下载失败, DownloadInfoFailed.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor执行时间, "0天0时0分0秒0毫秒")
+        SetEditorText(Me.UltraTextEditor更新状态, "正在更新...")
         Dim StartTime1 As Date
         Dim EndTime1 As Date
         Try
@@ -236,10 +224,10 @@ Public Class 首页
             UploadInforFailed = UploadInforFailed + syncStats.UploadChangesFailed
             StartTime1 = syncStats.SyncStartTime
             EndTime1 = syncStats.SyncCompleteTime
-            Me.UltraTextEditor更新状态.Text = "更新完毕!"
+            SetEditorText(Me.UltraTextEditor更新状态, "更新完毕!")
         Catch ex As Exception
             ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, Me.Text)
-            Me.UltraTextEditor更新状态.Text = "更新数据库构架!"
+            SetEditorText(Me.UltraTextEditor更新状态, "更新数据库构架!")
             ' With equal start and end times, the elapsed-time box shows "0天0时0分0秒0毫秒" after a
             ' failed sync.
             StartTime1 = Now()
@@ -247,16 +235,24 @@ Public Class 首页
             CreactDatabse()
         End Try
         Updata = True
-        Me.UltraTextEditor上传成功.Text = UploadInforOK.ToString & "条记录"
-        Me.UltraTextEditor上传失败.Text = UploadInforFailed.ToString & "条记录"
-        Me.UltraTextEditor下载成功.Text = DownloadInfoOK.ToString & "条记录"
-        Me.UltraTextEditor下载失败.Text = DownloadInfoFailed.ToString & "条记录"
+        SetEditorText(Me.UltraTextEditor上传成功, UploadInforOK.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor上传失败, UploadInforFailed.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor下载成功, DownloadInfoOK.ToString & "条记录")
+        SetEditorText(Me.UltraTextEditor下载失败, DownloadInfoFailed.ToString & "条记录")
 
         ' Components are shown separately. For example, 62.5 seconds is shown as "0天0时1分2秒500毫秒".
         Dim dTimeSpan1 As TimeSpan = EndTime1.Subtract(StartTime1)
         Dim dHMS1 As String = String.Format("{0}天{1}时{2}分{3}秒{4}毫秒", dTimeSpan1.Days, dTimeSpan1.Hours, dTimeSpan1.Minutes, dTimeSpan1.Seconds, dTimeSpan1.Milliseconds)
-        Me.UltraTextEditor执行时间.Text = dHMS1
+        SetEditorText(Me.UltraTextEditor执行时间, dHMS1)
 
+    End Sub
+
+    Private Sub SetEditorText(ByVal box As Control, ByVal value As String)
+        If Not box.IsDisposed AndAlso box.InvokeRequired Then
+            box.Invoke(New Action(Of Control, String)(AddressOf SetEditorText), box, value)
+        Else
+            box.Text = value
+        End If
     End Sub
 
     Dim strSQLs() As String
@@ -287,28 +283,28 @@ Public Class 首页
                 Dim strSQL As String = DATASET1.Tables("系统版本").Rows(i).Item("数据库升级代码")
                 DatabaseVersion1 = DATASET1.Tables("系统版本").Rows(i).Item("数据库版本")
                 ' The upgrade script is split at each GO marker because SQL Server Compact runs
-                ' one statement per command. For example, "A GO B GO" becomes "A & B & " and
-                ' splits into "A ", " B " and " ".
-                tmpSTR = Replace(strSQL, "GO", "& ")
-                strSQLs = tmpSTR.Split("&")
+                ' one statement per command. For example, "A GO B GO" splits into "A ", " B "
+                ' and "".
+                strSQLs = Regex.Split(strSQL, "\bGO\b")
                 For ii As Integer = 0 To strSQLs.Length - 1
                     ' Pieces made only of spaces, such as the trailing piece after the last GO,
                     ' are skipped rather than sent as empty commands.
                     If strSQLs(ii).Replace(" ", "").Length > 0 Then
                         '创建Connection和Command对象
-                        Dim oneConn As New SqlCeConnection(ConnstrUserStr.LocalConnectionString)
+                        Using oneConn As New SqlCeConnection(ConnstrUserStr.LocalConnectionString)
 
-                        Dim oneCmd As New SqlCeCommand
-                        oneConn.Open()
-                        With oneCmd
-                            .Connection = oneConn
-                            .CommandType = CommandType.Text
-                            .CommandText = strSQLs(ii)
-                        End With
-                        oneCmd.ExecuteNonQuery()
-                        oneConn.Close()
+                            Dim oneCmd As New SqlCeCommand
+                            oneConn.Open()
+                            With oneCmd
+                                .Connection = oneConn
+                                .CommandType = CommandType.Text
+                                .CommandText = strSQLs(ii)
+                            End With
+                            oneCmd.ExecuteNonQuery()
+                            oneConn.Close()
+                        End Using
                         ' During an upgrade the status box shows the last statement that was run.
-                        Me.UltraTextEditor更新状态.Text = strSQLs(ii)
+                        SetEditorText(Me.UltraTextEditor更新状态, strSQLs(ii))
                     End If
                 Next
                 i = i + 1
@@ -335,7 +331,7 @@ Public Class 首页
 
         Catch ex As Exception
             ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, Me.Text)
-            Me.UltraTextEditor更新状态.Text = "更新完毕!"
+            SetEditorText(Me.UltraTextEditor更新状态, "更新失败!")
         End Try
 
     End Sub
@@ -353,6 +349,7 @@ Public Class 首页
                 Me.UltraTextEditor执行时间.Text = "0天0时0分0秒0毫秒"
                 Me.UltraTextEditor更新状态.Text = "登陆后更新!"
             Else
+                Updata = False
                 ExamSystemThread = New Thread(AddressOf UpdateDatabase)
                 ExamSystemThread.SetApartmentState(ApartmentState.STA)
                 ExamSystemThread.Start()
