@@ -158,7 +158,7 @@ Partial Public Class 应用
 
 
     ''' <summary>
-    ''' Every icon handler below follows the same steps: login check, reuse of an open 知识点 window,
+    ''' Every icon handler below follows the same steps: login check, closing of an open 知识点 window,
     ''' then a new one with this icon's category ID. Changing the flow means changing each copy.
     ''' </summary>
     Private Sub PictureBox数学资知点x1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox数学资知点x1.Click
@@ -171,12 +171,12 @@ Partial Public Class 应用
         ' Me.MdiParent must be set, so this form has to be shown as an MDI child; if it is
         ' Nothing, reading MdiChildren throws NullReferenceException before any window opens.
         For Each fm As Form In Me.MdiParent.MdiChildren
-            ' The match is on type only, not on 用户试题分类OneselfID. Any open 知识点 window is brought
-            ' forward and this icon's category ID is not applied, so only one 知识点 window exists at
+            ' The match is on type only, not on 用户试题分类OneselfID. Any open 知识点 window is closed
+            ' and a new one opens with this icon's category ID, so only one 知识点 window exists at
             ' a time.
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -202,8 +202,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -225,8 +225,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -248,8 +248,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -271,8 +271,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -294,8 +294,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -317,8 +317,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -340,8 +340,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -363,8 +363,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -385,8 +385,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -408,8 +408,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点
@@ -431,8 +431,8 @@ Partial Public Class 应用
         End If
         For Each fm As Form In Me.MdiParent.MdiChildren
             If TypeOf (fm) Is EXamUser.知识点 Then
-                fm.Activate()
-                Return
+                fm.Close()
+                Exit For
             End If
         Next
         Dim frm As New EXamUser.知识点

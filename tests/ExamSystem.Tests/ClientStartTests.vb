@@ -116,4 +116,17 @@ Public Class ClientStartTests
         Next
         Assert.Equal(22, Main.MdiChildren.Length)
     End Sub
+
+    <Fact>
+    Public Sub 应用_AnotherIconShowsItsOwnCategorysKnowledgePoints()
+        Dim Main As New 主界面 With {.ConnstrUserStr = Local.User}
+        Main.打开窗体(New 应用)
+        Dim App = Main.MdiChildren.OfType(Of 应用).Single
+        ' 数学 x1, then 语文 x1 while the first 知识点 window is still open
+        For Each Icon In {"PictureBox数学资知点x1", "PictureBox语文资知点x1"}
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ManagementTests.Member(Of Control)(App, Icon), {EventArgs.Empty})
+            Application.DoEvents()
+        Next
+        Assert.Equal("CX1001101", Main.MdiChildren.OfType(Of ExamSystem.EXamUser.知识点).Single.用户试题分类OneselfID)
+    End Sub
 End Class
