@@ -42,7 +42,7 @@ Public Class ExamSystemInDeDataDataset
                 ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", Me.OnSuccess, Me.FormName)
             Finally
                 conn.Close()
-                unloadThis(SqlRemoteCommand)
+                unloadThis(SqlLocalCommand)
                 unloadThis(conn)
             End Try
 
@@ -64,7 +64,7 @@ Public Class ExamSystemInDeDataDataset
                 ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", Me.OnSuccess, Me.FormName)
             Finally
                 conn.Close()
-                unloadThis(SqlLocalCommand)
+                unloadThis(SqlRemoteCommand)
                 unloadThis(conn)
             End Try
         End If
@@ -199,7 +199,7 @@ Public Class ExamSystemInDeDataDataset
                 ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", Me.OnSuccess, Me.FormName)
             Finally
                 conn.Close()
-                conn.Close()
+                unloadThis(conn)
                 unloadThis(Adapter)
             End Try
         Else
@@ -221,7 +221,7 @@ Public Class ExamSystemInDeDataDataset
                 ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", Me.OnSuccess, Me.FormName)
             Finally
                 conn.Close()
-                conn.Close()
+                unloadThis(conn)
                 unloadThis(Adapter)
             End Try
         End If
@@ -250,10 +250,13 @@ Public Class ExamSystemInDeDataDataset
                     ' Column index 2 of the Tables schema holds the table name.
                     list.Add(row(2).ToString)
                 Next
+                Me.OnSuccess = "OK"
             End If
         Catch ex As Exception
+            Me.OnSuccess = ex.ToString()
+            ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", Me.OnSuccess, Me.FormName)
         Finally
-            If conn IsNot Nothing AndAlso conn.State = ConnectionState.Closed Then conn.Dispose()
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
         Return list
     End Function
@@ -262,16 +265,21 @@ Public Class ExamSystemInDeDataDataset
     Function RetunColumnField() As Object
         Dim columns As New System.Data.DataSet()
         Dim conn As New SqlCeConnection(SqlConnStr)
-        ' Nothing here is inside a Try, so errors reach the caller.
-        conn.Open()
-        Dim Adapter As New SqlCeDataAdapter("Select Name FROM SysColumns Where id=Object_Id(@tableName)", conn)
-        ' A Nothing SqlDaTaStr is sent as an empty string.
-        Adapter.SelectCommand.Parameters.AddWithValue("@tableName", If(SqlDaTaStr, String.Empty))
-        Adapter.MissingSchemaAction = MissingSchemaAction.AddWithKey
-        columns = New System.Data.DataSet(SqlDaTaStr)
-        Adapter.FillSchema(columns, SchemaType.Source, SqlDaTaStr)
-        Adapter.Fill(columns, SqlDaTaStr)
-        conn.Close()
+        ' There is no Catch, so errors reach the caller; the Finally block still releases resources.
+        Dim Adapter As New SqlCeDataAdapter("Select COLUMN_NAME AS Name FROM INFORMATION_SCHEMA.COLUMNS Where TABLE_NAME=@tableName", conn)
+        Try
+            conn.Open()
+            ' A Nothing SqlDaTaStr is sent as an empty string.
+            Adapter.SelectCommand.Parameters.AddWithValue("@tableName", If(SqlDaTaStr, String.Empty))
+            Adapter.MissingSchemaAction = MissingSchemaAction.AddWithKey
+            columns = New System.Data.DataSet(SqlDaTaStr)
+            Adapter.FillSchema(columns, SchemaType.Source, SqlDaTaStr)
+            Adapter.Fill(columns, SqlDaTaStr)
+        Finally
+            conn.Close()
+            unloadThis(Adapter)
+            unloadThis(conn)
+        End Try
         Return columns
     End Function
 End Class
