@@ -25,8 +25,9 @@ Public Class GetStyleLibrary
     Function GetIsl() As String
         Dim base As RegistryKey = My.Computer.Registry.CurrentConfig
         ' If this key is missing, OpenSubKey returns Nothing and the next line throws.
-        Dim excent As RegistryKey = base.OpenSubKey("ExamSystem\students", True)
+        Dim excent As RegistryKey = base.OpenSubKey("ExamSystem\students", False)
         islFileName = CType(excent.GetValue("StyleLibraryFile"), String)
+        excent.Close()
         ' If StyleLibraryFile holds a rooted path, Path.Combine returns that path alone.
         Return Path.Combine(Application.StartupPath + "\StyleLibrary\", islFileName)
 
