@@ -421,61 +421,64 @@ Public Class 试题管理
             ' 修改 marks that the fields now hold an existing question rather than a new one.
             CreateUpdate = "修改"
             Finished = False
-            ' Every field below is read from the active row by its column name, so these names
-            ' must match the SELECT in Get用户试题库.
-            Dim Index As Integer = Me.UltraGrid试题.ActiveRow.Index
-            试题OneselfID = Me.UltraGrid试题.Rows(Index).Cells("OneselfID").Value.ToString
-            Me.标题UltraTextEditor.Text = Me.UltraGrid试题.Rows(Index).Cells("标题").Value.ToString
-            Me.题型UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("题型").Value.ToString
-            Me.难度UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("难度").Value.ToString
-            ' The recommendation text must match one of the "1" to "6" items for the list to show
-            ' it.
-            Me.推荐程度UltraComboEditor.Text = Me.UltraGrid试题.Rows(Index).Cells("推荐程度").Value.ToString
-            Me.适用级别UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("适用级别").Value.ToString
-            Me.适用级别UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("适用级别").Value.ToString
-            Me.UltraComboEditor试题资料.Text = Me.UltraGrid试题.Rows(Index).Cells("试题资料").Value.ToString
-            Me.UltraNumericEditor分数.Value = Me.UltraGrid试题.Rows(Index).Cells("分数").Value
-            ' The stored price is set as a string to match the "0" to "9" DataValues of the price
-            ' list.
-            Me.UltraComboEditor价格.Value = Me.UltraGrid试题.Rows(Index).Cells("出售价格").Value.ToString
-            Me.UltraTextEditor知识点OneselfID.Text = Me.UltraGrid试题.Rows(Index).Cells("知识点OneselfID").Value.ToString
+            Try
+                ' Every field below is read from the active row by its column name, so these names
+                ' must match the SELECT in Get用户试题库.
+                Dim Index As Integer = Me.UltraGrid试题.ActiveRow.Index
+                试题OneselfID = Me.UltraGrid试题.Rows(Index).Cells("OneselfID").Value.ToString
+                Me.标题UltraTextEditor.Text = Me.UltraGrid试题.Rows(Index).Cells("标题").Value.ToString
+                Me.题型UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("题型").Value.ToString
+                Me.难度UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("难度").Value.ToString
+                ' The recommendation text must match one of the "1" to "6" items for the list to show
+                ' it.
+                Me.推荐程度UltraComboEditor.Text = Me.UltraGrid试题.Rows(Index).Cells("推荐程度").Value.ToString
+                Me.适用级别UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("适用级别").Value.ToString
+                Me.适用级别UltraCombo.Text = Me.UltraGrid试题.Rows(Index).Cells("适用级别").Value.ToString
+                Me.UltraComboEditor试题资料.Text = Me.UltraGrid试题.Rows(Index).Cells("试题资料").Value.ToString
+                Me.UltraNumericEditor分数.Value = Me.UltraGrid试题.Rows(Index).Cells("分数").Value
+                ' The stored price is set as a string to match the "0" to "9" DataValues of the price
+                ' list.
+                Me.UltraComboEditor价格.Value = Me.UltraGrid试题.Rows(Index).Cells("出售价格").Value.ToString
+                Me.UltraTextEditor知识点OneselfID.Text = Me.UltraGrid试题.Rows(Index).Cells("知识点OneselfID").Value.ToString
 
 
-            WinRarFile = Me.UltraGrid试题.Rows(Index).Cells("文件名").Value.ToString
-            ' The raw archive bytes are kept here; SaveWordFromSqlserver writes them to disk under
-            ' the name from 文件名.
-            FileData = Me.UltraGrid试题.Rows(Index).Cells("试题内容").Value
+                WinRarFile = Me.UltraGrid试题.Rows(Index).Cells("文件名").Value.ToString
+                ' The raw archive bytes are kept here; SaveWordFromSqlserver writes them to disk under
+                ' the name from 文件名.
+                FileData = Me.UltraGrid试题.Rows(Index).Cells("试题内容").Value
 
-            Dim WordnType As String
-            WordnType = Me.UltraGrid试题.Rows(Index).Cells("文理").Value.ToString
-            ' The checks follow the item order of UltraOptionSet文理 (无, 文, 理). Any other stored
-            ' value falls back to index 0.
-            If WordnType = "无" Then
-                Me.UltraOptionSet文理.ValueList.SelectedIndex = 0
-            ElseIf WordnType = "文" Then
-                Me.UltraOptionSet文理.ValueList.SelectedIndex = 1
-            ElseIf WordnType = "理" Then
-                Me.UltraOptionSet文理.ValueList.SelectedIndex = 2
-            Else
-                Me.UltraOptionSet文理.ValueList.SelectedIndex = 0
-            End If
-            Dim WordType As String
-            WordType = Me.UltraGrid试题.Rows(Index).Cells("文件名类型").Value.ToString
-            ' An unknown file type still shows the DOC option, but FileType is set to Nothing, and
-            ' that is what WrarDecompression receives.
-            If WordType = "DOC文档" Then '初始化试题类型
-                Me.UltraOptionSet文档.ValueList.SelectedIndex = 0
-                FileType = "DOC文档"
-            ElseIf WordType = "PPT文档" Then '初始化试题类型
-                Me.UltraOptionSet文档.ValueList.SelectedIndex = 1 '激活type=1的Radio
-                FileType = "PPT文档"
-            Else
-                Me.UltraOptionSet文档.ValueList.SelectedIndex = 0
-                FileType = Nothing
-            End If
+                Dim WordnType As String
+                WordnType = Me.UltraGrid试题.Rows(Index).Cells("文理").Value.ToString
+                ' The checks follow the item order of UltraOptionSet文理 (无, 文, 理). Any other stored
+                ' value falls back to index 0.
+                If WordnType = "无" Then
+                    Me.UltraOptionSet文理.ValueList.SelectedIndex = 0
+                ElseIf WordnType = "文" Then
+                    Me.UltraOptionSet文理.ValueList.SelectedIndex = 1
+                ElseIf WordnType = "理" Then
+                    Me.UltraOptionSet文理.ValueList.SelectedIndex = 2
+                Else
+                    Me.UltraOptionSet文理.ValueList.SelectedIndex = 0
+                End If
+                Dim WordType As String
+                WordType = Me.UltraGrid试题.Rows(Index).Cells("文件名类型").Value.ToString
+                ' An unknown file type still shows the DOC option, but FileType is set to Nothing, and
+                ' that is what WrarDecompression receives.
+                If WordType = "DOC文档" Then '初始化试题类型
+                    Me.UltraOptionSet文档.ValueList.SelectedIndex = 0
+                    FileType = "DOC文档"
+                ElseIf WordType = "PPT文档" Then '初始化试题类型
+                    Me.UltraOptionSet文档.ValueList.SelectedIndex = 1 '激活type=1的Radio
+                    FileType = "PPT文档"
+                Else
+                    Me.UltraOptionSet文档.ValueList.SelectedIndex = 0
+                    FileType = Nothing
+                End If
 
-            SaveWordFromSqlserver(ConnstrUserStr.RarTemp, ConnstrUserStr.OfficeFileTemp)
-            Finished = True
+                SaveWordFromSqlserver(ConnstrUserStr.RarTemp, ConnstrUserStr.OfficeFileTemp)
+            Finally
+                Finished = True
+            End Try
         End If
     End Sub
 
