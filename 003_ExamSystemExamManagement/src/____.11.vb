@@ -299,6 +299,7 @@ Public Class 分类维护
         End If
         Dim Row As ExamSystemDataSet.用户试题分类Row = _
             Me.ExamSystemDataSet.用户试题分类.FindByOneselfID(分类OneselfID)
+        If Row Is Nothing Then Exit Sub
         ' Delete only marks the row; the database row is removed when Update runs on exit.
         Row.Delete()
         '定位
@@ -324,9 +325,10 @@ Public Class 分类维护
             ' message.
             ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, Me.Text)
             MsgBox("更新失败!!")
+            Exit Sub
         End Try
 
-        ' The form closes whether or not the update succeeded.
+        ' The form closes only when the update succeeded.
         Me.Close()
     End Sub
 #End Region
@@ -440,10 +442,16 @@ Public Class 分类维护
                     UltraButton新建下级.Enabled = False
                     UltraButton册除分类.Enabled = False
                 End If
-            ' Levels past 4 enable both buttons for every user and leave the editors as they were.
+            ' Levels past 4 follow the same rule: the digit against the level plus 2.
             Case Else
-                UltraButton新建下级.Enabled = True
-                UltraButton册除分类.Enabled = True
+                Dim CanEdit As Boolean = Mid(ConnstrUserStr.用户表.Rows(0)("权限"), 4, 1) < e.TreeNode.Level + 2
+                UltraButton新建下级.Enabled = CanEdit
+                UltraButton册除分类.Enabled = CanEdit
+                UltraTextEditor名称.Enabled = CanEdit
+                UltraComboEditor状态.Enabled = CanEdit
+                UltraComboEditor试题资料.Enabled = CanEdit
+                UltraNumericEditor排序.Enabled = CanEdit
+                UltraTextEditor备注.Enabled = CanEdit
         End Select
         ' The binding is moved to the activated row so the editors show and edit that category.
         Dim Position As Integer = Me.用户试题分类BindingSource.Find("OneselfID", 分类OneselfID)
@@ -458,10 +466,12 @@ Public Class 分类维护
     Private Sub UltraTree_BeforeExpand(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTree.CancelableNodeEventArgs) Handles UltraTree.BeforeExpand
         ' Children are loaded when the node opens, not all at start.
         LoadNodes(e.TreeNode, False)
-        分类OneselfID = e.TreeNode.Key
-        Dim view As New DataView
-        view = CType(GetDataView(分类OneselfID, Nothing), DataView)
-        分类FatherID = view(0).Row("FatherID").ToString
+        If e.TreeNode Is UltraTree.ActiveNode Then
+            分类OneselfID = e.TreeNode.Key
+            Dim view As New DataView
+            view = CType(GetDataView(分类OneselfID, Nothing), DataView)
+            分类FatherID = view(0).Row("FatherID").ToString
+        End If
 
     End Sub
 

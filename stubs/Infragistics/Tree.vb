@@ -139,6 +139,12 @@ Namespace Infragistics.Win.UltraWinTree
             End Get
         End Property
 
+        Public ReadOnly Property ActiveNode As UltraTreeNode
+            Get
+                Return TryCast(SelectedNode, UltraTreeNode)
+            End Get
+        End Property
+
         Private quiet As Boolean
 
         ' Makes a change of the nodes that activates none: a node TreeView selects meanwhile is

@@ -137,6 +137,18 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub 分类维护_册除分类TwiceDeletesTheActiveOneOnce()
+        AddCategories()
+        Dim Frm As 分类维护 = Show(New 分类维护 With {.ConnstrUserStr = Local.User})
+        Open(Frm, "勾股定理")
+        Click(Frm, "UltraButton册除分类")
+        ' the second click finds no row for the deleted category and does nothing
+        Click(Frm, "UltraButton册除分类")
+        Assert.Equal({"更新完毕!!"}, Answering(Sub() Click(Frm, "UltraButton退出")))
+        Assert.Equal({"CX10011", "CX1001102"}, Local.Table("SELECT [OneselfID] FROM [用户试题分类] ORDER BY [OneselfID]").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+    End Sub
+
+    <Fact>
     Public Sub 试卷管理_AddsAPaperToTheActiveCategory()
         AddCategories()
         Dim Frm As 试卷管理 = Show(New 试卷管理 With {.ConnstrUserStr = Local.User})
