@@ -34,8 +34,8 @@ Partial Public Class 权限管理
             e.Cancel = True
             Exit Sub
         End If
-        execution = False
         If Not Me.UltraGrid用户信息.ActiveRow Is Nothing Then
+            execution = False
             I = UltraGrid用户信息.ActiveRow.Index
             OneselfID = UltraGrid用户信息.Rows(I).Cells("OneselfID").Value.ToString
             Authority = UltraGrid用户信息.Rows(I).Cells("权限").Value.ToString
@@ -72,14 +72,19 @@ Partial Public Class 权限管理
     Private Sub Get用户购买模块()
         ' OneselfID is the form field set by the selection handler; a later selection is blocked
         ' until this load completes, so the value does not change mid-query.
-        Dim query = From o In ServicContext.用户购买模块
-                    Where o.用户OneselfID = OneselfID
-                    Select o
-        ' Building the collection from the query runs it against the service and tracks changes to
-        ' the loaded entities through ServicContext.
-        tracked用户购买模块 = New DataServiceCollection(Of 用户购买模块)(query)
-        Me.UltraGrid购买模块.DataSource = tracked用户购买模块
-        execution = True
+        Try
+            Dim query = From o In ServicContext.用户购买模块
+                        Where o.用户OneselfID = OneselfID
+                        Select o
+            ' Building the collection from the query runs it against the service and tracks changes to
+            ' the loaded entities through ServicContext.
+            tracked用户购买模块 = New DataServiceCollection(Of 用户购买模块)(query)
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.UltraGrid购买模块.DataSource = tracked用户购买模块))
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        Finally
+            execution = True
+        End Try
     End Sub
 
     ''' <summary>
