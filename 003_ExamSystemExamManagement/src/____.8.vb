@@ -85,16 +85,22 @@ Public Class 用户注册
 #End Region
     Private Sub UltraButton注册_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton注册.Click
         Try
+            Me.UltraButton注册.Enabled = False
             ExamSystemThread = New Thread(AddressOf Me.Regedit)
             ExamSystemThread.SetApartmentState(ApartmentState.STA)
             ExamSystemThread.Start()
         Catch ex As Exception
+            Me.UltraButton注册.Enabled = True
             MsgBox(ex.ToString)
         End Try
 
     End Sub
 
     Private Sub Regedit()
+        If Me.InvokeRequired Then
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf Me.Regedit))
+            Exit Sub
+        End If
         Me.UltraButton注册.Enabled = False
         If Me.UltraTextEditor用户名.Text.Length < 5 Or Me.UltraTextEditor新密码.Text.Length < 5 Then
             MsgBox("你输入的用户名或密码长度要求大于5位!!")
@@ -106,11 +112,18 @@ Public Class 用户注册
             Me.UltraButton注册.Enabled = True
             Exit Sub
         End If
-        If ReturnUserListCount(Me.UltraTextEditor用户名.Text) > 0 Or Return用户表Count(Me.UltraTextEditor用户名.Text) > 0 Then
-            MsgBox("对不起，你输入的用户名已存在!!")
+        Try
+            If ReturnUserListCount(Me.UltraTextEditor用户名.Text) > 0 Or Return用户表Count(Me.UltraTextEditor用户名.Text) > 0 Then
+                MsgBox("对不起，你输入的用户名已存在!!")
+                Me.UltraButton注册.Enabled = True
+                Exit Sub
+            End If
+        Catch ex As Exception
             Me.UltraButton注册.Enabled = True
+            ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString(), Me.Text & "UltraButton注册")
+            MsgBox("网络异常,请重试!!")
             Exit Sub
-        End If
+        End Try
 
         If UltraCombo城区县份.Text = "" Then
             MsgBox("对不起你未先择地区!!")
