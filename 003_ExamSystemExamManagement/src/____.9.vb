@@ -66,6 +66,7 @@ Public Class 系统风格
         End If
         ' The style is reloaded right away, so the default takes effect without a new login.
         RegDesktopPath.SetValue("StyleLibraryFile", "IG.isl")
+        RegDesktopPath.Close()
         Dim UseStyleLibrary As String
         Dim LoadStyleLibraryMethod As New GetStyleLibrary
         UseStyleLibrary = LoadStyleLibraryMethod.GetIsl
