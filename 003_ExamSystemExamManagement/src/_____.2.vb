@@ -59,11 +59,16 @@ Public Class 数据库管理
         If messageinfo是否覆盖文件() = Windows.Forms.DialogResult.Yes Then
             ' The third argument True overwrites the existing file at the path shown in the path
             ' editor.
-            System.IO.File.Copy(UltraTextEditor导入数据库地址.Text, UltraTextEditor数据库路径.Text, True)
+            Try
+                System.IO.File.Copy(UltraTextEditor导入数据库地址.Text, UltraTextEditor数据库路径.Text, True)
+            Catch ex As Exception
+                MsgBox("数据库正忙，请稍后再导入.....")
+                Exit Sub
+            End Try
+            Call ExamSystem.Function.ExamSystemFileOperation.DirectoryHide(ConnstrUserStr.TempPath)
+            MsgBox("导入数据库成功，重起软件！！！")
+            Application.Exit()
         End If
-        Call ExamSystem.Function.ExamSystemFileOperation.DirectoryHide(ConnstrUserStr.TempPath)
-        MsgBox("导入数据库成功，重起软件！！！")
-        Application.Exit()
     End Sub
     Public Function messageinfo是否删除文件()
         Dim ret As System.Windows.Forms.DialogResult
