@@ -265,7 +265,7 @@ Public Class 知识点管理
                 MsgBox("对不起,你不能删除别人录入的资料!!")
                 Exit Sub
             End If
-            If 审核OneselfID.Length > 0 Then
+            If Len(审核OneselfID) > 0 Then
                 MsgBox("对不起,资料已审核,请与管理员联系!!")
                 Exit Sub
             End If
@@ -282,7 +282,10 @@ Public Class 知识点管理
             .InUpSelectDelData()
         End With
 
-        ' Reloads the list so the deleted row disappears, then clears the browser and fields.
+        ' Disables saving and adding questions, as the item is gone, reloads the list so the deleted
+        ' row disappears, then clears the browser and fields.
+        UltraButton保存知识点.Enabled = False
+        UltraButton添加试题.Enabled = False
         Me.Get用户试题库(年级OneselfID, 试题分类OneselfID)
 
         Me.AxWebBrowser知识点.Navigate("about:blank")
@@ -335,7 +338,7 @@ Public Class 知识点管理
 
     Private Sub instertDatabase()
         Dim oMissing As Object = Missing.Value
-        Dim oDoc As Word.Document = New Word.Document
+        Dim oDoc As Word.Document = Nothing
         ' oDocument is the document captured in NavigateComplete2, and Save writes the edits back
         ' to WordFile. This must come before the navigation below, which unloads that document.
         oDoc = oDocument
@@ -528,53 +531,56 @@ Public Class 知识点管理
         Else
             If Not UltraGrid试题.ActiveRow Is Nothing Then
                 execution = False
-                CreateUpdate = "修改"
+                Try
+                    CreateUpdate = "修改"
 
-                Dim Int行 As Integer
-                Int行 = UltraGrid试题.ActiveRow.Index
+                    Dim Int行 As Integer
+                    Int行 = UltraGrid试题.ActiveRow.Index
 
-                试题OneselfID = UltraGrid试题.Rows(Int行).Cells("OneselfID").Value
+                    试题OneselfID = UltraGrid试题.Rows(Int行).Cells("OneselfID").Value
 
-                UltraTextEditor标题.Text = UltraGrid试题.Rows(Int行).Cells("标题").Value
-                UltraTextEditor试题内容预览.Text = UltraGrid试题.Rows(Int行).Cells("试题内容预览").Value
+                    UltraTextEditor标题.Text = UltraGrid试题.Rows(Int行).Cells("标题").Value
+                    UltraTextEditor试题内容预览.Text = UltraGrid试题.Rows(Int行).Cells("试题内容预览").Value
 
 
-                Select Case UltraGrid试题.Rows(Int行).Cells("文理").Value
-                    Case "无"
-                        UltraOptionSet文理.ValueList.SelectedIndex = 0
-                    Case "文"
-                        UltraOptionSet文理.ValueList.SelectedIndex = 1
-                    Case "理"
-                        UltraOptionSet文理.ValueList.SelectedIndex = 2
-                    Case Else
-                        UltraOptionSet文理.ValueList.SelectedIndex = 0
-                End Select
+                    Select Case UltraGrid试题.Rows(Int行).Cells("文理").Value
+                        Case "无"
+                            UltraOptionSet文理.ValueList.SelectedIndex = 0
+                        Case "文"
+                            UltraOptionSet文理.ValueList.SelectedIndex = 1
+                        Case "理"
+                            UltraOptionSet文理.ValueList.SelectedIndex = 2
+                        Case Else
+                            UltraOptionSet文理.ValueList.SelectedIndex = 0
+                    End Select
 
-                Select Case UltraGrid试题.Rows(Int行).Cells("文件名类型").Value
-                    Case "DOC文档"
-                        UltraOptionSet文档.ValueList.SelectedIndex = 0
-                        FileType = "DOC文档"
-                    Case "PPT文档"
-                        UltraOptionSet文档.ValueList.SelectedIndex = 1
-                        FileType = "PPT文档"
-                    ' An unknown type shows the DOC option but passes Nothing as the type to
-                    ' decompression.
-                    Case Else
-                        UltraOptionSet文档.ValueList.SelectedIndex = 0
-                        FileType = Nothing
-                End Select
-                添加人OneselfID = UltraGrid试题.Rows(Int行).Cells("添加人OneselfID").Value.ToString
-                审核OneselfID = UltraGrid试题.Rows(Int行).Cells("审核OneselfID").Value.ToString
-                ' 文件名 and 试题内容 are hidden in the grid but must stay in the SELECT, since the
-                ' document is rebuilt from them.
-                WinRarFile = UltraGrid试题.Rows(Int行).Cells("文件名").Value
-                FileData = UltraGrid试题.Rows(Int行).Cells("试题内容").Value
-                Me.SaveWordFromSqlserver()
+                    Select Case UltraGrid试题.Rows(Int行).Cells("文件名类型").Value
+                        Case "DOC文档"
+                            UltraOptionSet文档.ValueList.SelectedIndex = 0
+                            FileType = "DOC文档"
+                        Case "PPT文档"
+                            UltraOptionSet文档.ValueList.SelectedIndex = 1
+                            FileType = "PPT文档"
+                        ' An unknown type shows the DOC option but passes Nothing as the type to
+                        ' decompression.
+                        Case Else
+                            UltraOptionSet文档.ValueList.SelectedIndex = 0
+                            FileType = Nothing
+                    End Select
+                    添加人OneselfID = UltraGrid试题.Rows(Int行).Cells("添加人OneselfID").Value.ToString
+                    审核OneselfID = UltraGrid试题.Rows(Int行).Cells("审核OneselfID").Value.ToString
+                    ' 文件名 and 试题内容 are hidden in the grid but must stay in the SELECT, since the
+                    ' document is rebuilt from them.
+                    WinRarFile = UltraGrid试题.Rows(Int行).Cells("文件名").Value
+                    FileData = UltraGrid试题.Rows(Int行).Cells("试题内容").Value
+                    Me.SaveWordFromSqlserver()
 
-                UltraButton保存知识点.Enabled = True
-                UltraButton添加试题.Enabled = True
-                UltraButton保存知识点.Text = "保存知识点"
-                execution = True
+                    UltraButton保存知识点.Enabled = True
+                    UltraButton添加试题.Enabled = True
+                    UltraButton保存知识点.Text = "保存知识点"
+                Finally
+                    execution = True
+                End Try
             End If
         End If
     End Sub
