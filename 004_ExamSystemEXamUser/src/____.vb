@@ -266,6 +266,7 @@ Public Class 复习重点
         Dim row As ExamSystemDataSet.用户复习重点Row = Me.ExamSystemDataSet.用户复习重点.FindByOneselfID(Me.复习重点OneselfID)
         ' Delete only marks the row. The database changes only when 保存 runs the adapter Update.
         row.Delete()
+        Me.复习重点OneselfID = Nothing
         Me.用户复习重点BindingSource.EndEdit()
         ' The grid is rebound to the current category so the deleted row disappears from it.
         Me.UltraGrid复习重点.DataSource = ExamSystemDV.GetDataView("用户分类OneselfID='" & Me.分类OneselfID & "'", "用户复习重点", ExamSystemDataSet, "DS")
@@ -289,6 +290,7 @@ Public Class 复习重点
     End Sub
     ''tree控件后事件
     Private Sub UltraTree_AfterActivate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTree.NodeEventArgs) Handles UltraTree.AfterActivate
+        NodeLevel = e.TreeNode.Level
         Me.ClassIfication(NodeLevel) = e.TreeNode.Text
         Call className(NodeLevel)
         ' Node keys are category OneselfIDs, as set in LoadNodes, so the grid shows only the
@@ -307,7 +309,7 @@ Public Class 复习重点
         ' Children are cleared and rebuilt on every expand, so expanding a node again does not
         ' duplicate them.
         Call LoadNodes(e.TreeNode, False)
-        Me.分类OneselfID = e.TreeNode.Key
+        If e.TreeNode Is Me.UltraTree.ActiveNode Then Me.分类OneselfID = e.TreeNode.Key
     End Sub
 
     ''设置显示分类
