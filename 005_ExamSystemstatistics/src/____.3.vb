@@ -36,6 +36,10 @@ Public Class 系统用户
 
     End Sub
     Private Sub AddUser()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf AddUser))
+            Return
+        End If
         Me.UltraButton创建用户.Enabled = False
         Me.UltraButton保存退出.Enabled = False
         Dim 性别boolean As Boolean
@@ -47,82 +51,87 @@ Public Class 系统用户
         Dim 姓名性别 As String
         Dim 姓名 As String = ""
         Dim 用户名 As String = ""
-        For i As Integer = 1 To 人数
-            Select Case 性别
-                Case "男"
-                    姓名性别 = "男"
-                    性别boolean = True
-                Case "女"
-                    姓名性别 = "女"
-                    性别boolean = False
-                Case Else
-                    If ExamSystem.Function.ExamSystemGetName.GetSex = True Then
+        Try
+            For i As Integer = 1 To 人数
+                Select Case 性别
+                    Case "男"
                         姓名性别 = "男"
                         性别boolean = True
-                    Else
+                    Case "女"
                         姓名性别 = "女"
                         性别boolean = False
+                    Case Else
+                        If ExamSystem.Function.ExamSystemGetName.GetSex = True Then
+                            姓名性别 = "男"
+                            性别boolean = True
+                        Else
+                            姓名性别 = "女"
+                            性别boolean = False
+                        End If
+                End Select
+                Dim 姓名是否重复 As Boolean
+                Do While True
+                    姓名是否重复 = False
+                    姓名 = 获取信息.GetName(性别boolean)
+                    证件号分解 = 获取信息.Getcode(性别boolean)
+                    用户名 = Get用户名(姓名)
+                    Dim s As 用户表
+                    For Each s In 用户表BindingSource
+                        If s.姓名 = 姓名 Then
+                            姓名是否重复 = True
+                            Exit For
+                        End If
+                    Next
+                    If 姓名是否重复 = False Then
+                        Exit Do
                     End If
-            End Select
-            Dim 姓名是否重复 As Boolean
-            Do While True
-                姓名是否重复 = False
-                姓名 = 获取信息.GetName(性别boolean)
-                证件号分解 = 获取信息.Getcode(性别boolean)
-                用户名 = Get用户名(姓名)
-                Dim s As 用户表
-                For Each s In 用户表BindingSource
-                    If s.姓名 = 姓名 Then
-                        姓名是否重复 = True
-                        Exit For
-                    End If
-                Next
-                If 姓名是否重复 = False Then
-                    Exit Do
-                End If
-            Loop
-            OneselfID = GetOneselfID(证件号分解(1))
-            Dim 用户表attributes As New ExamSystem.Dataset.LoginService.用户表
-            用户表attributes.OneselfID = OneselfID
-            用户表attributes.校名OneselfID = 证件号分解(1)
-            用户表attributes.县份城区 = 证件号分解(2)
-            用户表attributes.校名 = ""
-            用户表attributes.年级 = ""
-            用户表attributes.班级 = ""
-            用户表attributes.姓名 = 姓名
-            用户表attributes.性别 = 姓名性别
-            用户表attributes.身份证号 = 证件号分解(0)
-            用户表attributes.详细地址 = ""
-            用户表attributes.用户名 = 用户名
-            用户表attributes.用户密码 = ExamSystem.Encryption.ExamSystemMD5.MD5(用户名, 32)
-            用户表attributes.机器码 = ""
-            用户表attributes.注册码 = ""
-            用户表attributes.权限 = "0111010110011011110001101111000110111100001011110000101011000010101100000000000111000000000000000000000000000000000000100000000000000000000000000000011111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111"
-            用户表attributes.电话 = ""
-            用户表attributes.手机 = ""
-            用户表attributes.QQ号 = ""
-            用户表attributes.Email = ""
-            用户表attributes.缴费代码 = ""
-            用户表attributes.缴费方式 = ""
-            用户表attributes.注册日期 = Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss")
-            用户表attributes.用户性质 = "自动用户"
-            用户表attributes.录入积分 = 0
-            用户表attributes.推广积分 = 0
-            用户表attributes.用户积分 = 0
-            用户表attributes.F币 = 0
-            用户表attributes.金额 = 0
-            用户表attributes.推广代码 = ConnstrUserStr.OneselfID
-            用户表attributes.数据库升级日期 = Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss")
-            用户表attributes.上次登陆日期 = Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss")
-            用户表attributes.支付方式 = ""
-            用户表attributes.账号 = ""
-            用户表attributes.开户名 = ""
-            用户表attributes.支付备注 = ""
-            用户表attributes.锁定 = "否"
-            用户表BindingSource.Add(用户表attributes)
-            用户表BindingSource.MoveLast()
-            用户表BindingSource.EndEdit()
-        Next
+                Loop
+                OneselfID = GetOneselfID(证件号分解(1))
+                Dim 用户表attributes As New ExamSystem.Dataset.LoginService.用户表
+                用户表attributes.OneselfID = OneselfID
+                用户表attributes.校名OneselfID = 证件号分解(1)
+                用户表attributes.县份城区 = 证件号分解(2)
+                用户表attributes.校名 = ""
+                用户表attributes.年级 = ""
+                用户表attributes.班级 = ""
+                用户表attributes.姓名 = 姓名
+                用户表attributes.性别 = 姓名性别
+                用户表attributes.身份证号 = 证件号分解(0)
+                用户表attributes.详细地址 = ""
+                用户表attributes.用户名 = 用户名
+                用户表attributes.用户密码 = ExamSystem.Encryption.ExamSystemMD5.MD5(用户名, 32)
+                用户表attributes.机器码 = ""
+                用户表attributes.注册码 = ""
+                用户表attributes.权限 = "0111010110011011110001101111000110111100001011110000101011000010101100000000000111000000000000000000000000000000000000100000000000000000000000000000011111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111"
+                用户表attributes.电话 = ""
+                用户表attributes.手机 = ""
+                用户表attributes.QQ号 = ""
+                用户表attributes.Email = ""
+                用户表attributes.缴费代码 = ""
+                用户表attributes.缴费方式 = ""
+                用户表attributes.注册日期 = Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss")
+                用户表attributes.用户性质 = "自动用户"
+                用户表attributes.录入积分 = 0
+                用户表attributes.推广积分 = 0
+                用户表attributes.用户积分 = 0
+                用户表attributes.F币 = 0
+                用户表attributes.金额 = 0
+                用户表attributes.推广代码 = ConnstrUserStr.OneselfID
+                用户表attributes.数据库升级日期 = Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss")
+                用户表attributes.上次登陆日期 = Format(ConnstrUserStr.当前日期, "yyyy-MM-dd HH:mm:ss")
+                用户表attributes.支付方式 = ""
+                用户表attributes.账号 = ""
+                用户表attributes.开户名 = ""
+                用户表attributes.支付备注 = ""
+                用户表attributes.锁定 = "否"
+                用户表BindingSource.Add(用户表attributes)
+                用户表BindingSource.MoveLast()
+                用户表BindingSource.EndEdit()
+            Next
+        Catch ex As Exception
+            ExamSystem.Function.ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, Me.Text & "AddUser")
+            MsgBox("网络错误!!")
+        End Try
         Me.UltraButton创建用户.Enabled = True
         Me.UltraButton保存退出.Enabled = True
     End Sub
@@ -140,19 +149,15 @@ Public Class 系统用户
         Return 拼音
     End Function
     Public Function 用户名是否有效(用户名 As String)
-        Try
-            Dim query = From o In ServicContext.用户表
-                        Where o.用户名 = 用户名
-                        Select o
-            Dim DataMaxVersion = New DataServiceCollection(Of 用户表)(query)
-            If DataMaxVersion.Count < 1 Then
-                Return True
-            Else
-                Return False
-            End If
-        Catch ex As Exception
+        Dim query = From o In ServicContext.用户表
+                    Where o.用户名 = 用户名
+                    Select o
+        Dim DataMaxVersion = New DataServiceCollection(Of 用户表)(query)
+        If DataMaxVersion.Count < 1 Then
+            Return True
+        Else
             Return False
-        End Try
+        End If
     End Function
     Public Function GetOneselfID(ByVal IDArea As String)
         Dim OneselfID As String = IDArea & Mid(ExamSystem.Function.ExamSystemStr.RemoveChar(Replace(ExamSystem.Function.ExamSystemStr.GetTimeOneself(8), ".", "") & ExamSystem.Encryption.ExamSystemMD5.MD5(Now, 32), "abcdefghigklmnopqrstuvwxyz"), 1, 14)
@@ -160,7 +165,10 @@ Public Class 系统用户
     End Function
 
     Private Sub UltraButton保存退出_Click(sender As Object, e As EventArgs) Handles UltraButton保存退出.Click
-        Save充值卡密()
+        If Save充值卡密() = False Then
+            MsgBox("保存失败!!")
+            Return
+        End If
         Me.Close()
     End Sub
     Public Function Save充值卡密()

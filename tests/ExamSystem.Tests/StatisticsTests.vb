@@ -68,8 +68,9 @@ Public Class StatisticsTests
         Find(Of NumericUpDown)(Frm, "UltraNumericEditor人数").Value = 1
         Click(Frm, "UltraButton创建用户")
         Dim Worker As Threading.Thread = GetType(系统用户).GetField("ExamSystemThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Frm)
-        ' AddUser fills the grid from its own thread; waiting without pumping keeps the UI thread out of its way
-        Assert.True(Worker.Join(60000))
+        ' AddUser runs on the form's thread (the worker hands it over), so the wait pumps messages
+        Until(Function() Not Worker.IsAlive)
+        Assert.False(Worker.IsAlive)
         Application.DoEvents()
         Assert.Equal(1, RowCount(Find(Of DataGridView)(Frm, "UltraGrid用户表")))
         Click(Frm, "UltraButton保存退出")
