@@ -66,11 +66,11 @@ Public Class 充值金额管理
 
     ''' <summary>
     ''' Removal only leaves the local list; the service deletes the offer on the next save.
-    ''' RemoveCurrent throws if the list is empty.
+    ''' On an empty list the button does nothing.
     ''' </summary>
     Private Sub UltraButton删除_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton删除.Click
 
-        充值金额BindingSource.RemoveCurrent()
+        If 充值金额BindingSource.Count > 0 Then 充值金额BindingSource.RemoveCurrent()
 
         充值金额BindingSource.EndEdit()
     End Sub
