@@ -18,11 +18,13 @@ Public Class WinRar
         WinRarFilename = Path.GetFileNameWithoutExtension(WordFile) & ".rar"     '压缩下的rar文件名称
         '生成压缩文件
         RarCreateFile(WordFile, WinRarFilename, WinRarFilename, RarTmp) '通过 WinRar命令行生成一个 rar文件  
+        ' When no archive was produced, Nothing is returned and the buffer files are kept.
+        If Not File.Exists(Path.Combine(RarTmp, WinRarFilename)) Then
+            Return Nothing
+        End If
         '删除生成的缓冲文件
         ExamSystemFileOperation.DeleteDirFile(OfficeFileTemp, False)
 
-        ' The name is returned even when RarCreateFile bailed out or logged an error, so
-        ' callers cannot tell from it that packing failed.
         Return WinRarFilename
     End Function
 
@@ -36,7 +38,7 @@ Public Class WinRar
         DecodeRar = RarTemp
         ' The password is the archive file name, matching what WrarCompression set when
         ' packing; RarTemp must end with a path separator.
-        RarDSFile(DecodeRar & WinRarFile, WinRarFile, "d:\")  '解压缩rar文件程序 
+        RarDSFile(DecodeRar & WinRarFile, WinRarFile, Path.GetPathRoot(OfficeFileTemp).Replace(Path.DirectorySeparatorChar, "\"c))  '解压缩rar文件程序 
 
         ' Listed only after extraction has finished, so the Case Else branch sees the
         ' extracted files.
@@ -101,13 +103,14 @@ Public Class WinRar
             psi.Arguments = strCmd
             psi.WindowStyle = ProcessWindowStyle.Hidden    '不显示
             psi.WorkingDirectory = OutRarPath.Replace("\"c, Path.DirectorySeparatorChar)
-            Dim proc As New Process
-            proc.StartInfo = psi
-            proc.Start()
-            ' Blocks until the archiver exits, so the caller does not delete the source while
-            ' it is still being read.
-            While (Not proc.HasExited)
-            End While
+            Using proc As New Process
+                proc.StartInfo = psi
+                proc.Start()
+                ' Blocks until the archiver exits, so the caller does not delete the source while
+                ' it is still being read.
+                While (Not proc.HasExited)
+                End While
+            End Using
         Catch ex As Exception
             ' Errors are only logged, never rethrown.
             ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, "ExamSystemFileOperation")
@@ -127,7 +130,7 @@ Public Class WinRar
 
         Dim WinRarPath As String
         Dim strCmd As String
-        Dim proc As Process
+        Dim proc As Process = Nothing
 
         ' 得到WinRar注册信息
         WinRarPath = ExamSystemFileOperation.GetRegWinRARPath()  '解压缩rar文件程序
@@ -156,6 +159,8 @@ Public Class WinRar
             End While
         Catch ex As Exception
             ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, "ExamSystemFileOperation")
+        Finally
+            If proc IsNot Nothing Then proc.Dispose()
         End Try
     End Sub
 
