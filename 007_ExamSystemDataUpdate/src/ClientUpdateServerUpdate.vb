@@ -217,7 +217,6 @@ Public Class ClientUpdateServerUpdate
             If CDbl(Mid(ConnstrUserStr.用户表.Rows(0).Item("权限"), 29, 1)) = 1 Then
                 agent.用户试题参考答案c2.SyncDirection = SyncDirection.DownloadOnly
                 agent.用户试题库c2.SyncDirection = SyncDirection.DownloadOnly
-                MsgBox("ff")
             Else
                 agent.用户试题参考答案c2.SyncDirection = SyncDirection.Snapshot
                 agent.用户试题库c2.SyncDirection = SyncDirection.Snapshot
@@ -433,6 +432,9 @@ Public Class ClientUpdateServerUpdate
             If CDbl(Mid(ConnstrUserStr.用户表.Rows(0).Item("权限"), 59, 1)) = 1 Then
                 agent.用户试题参考答案c5.SyncDirection = SyncDirection.DownloadOnly
                 agent.用户试题库c5.SyncDirection = SyncDirection.DownloadOnly
+            Else
+                agent.用户试题参考答案c5.SyncDirection = SyncDirection.Snapshot
+                agent.用户试题库c5.SyncDirection = SyncDirection.Snapshot
             End If
         ElseIf 权限_A5 = "5" Then
             If CDbl(Mid(ConnstrUserStr.用户表.Rows(0).Item("权限"), 59, 1)) = 1 Then
@@ -537,6 +539,9 @@ Public Class ClientUpdateServerUpdate
             If CDbl(Mid(ConnstrUserStr.用户表.Rows(0).Item("权限"), 79, 1)) = 1 Then
                 agent.用户试题参考答案c7.SyncDirection = SyncDirection.DownloadOnly
                 agent.用户试题库c7.SyncDirection = SyncDirection.DownloadOnly
+            Else
+                agent.用户试题参考答案c7.SyncDirection = SyncDirection.Snapshot
+                agent.用户试题库c7.SyncDirection = SyncDirection.Snapshot
             End If
         ElseIf 权限_A7 = "3" Then
             If CDbl(Mid(ConnstrUserStr.用户表.Rows(0).Item("权限"), 79, 1)) = 1 Then
