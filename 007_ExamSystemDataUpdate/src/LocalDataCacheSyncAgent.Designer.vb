@@ -78,8 +78,8 @@ Public Class LocalDataCacheSyncAgent
         MyBase.New()
         Me.InitializeSyncProviders()
         Me.InitializeSyncTables()
-        Me.RemoteProvider = New Microsoft.Synchronization.Data.ServerSyncProviderProxy(remoteSyncProviderProxy)
         Me.OnInitialized()
+        Me.RemoteProvider = New Microsoft.Synchronization.Data.ServerSyncProviderProxy(remoteSyncProviderProxy)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
