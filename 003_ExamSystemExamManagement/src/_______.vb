@@ -111,7 +111,7 @@ Public Class 设置数据库地址
     '获取连接字符串
     Public Sub GetConnStr()
         Dim myCurrentConfig As RegistryKey = My.Computer.Registry.CurrentConfig
-        Dim myRegistryKey As RegistryKey = myCurrentConfig.OpenSubKey("ExamSystem\students", True)
+        Dim myRegistryKey As RegistryKey = myCurrentConfig.OpenSubKey("ExamSystem\students", False)
 
         ' This needs the key "ExamSystem\students" to exist already, since it is used without a
         ' Nothing check; CreateRegedit creates it.
@@ -147,6 +147,7 @@ Public Class 设置数据库地址
             Catch ex As Exception
             End Try
         End If
+        myRegistryKey.Close()
 
         ExamSystemFileOperation.DirectoryExists(ConnstrUserStr.TempPath & "\RarTemp\")
         ExamSystemFileOperation.DirectoryExists(ConnstrUserStr.TempPath & "\OfficeFileTemp\")
