@@ -336,6 +336,7 @@ Public Class 个人信息箱
 
         ' className builds the caption from ClassIfication entries 0 through NodeLevel.
         ' ClassIfication has 21 slots, indices 0 to 20.
+        NodeLevel = e.TreeNode.Level
         ClassIfication(NodeLevel) = e.TreeNode.Text
         className(NodeLevel)
 
@@ -356,7 +357,7 @@ Public Class 个人信息箱
         ' Children are cleared and rebuilt on every expansion, so the tree always reflects the
         ' current 用户分类 rows.
         LoadNodes(e.TreeNode, False)
-        分类OneselfID = e.TreeNode.Key
+        If e.TreeNode Is UltraTree.ActiveNode Then 分类OneselfID = e.TreeNode.Key
 
     End Sub
 
@@ -429,6 +430,7 @@ Public Class 个人信息箱
         ' been selected first. Delete only marks the row in SystemDataSet. The database sees it
         ' only when a later TableAdapter.Update runs over the table, as sending does.
         Row = SystemDataSet.个人收发信息.FindByOneselfID(个人收发信息OneselfID)
+        If Row Is Nothing Then Exit Sub
 
         '删除Row
         Row.Delete()
@@ -443,6 +445,7 @@ Public Class 个人信息箱
         ' Same rule as the received-message delete: a row must have been selected first, and the
         ' delete reaches the database only on a later Update of the whole table.
         Row = SystemDataSet.个人收发信息.FindByOneselfID(个人收发信息OneselfID)
+        If Row Is Nothing Then Exit Sub
 
         '删除Row
         Row.Delete()
