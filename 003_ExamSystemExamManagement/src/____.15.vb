@@ -305,7 +305,7 @@ Public Class 试卷管理
 
     '试卷分类节点更新时发生
     Private Sub UltraTree_BeforeExpand(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTree.CancelableNodeEventArgs) Handles UltraTree.BeforeExpand
-        分类OneselfID = Replace(ExamSystemStr.RemoveOtherChar(e.TreeNode.Key), " ", "")
+        If e.TreeNode Is UltraTree.ActiveNode Then 分类OneselfID = Replace(ExamSystemStr.RemoveOtherChar(e.TreeNode.Key), " ", "")
         '填充下级分类列表
         LoadNodes(e.TreeNode, True)
         MeParentNode = e.TreeNode
