@@ -172,6 +172,7 @@ Public Class 用户分类管理
         End If
 
         Dim DelRow As DataUpdate.ExamSystemDataSet.用户分类Row = ExamSystemDataSet.用户分类.FindByOneselfID(分类OneselfID)
+        If DelRow Is Nothing Then Exit Sub
         DelRow.Delete()
         用户分类BindingSource.EndEdit()
         ' This reloads the parent's children so the removed node disappears. The delete itself
@@ -193,9 +194,10 @@ Public Class 用户分类管理
         Catch ex As Exception
             [Function].ExamSystemFileOperation.SaveTxt("ExamSystemError.txt", ex.ToString, Me.Text)
             MsgBox("更新失败!!")
+            Exit Sub
         End Try
 
-        ' The form closes whether or not the save succeeded.
+        ' The form closes only when the save succeeded.
         Me.Close()
 
     End Sub
@@ -243,9 +245,11 @@ Public Class 用户分类管理
         Dim ADD用户分类 As New DataView
 
         LoadNodes(e.TreeNode, False)
-        分类OneselfID = e.TreeNode.Key
-        ADD用户分类 = [Function].ExamSystemDV.GetDataView("OneselfID='" + 分类OneselfID + "'", "用户分类", ExamSystemDataSet, "DS")
-        分类FatherID = ADD用户分类.Item(0).Row.Item("FatherID").ToString
+        If e.TreeNode Is UltraTree.ActiveNode Then
+            分类OneselfID = e.TreeNode.Key
+            ADD用户分类 = [Function].ExamSystemDV.GetDataView("OneselfID='" + 分类OneselfID + "'", "用户分类", ExamSystemDataSet, "DS")
+            分类FatherID = ADD用户分类.Item(0).Row.Item("FatherID").ToString
+        End If
 
     End Sub
     ''' <summary>
