@@ -140,16 +140,16 @@ Public Class 选取分类
 
     End Sub
     ''' <summary>
-    ''' Children are rebuilt on every expand, and expanding a node also makes it the chosen
-    ''' category.
+    ''' Children are rebuilt on every expand; expanding the active node keeps it the chosen
+    ''' category, expanding another node does not choose it.
     ''' </summary>
     Private Sub UltraTree_BeforeExpand(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTree.CancelableNodeEventArgs) Handles UltraTree.BeforeExpand
         LoadNodes(e.TreeNode, False)
-        分类OneselfID = e.TreeNode.Key
+        If e.TreeNode Is UltraTree.ActiveNode Then 分类OneselfID = e.TreeNode.Key
     End Sub
 
     Private Sub UltraButton确认_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton确认.Click
-        ' 分类OneselfID stays Nothing until a node is activated or expanded, so confirming without a
+        ' 分类OneselfID stays Nothing until a node is activated, so confirming without a
         ' choice saves nothing.
         If 分类OneselfID = Nothing Then
             MsgBox("请选取分类!!")
