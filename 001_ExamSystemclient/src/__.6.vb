@@ -20,15 +20,15 @@ Partial Public Class 应用
         Else
             Dim open知识点 As 知识点
             ' This looks only for the first 知识点 child under the parent, whatever category it was
-            ' opened with. If one is already open, it is brought forward and keeps its old
-            ' 用户试题分类OneselfID, so this button's code is not applied. Me.MdiParent must be set, or
-            ' reading MdiChildren throws before anything is shown.
+            ' opened with. If one is already open, it is closed and a new one opens below with this
+            ' button's code. Me.MdiParent must be set, or reading MdiChildren throws before anything
+            ' is shown.
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    ' Leaving here skips creating a window. As long as an earlier one is still
-                    ' open, these buttons add no second 知识点 child under the parent.
-                    Exit Sub
+                    open.Close()
+                    ' Leaving the loop goes on to create the new window below, so these buttons
+                    ' still keep only one 知识点 child under the parent.
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -64,8 +64,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -85,8 +85,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -106,16 +106,16 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
             With open知识点
                 .ConnstrUserStr = ConnstrUserStr
                 .MdiParent = MdiParent
-                ' Like every handler, this only sets the code on a newly made window. An existing
-                ' 知识点 window found above stays on whatever code it already has.
+                ' Like every handler, this sets the code on a newly made window. Any 知识点 window
+                ' found above has already been closed.
                 .用户试题分类OneselfID = "CX1006102"
 
                 .Show()
@@ -129,8 +129,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -160,8 +160,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -181,8 +181,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -202,8 +202,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -223,8 +223,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -244,8 +244,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -265,8 +265,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -286,8 +286,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -310,8 +310,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -329,8 +329,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -346,8 +346,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -363,8 +363,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -380,8 +380,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -397,8 +397,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -414,8 +414,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -431,8 +431,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -448,8 +448,8 @@ Partial Public Class 应用
         Dim open知识点 As 知识点
         For Each open As Form In Me.MdiParent.MdiChildren
             If TypeOf open Is 知识点 Then
-                open.Activate()
-                Exit Sub
+                open.Close()
+                Exit For
             End If
         Next
         open知识点 = New 知识点
@@ -474,8 +474,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -495,8 +495,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -516,8 +516,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -537,8 +537,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -558,8 +558,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -579,8 +579,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
@@ -600,8 +600,8 @@ Partial Public Class 应用
             Dim open知识点 As 知识点
             For Each open As Form In Me.MdiParent.MdiChildren
                 If TypeOf open Is 知识点 Then
-                    open.Activate()
-                    Exit Sub
+                    open.Close()
+                    Exit For
                 End If
             Next
             open知识点 = New 知识点
