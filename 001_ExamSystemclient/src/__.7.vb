@@ -3,24 +3,24 @@ Partial Public Class 应用
     Inherits Form
 
     ''' <summary>
-    ''' Tile handlers all follow the same steps: a login check, then reuse of an open browser, then
+    ''' Tile handlers all follow the same steps: a login check, then closing of an open browser, then
     ''' creation of a new one tagged with this tile's category ID. Only the ID string differs
     ''' between tiles.
     ''' </summary>
     Private Sub PictureBox生物资知点c3_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点c3.Click
         ' The login check comes before the child search, so a user who is not signed in cannot
-        ' bring an existing browser forward either.
+        ' close an existing browser either.
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         ' MdiParent must be set on this window, because the handler reads MdiParent.MdiChildren
         ' directly. Without it this line throws before anything opens.
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            ' Any open 知识点 child stops the handler, whichever tile opened it. The existing browser
-            ' is activated as is, and this tile's category ID is never applied to it. So at most
-            ' one 知识点 opened from here exists at a time.
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            ' Any open 知识点 child is closed, whichever tile opened it, and a new browser with this
+            ' tile's category ID is created below. So at most one 知识点 opened from here exists at
+            ' a time.
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
-        ' A new browser is created only when the loop found no 知识点 among the MDI children.
+        ' A new browser is always created; any 知识点 the loop found has been closed.
         Dim knowledgepoint As New 知识点
         With knowledgepoint
             ' The same ConnstrUserStr instance is handed over, so the browser sees the same
@@ -45,7 +45,7 @@ Partial Public Class 应用
     Private Sub PictureBox地理资知点c3_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点c3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -64,7 +64,7 @@ Partial Public Class 应用
     Private Sub PictureBox语文资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox语文资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -81,7 +81,7 @@ Partial Public Class 应用
     Private Sub PictureBox数学资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox数学资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -97,7 +97,7 @@ Partial Public Class 应用
     Private Sub PictureBox英语资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox英语资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -111,7 +111,7 @@ Partial Public Class 应用
     Private Sub PictureBox政治资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox政治资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -125,7 +125,7 @@ Partial Public Class 应用
     Private Sub PictureBox物理资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox物理资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -139,7 +139,7 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -153,7 +153,7 @@ Partial Public Class 应用
     Private Sub PictureBox历史资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -167,7 +167,7 @@ Partial Public Class 应用
     Private Sub PictureBox生物资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -181,7 +181,7 @@ Partial Public Class 应用
     Private Sub PictureBox地理资知点G1_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点G1.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -198,7 +198,7 @@ Partial Public Class 应用
         ' G2 handlers repeat the G1 steps, with IDs of the form GZ2002xxx.
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -212,7 +212,7 @@ Partial Public Class 应用
     Private Sub PictureBox数学资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox数学资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -226,7 +226,7 @@ Partial Public Class 应用
     Private Sub PictureBox英语资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox英语资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -240,7 +240,7 @@ Partial Public Class 应用
     Private Sub PictureBox政治资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox政治资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -254,7 +254,7 @@ Partial Public Class 应用
     Private Sub PictureBox物理资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox物理资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -268,7 +268,7 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -281,13 +281,13 @@ Partial Public Class 应用
     End Sub
     Private Sub PictureBox生物资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点G2.Click
         ' This handler only performs the login check. When signed in, clicking this tile opens
-        ' nothing and does not bring an existing browser forward.
+        ' nothing and does not close an existing browser.
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
     End Sub
     Private Sub PictureBox历史资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -301,7 +301,7 @@ Partial Public Class 应用
     Private Sub PictureBox地理资知点G2_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点G2.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -320,7 +320,7 @@ Partial Public Class 应用
         ' geography handler is wired in this class.
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -335,7 +335,7 @@ Partial Public Class 应用
     Private Sub PictureBox数学资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox数学资知点G3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -350,7 +350,7 @@ Partial Public Class 应用
     Private Sub PictureBox英语资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox英语资知点G3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -365,7 +365,7 @@ Partial Public Class 应用
     Private Sub PictureBox政治资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox政治资知点G3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -380,7 +380,7 @@ Partial Public Class 应用
     Private Sub PictureBox物理资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox物理资知点G3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -395,7 +395,7 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点G3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
@@ -410,7 +410,7 @@ Partial Public Class 应用
     Private Sub PictureBox历史资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点G3.Click
         If ConnstrUserStr.用户表 Is Nothing Then MsgBox("你未登陆") : Exit Sub
         For Each mychildformr As Form In Me.MdiParent.MdiChildren
-            If TypeOf mychildformr Is 知识点 Then mychildformr.Activate() : Exit Sub
+            If TypeOf mychildformr Is 知识点 Then mychildformr.Close() : Exit For
         Next
 
         Dim knowledgepoint As New 知识点
