@@ -3,12 +3,12 @@ Partial Public Class 应用
 
 
     ''' <summary>
-    ''' Opens the knowledge-point browser for the category in 用户试题分类OneselfID, or brings forward the
-    ''' one already open. This entry and the 地理 G3 entry refuse to open anything until a user is
+    ''' Opens the knowledge-point browser for the category in 用户试题分类OneselfID, closing any one
+    ''' already open first. This entry and the 地理 G3 entry refuse to open anything until a user is
     ''' logged in. The other entries skip that check.
     ''' </summary>
     Private Sub PictureBox生物资知点G3_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点G3.Click
-        ' This is checked first, so a logged-out click neither activates an existing browser nor
+        ' This is checked first, so a logged-out click neither closes an existing browser nor
         ' creates a new one.
         If ConnstrUserStr.用户表 Is Nothing Then
             ' MsgBox is modal. The handler waits here until the message is dismissed, then leaves
@@ -20,17 +20,16 @@ Partial Public Class 应用
         ' parent raises NullReferenceException on this line.
         For Each mdi As Form In MdiParent.MdiChildren
             ' The match is by type only, not by category. At most one 知识点 window is kept open. If
-            ' one exists, it is activated as it stands, whatever 用户试题分类OneselfID it was opened
-            ' with, and the category of this click is not applied to it.
+            ' one exists, it is closed, whatever 用户试题分类OneselfID it was opened with, and a new
+            ' one opens below with the category of this click.
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                ' Leaving here ends both the loop and the handler, so no second browser is
-                ' created.
-                Exit Sub
+                mdi.Close()
+                ' Leaving here ends only the loop; the new browser is created below.
+                Exit For
             End If
         Next
 
-        ' This is reached only when no 知识点 window is open among the parent's children.
+        ' This is always reached after the loop; any 知识点 window found there has been closed.
         With New EXamUser.知识点
             .ConnstrUserStr = ConnstrUserStr
             ' Setting MdiParent before Show makes the window open inside the main window instead
@@ -55,8 +54,8 @@ Partial Public Class 应用
         End If
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -77,8 +76,8 @@ Partial Public Class 应用
     Private Sub PictureBox地理资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -94,8 +93,8 @@ Partial Public Class 应用
     Private Sub PictureBox生物资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -111,8 +110,8 @@ Partial Public Class 应用
     Private Sub PictureBox历史资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -128,8 +127,8 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -145,8 +144,8 @@ Partial Public Class 应用
     Private Sub PictureBox物理资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox物理资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -162,8 +161,8 @@ Partial Public Class 应用
     Private Sub PictureBox政治资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox政治资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -179,8 +178,8 @@ Partial Public Class 应用
     Private Sub PictureBox英语资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox英语资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -196,8 +195,8 @@ Partial Public Class 应用
     Private Sub PictureBox数学资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox数学资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -213,8 +212,8 @@ Partial Public Class 应用
     Private Sub PictureBox语文资知点zkfx_Click(sender As Object, e As EventArgs) Handles PictureBox语文资知点zkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -228,14 +227,14 @@ Partial Public Class 应用
     End Sub
     ''' <summary>
     ''' The zkcs entries repeat the zkfx pattern with their own category IDs. Because of the
-    ''' single-window rule, switching between subjects here only brings forward whatever browser is
-    ''' already open.
+    ''' single-window rule, switching between subjects here closes whatever browser is already open
+    ''' and opens one for the new subject.
     ''' </summary>
     Private Sub PictureBox地理资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -251,8 +250,8 @@ Partial Public Class 应用
     Private Sub PictureBox生物资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -268,8 +267,8 @@ Partial Public Class 应用
     Private Sub PictureBox历史资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -285,8 +284,8 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -302,8 +301,8 @@ Partial Public Class 应用
     Private Sub PictureBox物理资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox物理资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -319,8 +318,8 @@ Partial Public Class 应用
     Private Sub PictureBox政治资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox政治资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -336,8 +335,8 @@ Partial Public Class 应用
     Private Sub PictureBox英语资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox英语资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -353,8 +352,8 @@ Partial Public Class 应用
     Private Sub PictureBox数学资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox数学资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
 
         Next
@@ -371,8 +370,8 @@ Partial Public Class 应用
     Private Sub PictureBox语文资知点zkcs_Click(sender As Object, e As EventArgs) Handles PictureBox语文资知点zkcs.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -391,8 +390,8 @@ Partial Public Class 应用
     Private Sub PictureBox地理资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -408,8 +407,8 @@ Partial Public Class 应用
     Private Sub PictureBox生物资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -425,8 +424,8 @@ Partial Public Class 应用
     Private Sub PictureBox历史资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -442,8 +441,8 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -459,8 +458,8 @@ Partial Public Class 应用
     Private Sub PictureBox物理资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox物理资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -476,8 +475,8 @@ Partial Public Class 应用
     Private Sub PictureBox政治资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox政治资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -493,8 +492,8 @@ Partial Public Class 应用
     Private Sub PictureBox英语资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox英语资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -510,8 +509,8 @@ Partial Public Class 应用
     Private Sub PictureBox数学资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox数学资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -527,8 +526,8 @@ Partial Public Class 应用
     Private Sub PictureBox语文资知点zksj_Click(sender As Object, e As EventArgs) Handles PictureBox语文资知点zksj.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -547,8 +546,8 @@ Partial Public Class 应用
     Private Sub PictureBox地理资知点Gkfx_Click(sender As Object, e As EventArgs) Handles PictureBox地理资知点Gkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -564,8 +563,8 @@ Partial Public Class 应用
     Private Sub PictureBox生物资知点Gkfx_Click(sender As Object, e As EventArgs) Handles PictureBox生物资知点Gkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -581,8 +580,8 @@ Partial Public Class 应用
     Private Sub PictureBox历史资知点Gkfx_Click(sender As Object, e As EventArgs) Handles PictureBox历史资知点Gkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
@@ -598,8 +597,8 @@ Partial Public Class 应用
     Private Sub PictureBox化学资知点Gkfx_Click(sender As Object, e As EventArgs) Handles PictureBox化学资知点Gkfx.Click
         For Each mdi As Form In MdiParent.MdiChildren
             If TypeOf mdi Is EXamUser.知识点 Then
-                mdi.Activate()
-                Exit Sub
+                mdi.Close()
+                Exit For
             End If
         Next
 
