@@ -17,16 +17,16 @@ Partial Public Class 应用
         Dim GZ2004207 As EXamUser.知识点
 
         ' Me.MdiParent must be set before any tile is clicked, or this line throws. MdiChildren
-        ' returns an array, so activating a child inside the loop does not disturb the iteration.
+        ' returns an array, so closing a child inside the loop does not disturb the iteration.
         For Each child As Form In Me.MdiParent.MdiChildren
             ' TypeOf matches any 知识点 whatever category it was opened with, so clicking this tile
-            ' while another subject's browser is open brings that browser forward and leaves its
-            ' category unchanged. The ID below reaches only a newly created form.
+            ' while another subject's browser is open closes that browser, and a new form with the
+            ' ID below opens in its place.
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                ' Leaving on the first match is what stops a second browser from being created
-                ' when one already exists.
-                Exit Sub
+                child.Close()
+                ' At most one browser is open, so leaving on the first match is enough; the new
+                ' one is created below.
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -43,15 +43,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox政治资知点Gkfx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox政治资知点Gkfx.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -64,15 +64,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox英语资知点Gkfx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox英语资知点Gkfx.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -85,15 +85,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox数学资知点Gkfx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox数学资知点Gkfx.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -106,15 +106,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox语文资知点Gkfx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox语文资知点Gkfx.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -136,8 +136,8 @@ Partial Public Class 应用
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -150,15 +150,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox生物资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox生物资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -171,15 +171,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox历史资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox历史资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -192,15 +192,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox化学资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox化学资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -221,8 +221,8 @@ Partial Public Class 应用
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -235,15 +235,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox政治资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox政治资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -256,15 +256,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox英语资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox英语资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -277,15 +277,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox数学资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox数学资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -298,15 +298,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox语文资知点Gkcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox语文资知点Gkcs.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -327,8 +327,8 @@ Partial Public Class 应用
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -341,15 +341,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox生物资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox生物资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -362,15 +362,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox历史资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox历史资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -383,15 +383,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox化学资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox化学资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -404,15 +404,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox物理资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox物理资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -425,15 +425,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox政治资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox政治资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -446,15 +446,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; an already open 知识点 takes precedence over this ID.
+    ''' Same pattern; an already open 知识点 is closed and a new one opens with this ID.
     ''' </summary>
     Private Sub PictureBox英语资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox英语资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -467,15 +467,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox数学资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox数学资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
@@ -488,15 +488,15 @@ Partial Public Class 应用
     End Sub
 
     ''' <summary>
-    ''' Same pattern; only a newly created browser gets this tile's ID.
+    ''' Same pattern; an open browser is closed and a new one gets this tile's ID.
     ''' </summary>
     Private Sub PictureBox语文资知点Gksj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox语文资知点Gksj.Click
         Dim GZ2004207 As EXamUser.知识点
 
         For Each child As Form In Me.MdiParent.MdiChildren
             If TypeOf child Is ExamSystem.EXamUser.知识点 Then
-                child.Activate()
-                Exit Sub
+                child.Close()
+                Exit For
             End If
         Next
         GZ2004207 = New EXamUser.知识点
