@@ -275,7 +275,7 @@ Partial Class 知识点关联
         Me.TableLayoutPanel2.ColumnCount = 2
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 70.0!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel2.Controls.Add(Me.UltraTextEditor试题内容预览, 0, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.UltraTextEditor试题内容预览, 1, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.UltraTextEditor标题, 1, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.UltraLabel1, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.UltraLabel2, 0, 1)
