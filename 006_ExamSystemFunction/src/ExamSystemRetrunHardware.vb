@@ -2,12 +2,11 @@ Imports System.Management
 Public Class ExamSystemRetrunHardware
 
     ''' <summary>
-    ''' Returns the address at index 2 of the host's DNS address list; a host with fewer than three
-    ''' addresses makes GetValue throw.
+    ''' Returns the first IPv4 address of the host's DNS address list.
     ''' </summary>
     Public Shared Function GetIP() As String
         GetIP = System.Net.Dns.GetHostName
-        GetIP = CType(System.Net.Dns.GetHostEntry(GetIP).AddressList.GetValue(2), System.Net.IPAddress).ToString
+        GetIP = Array.Find(System.Net.Dns.GetHostEntry(GetIP).AddressList, Function(a) a.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork).ToString
     End Function
 
     ''' <summary>

@@ -8,9 +8,8 @@ Public Class ExamSystemServerConn
         Dim i As Integer
         i = CType(ExamSystemStr.Extractdigital(tempkey), Integer)
         Dim SecondKey As String
-        ' The start is the hash's first digit: 3 takes characters 3 to 10, while 0 makes Mid
-        ' throw.
-        SecondKey = Mid(tempkey, i, 8)
+        ' The start is the hash's first digit: 3 takes characters 3 to 10, 0 the same as 1.
+        SecondKey = Mid(tempkey, Math.Max(i, 1), 8)
         RetrunEncryptConn = ExamSystemEncryption.Encrypt(Sqlconn, SecondKey)
     End Function
 
@@ -20,7 +19,7 @@ Public Class ExamSystemServerConn
         Dim i As Integer
         i = CType(ExamSystemStr.Extractdigital(tempkey), Integer)
         Dim SecondKey As String
-        SecondKey = Mid(tempkey, i, 8)
+        SecondKey = Mid(tempkey, Math.Max(i, 1), 8)
         RetrundecryptConn = ExamSystemEncryption.decrypt(Sqlconn, SecondKey)
     End Function
 

@@ -21,6 +21,13 @@ Public Class SharedHelpersTests
     End Sub
 
     <Fact>
+    Public Sub GetIPGivesThisHostsIPv4Address()
+        Dim Address As System.Net.IPAddress = System.Net.IPAddress.Parse(ExamSystemRetrunHardware.GetIP)
+        Assert.Equal(System.Net.Sockets.AddressFamily.InterNetwork, Address.AddressFamily)
+        Assert.Contains(Address, System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList)
+    End Sub
+
+    <Fact>
     Public Sub StringConversions()
         Assert.Equal("一百二十三", ExamSystemStr.GetDigitalToCapital(123).Replace("零", ""))
         Assert.Equal("20240101", ExamSystemStr.RemoveChar("2024ab01cd01", "abcdefghigklmnopqrstuvwxyz"))
