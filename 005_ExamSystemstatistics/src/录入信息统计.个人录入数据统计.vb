@@ -12,8 +12,8 @@ Partial Public Class 录入信息统计
   ''' <summary>
   ''' Builds one grid row per content table for the current user: how many records carry their ID
   ''' as adder, how many as reviewer, and the sum of the two. A closing row holds the column
-  ''' totals. Every Count below runs its query at once, two per table, one after another, so one
-  ''' run lasts as long as all those requests together.
+  ''' totals. Every Count below runs its query at once, two per table (one for the mail accounts),
+  ''' one after another, so one run lasts as long as all those requests together.
   ''' </summary>
   Private Sub Get个人录入数据统计()
     ' These counters are reused by every block and overwritten by the next Count. Each block
@@ -60,8 +60,8 @@ Partial Public Class 录入信息统计
     Dim reslut = From EF In ServicContext.Email发件信息 Where EF.用户OneselfID = 用户OneselfID
     录入数 = reslut.Count
 
-    Dim und1 = From EF In ServicContext.Email发件信息 Where EF.用户OneselfID = 用户OneselfID
-    审核数 = und1.Count
+    ' Email发件信息 has no reviewer field: a user's mail account is never reviewed.
+    审核数 = 0
     ' The row total is entered plus reviewed, so a record the user both added and reviewed
     ' counts twice. Example: 3 added and 2 reviewed, where 1 of the reviewed is among the 3
     ' added, gives 5, not 4.

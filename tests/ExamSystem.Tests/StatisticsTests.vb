@@ -181,6 +181,7 @@ Public Class StatisticsTests
         Add(New 用户试题参考答案c2 With {.OneselfID = "A1" & Id, .添加OneselfID = Id},
             New 用户试题参考答案c2 With {.OneselfID = "A2" & Id, .添加OneselfID = Id, .审核用户OneselfID = Id},
             New 用户试题参考答案c2 With {.OneselfID = "A3" & Id, .添加OneselfID = "other"})
+        Add(New Email发件信息 With {.OneselfID = "E" & Id, .用户OneselfID = Id})
         Dim Frm As 录入信息统计 = Show(New 录入信息统计 With {.ConnstrUserStr = User})
         Dim Users As Infragistics.Win.UltraWinGrid.UltraCombo = Find(Of Infragistics.Win.UltraWinGrid.UltraCombo)(Frm, "UltraCombo用户信息")
         Users.Value = Id
@@ -190,6 +191,9 @@ Public Class StatisticsTests
         Dim Own As DataGridViewRow = Row("UltraGrid1", "二年级用户试题参考答案")
         Assert.Equal({"2", "1", "3"}, {Own.Cells("录入数量").Value, Own.Cells("审核数量").Value, Own.Cells("合计数量").Value})
         Assert.Equal("0", Row("UltraGrid1", "一年级用户试题参考答案").Cells("录入数量").Value)
+        ' a mail account has no reviewer
+        Dim Mail As DataGridViewRow = Row("UltraGrid1", "Email信箱")
+        Assert.Equal({"1", "0", "1"}, {Mail.Cells("录入数量").Value, Mail.Cells("审核数量").Value, Mail.Cells("合计数量").Value})
         Assert.Equal("3", Row("UltraGrid2", "二年级用户试题参考答案").Cells(1).Value)
     End Sub
 End Class
