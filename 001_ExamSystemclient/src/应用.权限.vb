@@ -91,7 +91,6 @@ Partial Public Class 应用
         '======================================================================
 
         If Aective三年级() = 1 Then
-            ' Position 34 counts toward showing the tab, and no button below is driven from it.
             If Mid(authority, 30, 1) = 1 Or Mid(authority, 31, 1) = 1 Or Mid(authority, 34, 1) = 1 Then
                 Me.UltraTabControl.Tabs("三年级").Visible = True
 
@@ -108,6 +107,14 @@ Partial Public Class 应用
 
                 Else
                     PictureBox数学资知点x3.Hide()
+
+                End If
+
+                If Mid(authority, 34, 1) = 1 Then
+                    PictureBox英语资知点x3.Show()
+
+                Else
+                    PictureBox英语资知点x3.Hide()
 
                 End If
 

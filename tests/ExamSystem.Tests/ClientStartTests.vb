@@ -129,4 +129,27 @@ Public Class ClientStartTests
         Next
         Assert.Equal("CX1001101", Main.MdiChildren.OfType(Of ExamSystem.EXamUser.知识点).Single.用户试题分类OneselfID)
     End Sub
+
+    <Fact>
+    Public Sub 应用_EachTabsRightsShowAndHideItsOwnIcons()
+        For Each Grade In {"CX10031", "CX10101", "CX10102", "CX10103", "GZ20042", "GZ20043"}
+            Local.Run("INSERT INTO [用户试题分类] ([OneselfID],[状态]) VALUES (@p0,'有效')", Grade)
+        Next
+        ' every right but 三年级's 语文 and 英语 and the 语文 of 中考复习, 高考试卷, 中考测试 and 中考试卷
+        Dim Rights As Char() = New String("1"c, 400).ToCharArray
+        For Each Position In {30, 34, 100, 160, 170, 180}
+            Rights(Position - 1) = "0"c
+        Next
+        Local.User.用户表.Rows(0)("权限") = New String(Rights)
+        ' as 登录 leaves it for 应用
+        Dim LoggedIn = ExamSystem.Variables.ConnstrUserStr.用户表
+        ExamSystem.Variables.ConnstrUserStr.用户表 = Local.User.用户表
+        Dim App As New 应用 With {.ConnstrUserStr = Local.User}
+        App.Show()
+        ExamSystem.Variables.ConnstrUserStr.用户表 = LoggedIn
+        ' the icon's own Show or Hide, whether or not its tab is the one on top
+        Dim Shown = Function(Icon As String) CBool(GetType(Control).GetField("is_visible", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(ManagementTests.Member(Of Control)(App, "PictureBox" & Icon)))
+        Assert.Equal({True, False, False, True, False, False, False, False},
+                     {"语文资知点x2", "语文资知点x3", "英语资知点x3", "语文资知点Gkcs", "语文资知点Gksj", "语文资知点zkfx", "语文资知点zkcs", "语文资知点zksj"}.Select(Shown))
+    End Sub
 End Class
