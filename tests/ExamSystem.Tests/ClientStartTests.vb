@@ -131,6 +131,20 @@ Public Class ClientStartTests
     End Sub
 
     <Fact>
+    Public Sub 应用_HistoryIconsOpenTheirOwnGradesCategory()
+        Dim Main As New 主界面 With {.ConnstrUserStr = Local.User}
+        Main.打开窗体(New 应用)
+        Dim App = Main.MdiChildren.OfType(Of 应用).Single
+        Dim Opened As New List(Of String)
+        For Each Icon In {"PictureBox历史资知点G2", "PictureBox历史资知点zksj"}
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ManagementTests.Member(Of Control)(App, Icon), {EventArgs.Empty})
+            Application.DoEvents()
+            Opened.Add(Main.MdiChildren.OfType(Of ExamSystem.EXamUser.知识点).Single.用户试题分类OneselfID)
+        Next
+        Assert.Equal({"GZ2002107", "CX1010308"}, Opened)
+    End Sub
+
+    <Fact>
     Public Sub 应用_EachTabsRightsShowAndHideItsOwnIcons()
         For Each Grade In {"CX10031", "CX10101", "CX10102", "CX10103", "GZ20042", "GZ20043"}
             Local.Run("INSERT INTO [用户试题分类] ([OneselfID],[状态]) VALUES (@p0,'有效')", Grade)
