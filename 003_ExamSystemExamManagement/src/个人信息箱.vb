@@ -255,8 +255,9 @@ Public Class 个人信息箱
                 ' The local copy stores only the current user's ID as receiver. That keeps the
                 ' exact-match filter on 用户接收OneselfID in UltraTree_AfterActivate matching
                 ' downloaded rows. Arguments are positional and must follow the column order of
-                ' 个人收发信息.
-                SystemDataSet.Tables("个人收发信息").Rows.Add(Cust.OneselfID, Cust.用户分类OneselfID, Cust.用户发送OneselfID, Cust.发送日期, Cust.标题, Cust.内容, Cust.知识点OneselfID, ConnstrUserStr.用户表.Rows(0)("OneselfID"), Cust.状态, Cust.日期)
+                ' 个人收发信息. A message that is still on the service and already here from an
+                ' earlier receive is not added again.
+                If SystemDataSet.个人收发信息.FindByOneselfID(Cust.OneselfID) Is Nothing Then SystemDataSet.Tables("个人收发信息").Rows.Add(Cust.OneselfID, Cust.用户分类OneselfID, Cust.用户发送OneselfID, Cust.发送日期, Cust.标题, Cust.内容, Cust.知识点OneselfID, ConnstrUserStr.用户表.Rows(0)("OneselfID"), Cust.状态, Cust.日期)
 
             Next
 

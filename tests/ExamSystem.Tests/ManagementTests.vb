@@ -480,33 +480,51 @@ Public Class ManagementServerTests
         Assert.Equal(1, (From o In Context().UserList Where o.Mailbox = "zhaoliu1").Count())
     End Sub
 
-    <Fact>
-    Public Sub 个人信息箱_收信_DownloadsTheUsersMessages()
-        AddUser("640102M1", "mailer01", "mailer01", "否")
-        SignIn("640102M1")
-        Local.Run("INSERT INTO [用户分类] ([OneselfID],[分类],[类别],[FatherID],[用户OneselfID]) VALUES ('M1C1','收件箱','个人信息分类','0','640102M1')")
+    ''' <summary>Signs in as a new server user OneselfID with one message on the server for his
+    ''' 收件箱, and opens his 个人信息箱.</summary>
+    Private Function OpenMailbox(ByVal OneselfID As String) As 个人信息箱
+        AddUser(OneselfID, OneselfID, "mailer01", "否")
+        SignIn(OneselfID)
+        Local.Run("INSERT INTO [用户分类] ([OneselfID],[分类],[类别],[FatherID],[用户OneselfID]) VALUES ('M1C1','收件箱','个人信息分类','0',@p0)", OneselfID)
         Dim Ctx = Context()
         Dim Mail As New System.Data.Services.Client.DataServiceCollection(Of ExamSystem.Dataset.LoginService.个人收发信息)(From o In Ctx.个人收发信息 Where o.标题 = "")
-        Mail.Add(New ExamSystem.Dataset.LoginService.个人收发信息 With {.OneselfID = "MSG1", .用户分类OneselfID = "M1C1", .用户发送OneselfID = "640102A1", .发送日期 = #1/3/2026#,
-            .标题 = "通知", .内容 = "明天考试", .知识点OneselfID = "", .用户接收OneselfID = "640102M1", .状态 = "发送", .日期 = #1/3/2026#})
+        Mail.Add(New ExamSystem.Dataset.LoginService.个人收发信息 With {.OneselfID = "MSG" & OneselfID, .用户分类OneselfID = "M1C1", .用户发送OneselfID = "640102A1", .发送日期 = #1/3/2026#,
+            .标题 = "通知", .内容 = "明天考试", .知识点OneselfID = "", .用户接收OneselfID = OneselfID, .状态 = "发送", .日期 = #1/3/2026#})
         Ctx.SaveChanges()
-        Dim Frm As 个人信息箱 = Show(New 个人信息箱 With {.ConnstrUserStr = Local.User})
+        Return Show(New 个人信息箱 With {.ConnstrUserStr = Local.User})
+    End Function
+
+    ''' <summary>Clicks 收信 and waits for the message box that ends the download thread.</summary>
+    Private Function Receive(ByVal Frm As 个人信息箱) As List(Of String)
         Dim Boxed As Boolean
-        Dim Shown = Answering(Sub()
-                                  Click(Frm, "UltraButton收信")
-                                  ' the download thread ends with its message box
-                                  Until(Function()
-                                            Dim Open As Boolean = Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType.Name = "MessageBoxForm")
-                                            Boxed = Boxed Or Open
-                                            Return Boxed And Not Open
-                                        End Function)
-                              End Sub)
-        Assert.Equal({"下载完毕!!"}, Shown)
+        Return Answering(Sub()
+                             Click(Frm, "UltraButton收信")
+                             Until(Function()
+                                       Dim Open As Boolean = Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType.Name = "MessageBoxForm")
+                                       Boxed = Boxed Or Open
+                                       Return Boxed And Not Open
+                                   End Function)
+                         End Sub)
+    End Function
+
+    <Fact>
+    Public Sub 个人信息箱_收信_DownloadsTheUsersMessages()
+        Dim Frm As 个人信息箱 = OpenMailbox("640102M1")
+        Assert.Equal({"下载完毕!!"}, Receive(Frm))
         Activate(Find(Of TreeView)(Frm, "UltraTree"), "收件箱")
         Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")
         Assert.Equal(1, RowCount(Grid))
         ClickRow(Grid, 0)
         Assert.Equal("明天考试", Find(Of Control)(Frm, "UltraTextEditor内容").Text)
+    End Sub
+
+    <Fact>
+    Public Sub 个人信息箱_收信_AgainKeepsOneCopyOfAMessageStillOnTheServer()
+        Dim Frm As 个人信息箱 = OpenMailbox("640102M2")
+        Receive(Frm)
+        Assert.Equal({"下载完毕!!"}, Receive(Frm))
+        Activate(Find(Of TreeView)(Frm, "UltraTree"), "收件箱")
+        Assert.Equal(1, RowCount(Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")))
     End Sub
 
 End Class
