@@ -39,9 +39,8 @@ Public Class 个人信息箱
         '设置数据服务用户名和密码
         ServicContext = New Dataset.LoginService.ServiceExamSystemEntities(New Uri(ConnstrUserStr.LoginsvcUri))
         ServicContext.Credentials = ConnstrUserStr.meNetworkCredential
-        ' DownloadEmail runs on its own thread and shows message boxes and changes the dataset the
-        ' grids read. This line stops Windows Forms from throwing when controls are reached from
-        ' that thread.
+        ' DownloadEmail runs on its own thread and shows its message boxes from there; the rows it
+        ' adds to the dataset the grids read are handed to the form's thread.
         CheckForIllegalCrossThreadCalls = False
 
         '初始化界面UI
@@ -256,8 +255,11 @@ Public Class 个人信息箱
                 ' exact-match filter on 用户接收OneselfID in UltraTree_AfterActivate matching
                 ' downloaded rows. Arguments are positional and must follow the column order of
                 ' 个人收发信息. A message that is still on the service and already here from an
-                ' earlier receive is not added again.
-                If SystemDataSet.个人收发信息.FindByOneselfID(Cust.OneselfID) Is Nothing Then SystemDataSet.Tables("个人收发信息").Rows.Add(Cust.OneselfID, Cust.用户分类OneselfID, Cust.用户发送OneselfID, Cust.发送日期, Cust.标题, Cust.内容, Cust.知识点OneselfID, ConnstrUserStr.用户表.Rows(0)("OneselfID"), Cust.状态, Cust.日期)
+                ' earlier receive is not added again. The row is added on the form's thread, where
+                ' the grids bound to this table read it.
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
+                                                                     If SystemDataSet.个人收发信息.FindByOneselfID(Cust.OneselfID) Is Nothing Then SystemDataSet.Tables("个人收发信息").Rows.Add(Cust.OneselfID, Cust.用户分类OneselfID, Cust.用户发送OneselfID, Cust.发送日期, Cust.标题, Cust.内容, Cust.知识点OneselfID, ConnstrUserStr.用户表.Rows(0)("OneselfID"), Cust.状态, Cust.日期)
+                                                                 End Sub))
 
             Next
 

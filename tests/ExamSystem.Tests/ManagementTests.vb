@@ -527,6 +527,17 @@ Public Class ManagementServerTests
         Assert.Equal(1, RowCount(Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")))
     End Sub
 
+    <Fact>
+    Public Sub 个人信息箱_收信_ChangesTheGridOnlyOnTheFormsThread()
+        Dim Frm As 个人信息箱 = OpenMailbox("640102M3")
+        Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")
+        Dim Elsewhere As Boolean
+        AddHandler DirectCast(Grid.DataSource, BindingSource).ListChanged, Sub() Elsewhere = Elsewhere Or Grid.InvokeRequired
+        Receive(Frm)
+        Assert.Equal(1, RowCount(Grid))
+        Assert.False(Elsewhere)
+    End Sub
+
 End Class
 
 ''' <summary>
