@@ -202,7 +202,7 @@ Public Class 试卷信息
         Dim ExamSystemStr As New ExamSystemStr
         LoadNodes(e.TreeNode, False)
         MeParentNode = e.TreeNode   '记录刚才选中父集节点，用于文档列表查找
-        用户试卷OneselfID = e.TreeNode.DataKey
+        NodeDataKey = e.TreeNode.DataKey
         ' The result is discarded, but the call still sets the shared DefaultView filter and
         ' throws when no row matches.
         FatherFunc(ExamSystemStr.RemoveOtherChar(e.TreeNode.Key))
@@ -241,8 +241,7 @@ Public Class 试卷信息
 
     ''' <summary>
     ''' With no active row, nothing changes. Otherwise the paper ID that the test and evaluation
-    ''' buttons pass on is taken from the active row. Expanding a tree node also overwrites this
-    ''' field with the node's DataKey.
+    ''' buttons pass on is taken from the active row.
     ''' </summary>
     Private Sub UltraGrid用户试卷_BeforeSelectChange(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeSelectChangeEventArgs) Handles UltraGrid用户试卷.BeforeSelectChange
         If UltraGrid用户试卷.ActiveRow Is Nothing Then
