@@ -15,7 +15,7 @@ Public Class 用户评测
     Private FatherID() As String
     ''' <summary>
     ''' Index into FatherID. Both buttons use it as an array index and step it by one, starting at
-    ''' 0.
+    ''' 0 for each picked row.
     ''' </summary>
     Private I As String
     Dim ExamSystemDataSet As New ExamSystem.DataUpdate.ExamSystemDataSet
@@ -54,6 +54,7 @@ Public Class 用户评测
             Me.UltraTextEditor试卷名称.Text = Me.UltraGrid我的评测.Rows(rowIndex).Cells("试卷名称").Value
             Me.UltraTextEditor评测内容.Text = Me.UltraGrid我的评测.Rows(rowIndex).Cells("评测内容").Value
             Me.FatherID = ExamSystemStr.ReturnArray(Me.UltraGrid我的评测.Rows(rowIndex).Cells("知识点OneselfID").Value, ";")
+            I = 0
             Me.UltraButton上一条.Enabled = True
             Me.UltraButton下一条.Enabled = True
         End If
@@ -74,14 +75,14 @@ Public Class 用户评测
 
     Private Sub UltraButton上一条_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton上一条.Click
         Try
-            ' Loads the current entry before stepping back. At index 0 the index stays put and the
-            ' first-record message is shown.
-            Get知识点(Me.FatherID(I))
-            If I = 0 Then
+            ' I is the entry 下一条 shows next, so the one shown is I - 1. At the first entry the
+            ' index stays put and the first-record message is shown.
+            If I <= 1 Then
 
                 MsgBox("第一条记录!!")
             Else
                 I = I - 1
+                Get知识点(Me.FatherID(I - 1))
             End If
         Catch ex As Exception
             MsgBox("无记录!!")
@@ -104,16 +105,29 @@ Public Class 用户评测
     Private Sub Get知识点(ByVal FatherID As String)
         Dim crakDrugData As New System.Data.DataSet
         Dim SqlLocalcommandtext As String
-        SqlLocalcommandtext = "SELECT  [FatherID],[OneselfID],[添加人FatherID],[题型],[难度],[适用级别],[添加日期],[添加用户],[添加人姓名],[标题],[试题内容预览],[试题内容],[所属试卷名],[提取次数],[提取日期],[推荐程度],[选取标志],[屏蔽标志],[日期],[试题资料],[知识点Father]  FROM  [用户试题库]"
+        SqlLocalcommandtext = "SELECT  [FatherID],[OneselfID],[添加人FatherID],[题型],[难度],[适用级别],[添加日期],[添加用户],[添加人姓名],[标题],[试题内容预览],[试题内容],[所属试卷名],[提取次数],[提取日期],[推荐程度],[选取标志],[屏蔽标志],[日期],[试题资料],[知识点Father],[文件名],[文件名类型]  FROM  [用户试题库] where [OneselfID]=@OneselfID"
         With Me.crakdata
             .SqlRemoteCommand = Nothing
             .SqlLocalCommand.CommandText = SqlLocalcommandtext
+            .SqlLocalCommand.Parameters.Clear()
+            .SqlLocalCommand.Parameters.AddWithValue("@OneselfID", FatherID)
             .SqlConnStr = Me.ConnstrUserStr.LocalConnectionString
             .SqlDaTaStr = "用户试题库"
             .FormName = My.Application.Info.AssemblyName & "-->" & Me.Text
         End With
         crakDrugData = Me.crakdata.RetrunDataSet
-
+        ' The knowledge point's document is unpacked from its archive and shown, as 复习重点 shows a
+        ' key point. With no such row, Rows(0) throws and the buttons show 无记录!!.
+        Dim Row As DataRow = crakDrugData.Tables("用户试题库").Rows(0)
+        Me.AxWebBrowser1.Navigate("about:blank")
+        Do While Me.AxWebBrowser1.ReadyState <> 4
+            Application.DoEvents()
+        Loop
+        ExamSystemFileOperation.DeleteDirFile(Me.ConnstrUserStr.RarZsdTemp, False)
+        ExamSystemFileOperation.DeleteDirFile(Me.ConnstrUserStr.OfficeFileZsdTemp, False)
+        IO.File.WriteAllBytes(Me.ConnstrUserStr.RarZsdTemp & Row("文件名"), Row("试题内容"))
+        Dim WordFile As String = New WinRar().WrarDecompression(Me.ConnstrUserStr.RarZsdTemp, Me.ConnstrUserStr.OfficeFileZsdTemp, Row("文件名"), Row("文件名类型").ToString)
+        Me.AxWebBrowser1.Navigate(ExamSystemFileOperation.GetHtml(Me.ConnstrUserStr.HtmlZsdTemp, WordFile))
     End Sub
 
     ''' <summary>

@@ -291,6 +291,17 @@ Public Class ExamUserTests
     End Sub
 
     <Fact>
+    Public Sub 试卷信息_TestsThePickedPaperAfterANodeIsExpanded()
+        AddPaper()
+        Dim Frm As 试卷信息 = OpenPapers()
+        ClickRow(Find(Of DataGridView)(Frm, "UltraGrid用户试卷"), 0)
+        Find(Of TreeView)(Frm, "UltraTree").Nodes(0).Nodes(0).Expand()
+        Click(Frm, "UltraButton我要测试")
+        Dim Test As 用户测试 = Frm.MdiParent.MdiChildren.OfType(Of 用户测试).Single
+        Assert.Equal("第一单元测试", Find(Of Control)(Test, "UltraTextEditor试卷名称").Text)
+    End Sub
+
+    <Fact>
     Public Sub 用户评测_ShowsAnEvaluationOfThePaper()
         AddPaper()
         Local.Run("INSERT INTO [用户测试评测] ([OneselfID],[用户试卷OneselfID],[试卷名称],[评测内容],[知识点OneselfID]) VALUES ('E1','P1','第一单元测试','计算要细心','K1;K2')")
@@ -304,6 +315,22 @@ Public Class ExamUserTests
         ClickRow(Grid, 0)
         Assert.Equal("计算要细心", Find(Of Control)(Evaluation, "UltraTextEditor评测内容").Text)
         Assert.True(Find(Of Button)(Evaluation, "UltraButton下一条").Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub 用户评测_StepsThroughTheEvaluationsKnowledgePoints()
+        Local.Run("INSERT INTO [用户测试评测] ([OneselfID],[用户试卷OneselfID],[试卷名称],[评测内容],[知识点OneselfID]) VALUES ('E1','P1','第一单元测试','计算要细心','K1;K2')")
+        Local.AddQuestion("用户试题库", "K1", "CX100110201", "勾股定理", "资料", Local.Pack(Local.User.RarZsdTemp, Local.User.OfficeFileZsdTemp, "K1", "a2+b2=c2"))
+        Local.AddQuestion("用户试题库", "K2", "CX100110201", "乘法口诀", "资料", Local.Pack(Local.User.RarZsdTemp, Local.User.OfficeFileZsdTemp, "K2", "3x3=9"))
+        Dim Evaluation As 用户评测 = Show(New 用户评测 With {.ConnstrUserStr = Local.User})
+        ClickRow(Find(Of DataGridView)(Evaluation, "UltraGrid我的评测"), 0)
+        Dim Point As Func(Of String) = Function() Find(Of Control)(Evaluation, "AxWebBrowser1").Controls(0).Text
+        Click(Evaluation, "UltraButton下一条")
+        Assert.Contains("a2+b2=c2", Point())
+        Click(Evaluation, "UltraButton下一条")
+        Assert.Contains("3x3=9", Point())
+        Click(Evaluation, "UltraButton上一条")
+        Assert.Contains("a2+b2=c2", Point())
     End Sub
 
     <Fact>
