@@ -333,9 +333,9 @@ Public Class 试卷管理
     End Sub
 
     Private Sub UltraButton重置试卷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton重置试卷.Click
-        ' Reset drops the table's rows and columns, so unsaved additions are lost along with the
-        ' loaded rows.
-        ExamSystemDataSet.Tables("用户试卷").Reset()
+        ' RejectChanges drops the papers added since the last load or save and undoes their edits
+        ' and deletions; the table keeps its columns and primary key.
+        ExamSystemDataSet.Tables("用户试卷").RejectChanges()
     End Sub
 
     ''' <summary>

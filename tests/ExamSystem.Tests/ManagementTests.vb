@@ -161,6 +161,20 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub 试卷管理_重置试卷DropsTheAddedPaperAndTheNextOneSaves()
+        AddCategories()
+        Dim Frm As 试卷管理 = Show(New 试卷管理 With {.ConnstrUserStr = Local.User})
+        Open(Frm, "数学")
+        Click(Frm, "UltraButton添加试卷")
+        Type(Frm, "UltraTextEditor试卷名称", "期中测试")
+        Click(Frm, "UltraButton重置试卷")
+        Click(Frm, "UltraButton添加试卷")
+        Type(Frm, "UltraTextEditor试卷名称", "期末测试")
+        Assert.Equal({"更新完毕!!"}, Answering(Sub() Click(Frm, "UltraButton保存退出")))
+        Assert.Equal({"期末测试"}, Local.Table("SELECT [试卷名称] FROM [用户试卷]").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
     Public Sub 知识点管理_SavesANewKnowledgePointDocument()
         AddCategories()
         Local.User.OfficeFileTemplate = Path.Combine(Local.Dir, "template.doc")
