@@ -270,6 +270,10 @@ Public Class 试卷管理
 
     '获取用户试卷
     Private Sub Get用户试卷(ByVal FatherID As String)
+        ' The fill clears the table, so papers added or edited and not yet saved are offered for
+        ' saving first.
+        用户试卷BindingSource.EndEdit()
+        If ExamSystemDataSet.用户试卷.GetChanges IsNot Nothing AndAlso MsgBox("试卷尚未保存,是否保存?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Call UltraButton保存退出_Click(Nothing, Nothing)
         用户试卷TableAdapter.FillBy分类OneselfID(ExamSystemDataSet.用户试卷, FatherID)
         用户试卷BindingSource.DataSource = ExamSystemDataSet
         用户试卷BindingSource.DataMember = "用户试卷"

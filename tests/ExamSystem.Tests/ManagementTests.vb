@@ -161,6 +161,21 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub 试卷管理_OffersToSaveAnAddedPaperBeforeShowingAnotherCategory()
+        AddCategories()
+        Dim Frm As 试卷管理 = Show(New 试卷管理 With {.ConnstrUserStr = Local.User})
+        Open(Frm, "数学")
+        Click(Frm, "UltraButton添加试卷")
+        Type(Frm, "UltraTextEditor试卷名称", "期中测试")
+        ' each message box answered with its first button: Yes to the question, then OK
+        Using Yes As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler Yes.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name = "MessageBoxForm").SelectMany(Function(f) f.Controls.OfType(Of Button)).FirstOrDefault?.PerformClick()
+            Activate(Find(Of TreeView)(Frm, "UltraTree"), "一年级")
+        End Using
+        Assert.Equal("期中测试", Local.Scalar("SELECT [试卷名称] FROM [用户试卷]"))
+    End Sub
+
+    <Fact>
     Public Sub 试卷管理_重置试卷DropsTheAddedPaperAndTheNextOneSaves()
         AddCategories()
         Dim Frm As 试卷管理 = Show(New 试卷管理 With {.ConnstrUserStr = Local.User})
