@@ -577,6 +577,9 @@ Public Class 添加试题
     Private Sub 知识点互相关联()
         Dim 与知识点关联试题OneselfIDstr() As String = ExamSystem.Function.ExamSystemStr.ReturnArray(UltraTextEditor知识点OneselfID.Text, "&")
         Dim Cont As Integer = 0
+        ' A local copy: a knowledge point of another grade must not change the table that the
+        ' question's next save writes to.
+        Dim 用户试题库 As String = Me.用户试题库
 
         Do While True
             If Mid(与知识点关联试题OneselfIDstr(Cont), 1, 7).Length < 1 Then

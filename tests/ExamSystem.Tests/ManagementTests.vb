@@ -277,6 +277,55 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub 添加试题_KeepsItsGradeTableAfterLinkingAKnowledgePointOfAnotherGrade()
+        AddCategories()
+        ' a knowledge point of 二年级, in 用户试题库c2
+        For Each C As String() In {({"CX10021", "二年级", "0"}), ({"CX1002102", "语文", "CX10021"}), ({"CX100210201", "古诗", "CX1002102"})}
+            Local.Run("INSERT INTO [用户试题分类] ([OneselfID],[名称],[FatherID],[试题资料],[排序]) VALUES (@p0,@p1,@p2,'共用',0)", C(0), C(1), C(2))
+        Next
+        With Local
+            .AddQuestion("用户试题库c2", "CX100210201K", "CX100210201", "静夜思", "资料", .Pack(.User.RarZsdTemp, .User.OfficeFileZsdTemp, "CX100210201K", "床前明月光"))
+            .Run("UPDATE [用户试题库c2] SET [试题内容预览]='', [知识点OneselfID]=''")
+            .User.OfficeFileTemplate = Path.Combine(.Dir, "template.doc")
+            File.WriteAllText(.User.OfficeFileTemplate, "")
+            .User.TempPath = .Dir
+            .User.OfficeFileDATemp = Path.Combine(.Dir, "OfficeFileDATemp") & Path.DirectorySeparatorChar
+            .User.RarDaTemp = Path.Combine(.Dir, "RarDaTemp") & Path.DirectorySeparatorChar
+            Directory.CreateDirectory(.User.OfficeFileDATemp)
+            Directory.CreateDirectory(.User.RarDaTemp)
+        End With
+        Dim Frm As 试题管理 = Show(New 试题管理 With {.ConnstrUserStr = Local.User})
+        Open(Frm, "勾股定理")
+        Answering(Sub() Click(Frm, "UltraButton添加修改"),
+                  Sub(Dialog)
+                      If TypeOf Dialog Is 知识点关联 Then
+                          Open(Dialog, "古诗")
+                          ClickRow(Find(Of DataGridView)(Dialog, "UltraGrid试题"), 0)
+                          Find(Of CheckBox)(Dialog, "UltraCheckEditor互相关联").Checked = True
+                          Click(Dialog, "UltraButton关联")
+                          Click(Dialog, "UltraButton完毕")
+                          Dialog.Close()
+                          Return
+                      End If
+                      If Not TypeOf Dialog Is 添加试题 Then Dialog.Close() : Return
+                      Try
+                          ' two questions saved in turn, both linked to the point
+                          For Each Title As String In {"一", "二"}
+                              Click(Dialog, "UltraButton新建试题")
+                              Type(Dialog, "标题UltraTextEditor", Title)
+                              Type(Dialog, "UltraComboEditor试题资料", "试题")
+                              If Title = "一" Then Click(Dialog, "UltraButton关联知识点")
+                              Click(Dialog, "UltraButton添加答案")
+                              Click(Dialog, "UltraButton保存试题")
+                          Next
+                      Finally
+                          Click(Dialog, "UltraButton退出")
+                      End Try
+                  End Sub)
+        Assert.Equal({"一", "二"}, Local.Table("SELECT [标题] FROM [用户试题库c1] WHERE [试题资料]='试题' ORDER BY [标题]").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
     Public Sub 系统风格_StoresTheChosenStyleLibrary()
         ' the library the client ships in StyleLibrary beside the exe
         Using Program As New StartedFromClientFolder
