@@ -96,6 +96,30 @@ Public Class ManagementTests
         Next
     End Sub
 
+    ''' <summary>The template and folders that 添加试题 and 答案分析 write their documents with.</summary>
+    Private Sub UseQuestionDocuments()
+        With Local
+            .User.OfficeFileTemplate = Path.Combine(.Dir, "template.doc")
+            File.WriteAllText(.User.OfficeFileTemplate, "")
+            .User.TempPath = .Dir
+            .User.OfficeFileDATemp = Path.Combine(.Dir, "OfficeFileDATemp") & Path.DirectorySeparatorChar
+            .User.RarDaTemp = Path.Combine(.Dir, "RarDaTemp") & Path.DirectorySeparatorChar
+            .User.HtmlDaTemp = Path.Combine(.Dir, "HtmlDaTemp") & Path.DirectorySeparatorChar
+            Directory.CreateDirectory(.User.OfficeFileDATemp)
+            Directory.CreateDirectory(.User.RarDaTemp)
+        End With
+    End Sub
+
+    ''' <summary>In 知识点关联: links the first knowledge point of the category both ways and closes.</summary>
+    Private Sub LinkFirstKnowledgePoint(ByVal Dialog As Form, ByVal Category As String)
+        Open(Dialog, Category)
+        ClickRow(Find(Of DataGridView)(Dialog, "UltraGrid试题"), 0)
+        Find(Of CheckBox)(Dialog, "UltraCheckEditor互相关联").Checked = True
+        Click(Dialog, "UltraButton关联")
+        Click(Dialog, "UltraButton完毕")
+        Dialog.Close()
+    End Sub
+
     Private Sub LookupEditorSavesANewRow(ByVal Frm As Form, ByVal Table As String, ByVal Column As String)
         Show(Frm)
         Click(Frm, "UltraButton添加题型")
@@ -219,28 +243,13 @@ Public Class ManagementTests
             ' a preview text and an empty link list (知识点管理's INSERT leaves the list NULL, which the link's + keeps NULL)
             .Run("UPDATE [用户试题库c1] SET [试题内容预览]='', [知识点OneselfID]='' WHERE [OneselfID]='K0'")
             .AddQuestion("用户试题库c1", "Q0", "CX100110201", "旧题", "试题", .Pack(.User.RarTemp, .User.OfficeFileTemp, "Q0", "旧题"))
-            .User.OfficeFileTemplate = Path.Combine(.Dir, "template.doc")
-            File.WriteAllText(.User.OfficeFileTemplate, "")
-            .User.TempPath = .Dir
-            .User.OfficeFileDATemp = Path.Combine(.Dir, "OfficeFileDATemp") & Path.DirectorySeparatorChar
-            .User.RarDaTemp = Path.Combine(.Dir, "RarDaTemp") & Path.DirectorySeparatorChar
-            .User.HtmlDaTemp = Path.Combine(.Dir, "HtmlDaTemp") & Path.DirectorySeparatorChar
-            Directory.CreateDirectory(.User.OfficeFileDATemp)
-            Directory.CreateDirectory(.User.RarDaTemp)
         End With
+        UseQuestionDocuments()
         Dim Frm As 试题管理 = Show(New 试题管理 With {.ConnstrUserStr = Local.User})
         Open(Frm, "勾股定理")
         Dim Shown = Answering(Sub() Click(Frm, "UltraButton添加修改"),
                               Sub(Dialog)
-                                  If TypeOf Dialog Is 知识点关联 Then
-                                      Open(Dialog, "勾股定理")
-                                      ClickRow(Find(Of DataGridView)(Dialog, "UltraGrid试题"), 0)
-                                      Find(Of CheckBox)(Dialog, "UltraCheckEditor互相关联").Checked = True
-                                      Click(Dialog, "UltraButton关联")
-                                      Click(Dialog, "UltraButton完毕")
-                                      Dialog.Close()
-                                      Return
-                                  End If
+                                  If TypeOf Dialog Is 知识点关联 Then LinkFirstKnowledgePoint(Dialog, "勾股定理") : Return
                                   If TypeOf Dialog Is 答案分析 Then
                                       Member(Of Control)(Dialog, "AxWebBrowser答案分析").Controls(0).Text = "一个加一个是两个"
                                       Click(Dialog, "UltraButton完成")
@@ -286,27 +295,13 @@ Public Class ManagementTests
         With Local
             .AddQuestion("用户试题库c2", "CX100210201K", "CX100210201", "静夜思", "资料", .Pack(.User.RarZsdTemp, .User.OfficeFileZsdTemp, "CX100210201K", "床前明月光"))
             .Run("UPDATE [用户试题库c2] SET [试题内容预览]='', [知识点OneselfID]=''")
-            .User.OfficeFileTemplate = Path.Combine(.Dir, "template.doc")
-            File.WriteAllText(.User.OfficeFileTemplate, "")
-            .User.TempPath = .Dir
-            .User.OfficeFileDATemp = Path.Combine(.Dir, "OfficeFileDATemp") & Path.DirectorySeparatorChar
-            .User.RarDaTemp = Path.Combine(.Dir, "RarDaTemp") & Path.DirectorySeparatorChar
-            Directory.CreateDirectory(.User.OfficeFileDATemp)
-            Directory.CreateDirectory(.User.RarDaTemp)
         End With
+        UseQuestionDocuments()
         Dim Frm As 试题管理 = Show(New 试题管理 With {.ConnstrUserStr = Local.User})
         Open(Frm, "勾股定理")
         Answering(Sub() Click(Frm, "UltraButton添加修改"),
                   Sub(Dialog)
-                      If TypeOf Dialog Is 知识点关联 Then
-                          Open(Dialog, "古诗")
-                          ClickRow(Find(Of DataGridView)(Dialog, "UltraGrid试题"), 0)
-                          Find(Of CheckBox)(Dialog, "UltraCheckEditor互相关联").Checked = True
-                          Click(Dialog, "UltraButton关联")
-                          Click(Dialog, "UltraButton完毕")
-                          Dialog.Close()
-                          Return
-                      End If
+                      If TypeOf Dialog Is 知识点关联 Then LinkFirstKnowledgePoint(Dialog, "古诗") : Return
                       If Not TypeOf Dialog Is 添加试题 Then Dialog.Close() : Return
                       Try
                           ' two questions saved in turn, both linked to the point
@@ -588,9 +583,13 @@ Public Class ManagementServerTests
     <Fact>
     Public Sub 个人信息箱_收信_DownloadsTheUsersMessages()
         Dim Frm As 个人信息箱 = OpenMailbox("640102M1")
-        Assert.Equal({"下载完毕!!"}, Receive(Frm))
-        Activate(Find(Of TreeView)(Frm, "UltraTree"), "收件箱")
         Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")
+        ' the rows reach the bound grid on the form's thread only
+        Dim Elsewhere As Boolean
+        AddHandler DirectCast(Grid.DataSource, BindingSource).ListChanged, Sub() Elsewhere = Elsewhere Or Grid.InvokeRequired
+        Assert.Equal({"下载完毕!!"}, Receive(Frm))
+        Assert.False(Elsewhere)
+        Activate(Find(Of TreeView)(Frm, "UltraTree"), "收件箱")
         Assert.Equal(1, RowCount(Grid))
         ClickRow(Grid, 0)
         Assert.Equal("明天考试", Find(Of Control)(Frm, "UltraTextEditor内容").Text)
@@ -603,17 +602,6 @@ Public Class ManagementServerTests
         Assert.Equal({"下载完毕!!"}, Receive(Frm))
         Activate(Find(Of TreeView)(Frm, "UltraTree"), "收件箱")
         Assert.Equal(1, RowCount(Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")))
-    End Sub
-
-    <Fact>
-    Public Sub 个人信息箱_收信_ChangesTheGridOnlyOnTheFormsThread()
-        Dim Frm As 个人信息箱 = OpenMailbox("640102M3")
-        Dim Grid As DataGridView = Find(Of DataGridView)(Frm, "UltraGrid个人收发信息")
-        Dim Elsewhere As Boolean
-        AddHandler DirectCast(Grid.DataSource, BindingSource).ListChanged, Sub() Elsewhere = Elsewhere Or Grid.InvokeRequired
-        Receive(Frm)
-        Assert.Equal(1, RowCount(Grid))
-        Assert.False(Elsewhere)
     End Sub
 
 End Class
