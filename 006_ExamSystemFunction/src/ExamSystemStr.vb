@@ -29,18 +29,23 @@ Public Class ExamSystemStr
             Case Else
                 Return "本函数只支持6位转换,你的输入有误!!"
         End Select
+        ' A zero digit reads 零 without its unit, a run of zeros one 零, and none stands before 万 or
+        ' at the end: 105 gives 一百零五, 100 gives 一百 and 100100 gives 一十万零一百.
+        cardNo = System.Text.RegularExpressions.Regex.Replace(cardNo, "零[十百千]", "零")
+        cardNo = System.Text.RegularExpressions.Regex.Replace(cardNo, "零+", "零").Replace("零万", "万")
+        If cardNo.Length > 1 Then cardNo = cardNo.TrimEnd("零"c)
         Return cardNo
 
     End Function
 
     ''' <summary>
-    ''' Zero and any value outside 1 to 9 give an empty string.
+    ''' Zero gives 零, and any value outside 0 to 9 an empty string.
     ''' </summary>
     Public Shared Function ReturnCapital(ByVal j As Integer) As String
         Dim temp As String = ""
         Select Case j
             Case 0
-                temp = ""
+                temp = "零"
             Case 1
                 temp = "一"
             Case 2
@@ -224,7 +229,7 @@ Public Class ExamSystemStr
 
     '返回16位的随机字符串
     Public Shared Function ReturnRandomString() As String
-        ReturnRandomString = ExamSystemMD5.MD5(Now, 16)
+        ReturnRandomString = ExamSystemMD5.MD5(Guid.NewGuid.ToString, 16)
     End Function
 
     '返回线程的目前时间

@@ -30,6 +30,8 @@ Public Class SharedHelpersTests
     <Fact>
     Public Sub StringConversions()
         Assert.Equal("一百二十三", ExamSystemStr.GetDigitalToCapital(123).Replace("零", ""))
+        Assert.Equal({"一百零五", "一百", "一十万零一百"}, {105, 100, 100100}.Select(Function(n) ExamSystemStr.GetDigitalToCapital(n)))
+        Assert.NotEqual(ExamSystemStr.ReturnRandomString(), ExamSystemStr.ReturnRandomString())
         Assert.Equal("20240101", ExamSystemStr.RemoveChar("2024ab01cd01", "abcdefghigklmnopqrstuvwxyz"))
         Assert.Equal("ab", ExamSystemStr.RemoveOtherChar("a中b"))
         Dim Pieces As String() = ExamSystemStr.ReturnArray(",a,b,", ",")
