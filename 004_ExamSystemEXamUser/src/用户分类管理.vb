@@ -299,9 +299,9 @@ Public Class 用户分类管理
             Me.UltraLabelInfor.Text = Me.UltraLabelInfor.Text + vbNewLine + "下载完毕!!"
             For Each Row In ADD用户分类
                 Me.UltraLabelInfor.Text = Me.UltraLabelInfor.Text + vbNewLine + "更新" + Row.类别
-                ' OneselfID is the table's key, so a row already present makes Rows.Add throw. The
-                ' catch then shows the network message, and the remaining rows are not added.
-                ExamSystemDataSet.Tables("用户分类").Rows.Add(Row.OneselfID, Row.分类, Row.类别, Row.FatherID, Row.用户OneselfID)
+                ' OneselfID is the table's key. A row already here, loaded at start or by an earlier
+                ' download, is not added again.
+                If ExamSystemDataSet.用户分类.FindByOneselfID(Row.OneselfID) Is Nothing Then ExamSystemDataSet.Tables("用户分类").Rows.Add(Row.OneselfID, Row.分类, Row.类别, Row.FatherID, Row.用户OneselfID)
             Next
             Me.UltraLabelInfor.Text = Me.UltraLabelInfor.Text + vbNewLine + "更新完毕!!"
             MsgBox("下载完毕!!")

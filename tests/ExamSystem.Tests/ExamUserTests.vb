@@ -401,6 +401,7 @@ Public Class ExamUserTests
         Tracked.Add(New ExamSystem.Dataset.LoginService.用户分类 With {.OneselfID = "S2", .分类 = "子分类", .类别 = "复习重点", .FatherID = "S1", .用户OneselfID = "U1"})
         Tracked.Add(New ExamSystem.Dataset.LoginService.用户分类 With {.OneselfID = "X1", .分类 = "别人的", .类别 = "复习重点", .FatherID = "0", .用户OneselfID = "U9"})
         Ctx.SaveChanges()
+        Local.Run("INSERT INTO [用户分类] VALUES ('S1','服务器分类','复习重点','0','U1')")
         Dim Frm As 用户分类管理 = Show(New 用户分类管理 With {.ConnstrUserStr = Local.User})
         Dim Shown = Answering(Sub()
                                   Click(Frm, "UltraButton下载分类")
