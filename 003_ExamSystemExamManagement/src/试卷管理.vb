@@ -70,8 +70,7 @@ Public Class 试卷管理
         Dim objDs As New System.Data.DataSet
         With crakdata
             .SqlRemoteCommand = Nothing
-            ' Single quotes are doubled so the id stays inside the SQL string literal.
-            .SqlLocalCommand.CommandText = "SELECT  [OneselfID],[试卷类别]  FROM [用户试卷类别]  where OneselfID='" & Replace(分类OneselfID, "'", "''") & "'"
+            .SqlLocalCommand.CommandText = "SELECT  [OneselfID],[试卷类别]  FROM [用户试卷类别]"
             .SqlConnStr = ConnstrUserStr.LocalConnectionString
             .SqlDaTaStr = "用户试卷类别"
             .FormName = My.Application.Info.AssemblyName & "-->" & Me.Text

@@ -175,13 +175,16 @@ Public Class ManagementTests
     <Fact>
     Public Sub 试卷管理_AddsAPaperToTheActiveCategory()
         AddCategories()
+        ' a paper type as synced from the server; the type list offers it
+        Local.Run("INSERT INTO [用户试卷类别] ([OneselfID],[试卷类别]) VALUES ('L1','单元测试')")
         Dim Frm As 试卷管理 = Show(New 试卷管理 With {.ConnstrUserStr = Local.User})
         Open(Frm, "数学")
         Click(Frm, "UltraButton添加试卷")
         Type(Frm, "UltraTextEditor试卷名称", "期中测试")
+        Type(Frm, "UltraCombo试卷类别", "单元测试")
         Assert.Equal({"更新完毕!!"}, Answering(Sub() Click(Frm, "UltraButton保存退出")))
         Dim Saved As DataRow = Local.Table("SELECT * FROM [用户试卷]").Rows.Cast(Of DataRow).Single
-        Assert.Equal({"CX1001102", "期中测试", "U1"}, {Saved("分类OneselfID"), Saved("试卷名称"), Saved("添加OneselfID")})
+        Assert.Equal({"CX1001102", "期中测试", "单元测试", "U1"}, {Saved("分类OneselfID"), Saved("试卷名称"), Saved("试卷类别"), Saved("添加OneselfID")})
     End Sub
 
     <Fact>
