@@ -430,14 +430,15 @@ Public Class 个人信息箱
     Private Sub UltraButton删除信息接收_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton删除信息接收.Click
         Dim Row As DataUpdate.ExamSystemDataSet.个人收发信息Row
         ' 个人收发信息OneselfID is set only in the BeforeSelectChange handlers, so a message must have
-        ' been selected first. Delete only marks the row in SystemDataSet. The database sees it
-        ' only when a later TableAdapter.Update runs over the table, as sending does.
+        ' been selected first. The delete is written to the database at once, by the same Update
+        ' over the table that sending runs; the row then leaves SystemDataSet.
         Row = SystemDataSet.个人收发信息.FindByOneselfID(个人收发信息OneselfID)
         If Row Is Nothing Then Exit Sub
 
         '删除Row
         Row.Delete()
         个人收发信息BindingSource.EndEdit()
+        个人收发信息TableAdapter.Update(SystemDataSet.Tables("个人收发信息"))
         '加载该分类下的所有信息
         UltraGrid个人收发信息.DataSource = [Function].ExamSystemDV.GetDataView("用户分类OneselfID='" + 分类OneselfID + "' and 用户接收OneselfID='" + ConnstrUserStr.用户表.Rows(0)("OneselfID") + "'", "个人收发信息", SystemDataSet, "DS")
     End Sub
@@ -446,13 +447,14 @@ Public Class 个人信息箱
     Private Sub UltraButton删除信息发送_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton删除信息发送.Click
         Dim Row As DataUpdate.ExamSystemDataSet.个人收发信息Row
         ' Same rule as the received-message delete: a row must have been selected first, and the
-        ' delete reaches the database only on a later Update of the whole table.
+        ' delete is written to the database at once by an Update of the whole table.
         Row = SystemDataSet.个人收发信息.FindByOneselfID(个人收发信息OneselfID)
         If Row Is Nothing Then Exit Sub
 
         '删除Row
         Row.Delete()
         个人收发信息BindingSource.EndEdit()
+        个人收发信息TableAdapter.Update(SystemDataSet.Tables("个人收发信息"))
         '加载所有已发信息
         UltraGrid已发信息.DataSource = [Function].ExamSystemDV.GetDataView("用户发送OneselfID='" + ConnstrUserStr.用户表.Rows(0)("OneselfID") + "'", "个人收发信息", SystemDataSet, "DS")
 

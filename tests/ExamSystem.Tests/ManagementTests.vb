@@ -366,6 +366,25 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub 个人信息箱_删除_RemovesTheMessagesFromTheDatabase()
+        Local.User.LoginsvcUri = "http://127.0.0.1:8090/ExamSystem/students/LoginService/ServiceExamSystem.svc/"
+        Local.Run("INSERT INTO [用户分类] ([OneselfID],[分类],[类别],[FatherID],[用户OneselfID]) VALUES ('C1','收件箱','个人信息分类','0','U1')")
+        For Each M As String() In {({"M1", "640102A1", "U1"}), ({"M2", "U1", "640102S1"})}
+            Local.Run("INSERT INTO [个人收发信息] VALUES (@p0,'C1',@p1,'2026-01-03','通知','明天考试','',@p2,'发送','2026-01-03')", M(0), M(1), M(2))
+        Next
+        Dim Frm As 个人信息箱 = Show(New 个人信息箱 With {.ConnstrUserStr = Local.User})
+        Activate(Find(Of TreeView)(Frm, "UltraTree"), "收件箱")
+        ClickRow(Find(Of DataGridView)(Frm, "UltraGrid个人收发信息"), 0)
+        Click(Frm, "UltraButton删除信息接收")
+        Click(Frm, "UltraButton删除信息接收")
+        Find(Of TabControl)(Frm, "UltraTabControl1").SelectedIndex = 1
+        ClickRow(Find(Of DataGridView)(Frm, "UltraGrid已发信息"), 0)
+        Click(Frm, "UltraButton删除信息发送")
+        Frm.Close()
+        Assert.Empty(Local.Table("SELECT * FROM [个人收发信息]").Rows)
+    End Sub
+
+    <Fact>
     Public Sub 字符串加解密_DecryptsWhatItEncrypted()
         Dim Frm As 字符串加解密 = Show(New 字符串加解密)
         Type(Frm, "UltraTextEditor源字符串", "Data Source=127.0.0.1")
