@@ -76,8 +76,8 @@ Public Class 添加试题
         Else
             '用户试题库赋值，
             Get用户试题库(年级OneselfID, 试题分类OneselfID) '修改数据的时候走这个逻辑
-            ' WordFile is set by SaveWordFromSqlserver inside Get用户试题库 only when the question row
-            ' was found.
+            ' WordFile is set inside Get用户试题库, by SaveWordFromSqlserver for a stored question and
+            ' by ADD试题 for a new one.
             AxWebBrowser试题.Navigate(WordFile)
             '获取用户试题参考答案
             UltraComboEditor参考答案.DataBindings.Add("text", 用户试题参考答案BindingSource, "参考答案")
@@ -148,11 +148,11 @@ Public Class 添加试题
         '在SqldataAdapter的fill过程中，如果装载的数据有自增量或者自增条件的时候会自动往数据集的structure中添加数据库完全一样的结构，数据库内是什么字段在数据集里面就是什么字段。
         '而且在数据库更新update动作完成后，在数据集中就会正确的更新上数据库生成的自增量的值，而不是默认的0
         ExaDataSet = ExaDatasetData.RetrunDataSet
-        ' With no matching question row, only the answer list is loaded and the form stays in
-        ' neither create nor update mode.
+        ' With no matching question row, the form starts a new question as 新建试题 does: create
+        ' mode, a fresh id, a blank document and its empty answer list.
         If ExaDataSet.Tables(用户试题库).Rows.Count < 1 Then
 
-            Get用户试题参考答案()
+            ADD试题()
         Else
             '获取用户试题参考答案
             Get用户试题参考答案()

@@ -122,6 +122,25 @@ Public Class DocumentManagementTests
     End Sub
 
     <Fact>
+    Public Sub 试题管理_添加修改_WithNoQuestionPickedStoresANewQuestionAndItsAnswer()
+        Dim Frm As 试题管理 = OpenCategory(ManagementTests.Show(New 试题管理 With {.ConnstrUserStr = Local.User}))
+        ' 添加试题 opens on the active category, no question picked: 添加答案 and 保存试题 only
+        Dim Shown = Answering(Sub() Click(Frm, "UltraButton添加修改"),
+                              Sub(Dialog)
+                                  If Not TypeOf Dialog Is 添加试题 Then Dialog.Close() : Return
+                                  Try
+                                      Click(Dialog, "UltraButton添加答案")
+                                      Click(Dialog, "UltraButton保存试题")
+                                  Finally
+                                      Click(Dialog, "UltraButton退出")
+                                  End Try
+                              End Sub)
+        Assert.Equal({"OK"}, Shown)
+        ' the answer stored with its question, in the active category
+        Assert.Equal("CX100110201", Local.Scalar("SELECT q.[试题分类OneselfID] FROM [用户试题参考答案c1] a JOIN [用户试题库c1] q ON a.[试题OneselfID]=q.[OneselfID]"))
+    End Sub
+
+    <Fact>
     Public Sub 添加试题_删除_DeletesThePickedAnswersOfAReopenedQuestion()
         Local.Run("INSERT INTO [用户题型] ([oneSelfID],[题型],[排序]) VALUES ('T1','选择题',1)")
         Dim Frm As 试题管理 = OpenCategory(ManagementTests.Show(New 试题管理 With {.ConnstrUserStr = Local.User}))
